@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OperationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSplitBtncnts As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents AtomicMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AVogadrosNumberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BoHrRadiusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BohrMagnetonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BoltzmannConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CurieConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElectronComptonWavelengthToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EleCtronMagneticMomentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElementaryChargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ELectronMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElecTronToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeuteriumAtomMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaradayConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HEliumAtomMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HydrogenAtomMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GravitationalConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GraVitationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MUronToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MolarVolumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NuclearMagnetonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeutronMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProtonMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PeRmeabilityConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RydbergConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeedOfLightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PermIttivityConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UNiversalGasConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StefanbotlzmanConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents More1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProtonMagneticMomentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RatiOProtonToElectronMassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlancKConstantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitContainer9 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Panel1_grpbx2 As System.Windows.Forms.Panel
+    Friend WithEvents lbcc4 As System.Windows.Forms.Label
+    Friend WithEvents lbcc3 As System.Windows.Forms.Label
+    Friend WithEvents lbcc2 As System.Windows.Forms.Label
+    Friend WithEvents lbcc1 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lbinstru_2 As System.Windows.Forms.Label
+    Friend WithEvents tbox_molw As System.Windows.Forms.TextBox
+End Class
