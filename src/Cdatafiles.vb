@@ -425,4 +425,8 @@ Module Cdatafiles
         End With
     End Sub
 
+    Public Sub set_invisible_panels()
+        Throw New NotImplementedException()
+    End Sub
+
 End Module

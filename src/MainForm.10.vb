@@ -2,7 +2,6 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
     Implements WMPLib.IWMPCdrom
 
-    Public Shared Property DefInstance As MainForm
 
 #Region "UNITS CONVERTOR"
 

@@ -19,62 +19,62 @@ Partial Public Class MainForm
             Label13.Text = "Mole Required"
             Label14.Text = "Mole remaining/Produced"
         End If
-        Label7_5.Text = ch1.Text
-        Label8_7.Text = ch2.Text
-        Label9_5.Text = ch3.Text
-        Label10_0.Text = ch4.Text
+        _Label7_5.Text = ch1.Text
+        _Label8_7.Text = ch2.Text
+        _Label9_5.Text = ch3.Text
+        _Label10_0.Text = ch4.Text
         If ch3m.Text = "?" Then
             ' Moles of A equal mass / molecular weight × purity fraction. For example, 100 g at MW
             ' 50 and 90% gives 1.8 mol.
-            Label7_1.Text = ch1m.Text / (1 * ch1mw.Text) * (acon.Text / 100)
-            Label8_6.Text = ch2m.Text / (1 * ch2mw.Text) * (bcon.Text / 100)
+            _Label7_1.Text = ch1m.Text / (1 * ch1mw.Text) * (acon.Text / 100)
+            _Label8_6.Text = ch2m.Text / (1 * ch2mw.Text) * (bcon.Text / 100)
             ' rat1 is the A needed to use up all the given B (a/b × mol B). For example, a = 2, b
             ' = 1 and 1.5 mol B need 3 mol A. rat2 is the B needed for all the given A.
-            rat1 = amol.Text / (1 * bmol.Text) * Label8_6.Text
-            rat2 = bmol.Text / (1 * amol.Text) * Label7_1.Text
-            Label7_2.Text = Format(rat1, strunit_set)
-            Label8_5.Text = Format(rat2, strunit_set)
+            rat1 = amol.Text / (1 * bmol.Text) * _Label8_6.Text
+            rat2 = bmol.Text / (1 * amol.Text) * _Label7_1.Text
+            _Label7_2.Text = Format(rat1, strunit_set)
+            _Label8_5.Text = Format(rat2, strunit_set)
             ' A < 0 means more A was given than B can consume, so B limits. B < 0 means the same
             ' for B.
-            Dim A As Double = Format(rat1 - Label7_1.Text, strunit_set)
-            Dim B As Double = Format(rat2 - Label8_6.Text, strunit_set)
+            Dim A As Double = Format(rat1 - _Label7_1.Text, strunit_set)
+            Dim B As Double = Format(rat2 - _Label8_6.Text, strunit_set)
             Dim buy As Double
             ' B limits here. The product follows from the moles of B, and the unused A is reported
             ' as given minus required.
             If A < 0 And B >= 0 Then
-                Label9_3.Text = Format(cmol.Text / (1 * bmol.Text), strunit_set) * Label8_6.Text
-                buy = Format(Label7_1.Text - rat1, strunit_set)
-                Label7_3.Text = Format(buy, strunit_set)
-                Label8_3.Text = Format(Label8_6.Text - rat2, strunit_set)
+                _Label9_3.Text = Format(cmol.Text / (1 * bmol.Text), strunit_set) * _Label8_6.Text
+                buy = Format(_Label7_1.Text - rat1, strunit_set)
+                _Label7_3.Text = Format(buy, strunit_set)
+                _Label8_3.Text = Format(_Label8_6.Text - rat2, strunit_set)
             ElseIf A >= 0 And B < 0 Then
-                Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * Label7_1.Text, strunit_set)
-                buy = Format(Label8_6.Text - rat2, strunit_set)
-                Label8_3.Text = Format(buy, strunit_set)
-                Label7_3.Text = 0
+                _Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * _Label7_1.Text, strunit_set)
+                buy = Format(_Label8_6.Text - rat2, strunit_set)
+                _Label8_3.Text = Format(buy, strunit_set)
+                _Label7_3.Text = 0
             ElseIf A = 0 And B = 0 Then
-                Label9_3.Text = Format(cmol.Text / (1 * bmol.Text) * Label8_6.Text, strunit_set)
-                Label8_3.Text = 0
-                Label7_3.Text = 0
+                _Label9_3.Text = Format(cmol.Text / (1 * bmol.Text) * _Label8_6.Text, strunit_set)
+                _Label8_3.Text = 0
+                _Label7_3.Text = 0
 
             Else
                 If Val(ch1.Text) > B Then
-                    Label9_3.Text = Format(cmol.Text / (1 * bmol.Text) * Label8_6.Text, strunit_set)
-                    buy = Format(Label7_1.Text - rat1, strunit_set)
-                    Label7_3.Text = Format(buy, strunit_set)
-                    Label8_3.Text = 0
+                    _Label9_3.Text = Format(cmol.Text / (1 * bmol.Text) * _Label8_6.Text, strunit_set)
+                    buy = Format(_Label7_1.Text - rat1, strunit_set)
+                    _Label7_3.Text = Format(buy, strunit_set)
+                    _Label8_3.Text = 0
                 Else
-                    Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * Label7_1.Text, strunit_set)
-                    buy = Format(Label8_6.Text - rat2, strunit_set)
-                    Label8_3.Text = Format(buy, strunit_set)
-                    Label7_3.Text = 0
+                    _Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * _Label7_1.Text, strunit_set)
+                    buy = Format(_Label8_6.Text - rat2, strunit_set)
+                    _Label8_3.Text = Format(buy, strunit_set)
+                    _Label7_3.Text = 0
                 End If
             End If
         ElseIf ch1m.Text = "?" Or ch2m.Text = "?" And ch3m.Text <> "?" Then
             ' Moles of the product come from its mass, molecular weight and purity. The required
             ' reactant amounts are then scaled back from it.
-            Label9_3.Text = Format(ch3m.Text / (1 * ch3mw.Text) * (ccon.Text / 100), strunit_set)
-            Label8_5.Text = Format(Label9_3.Text * (bmol.Text * 1 * cmol.Text) / (bcon.Text / 100), strunit_set)
-            Label7_2.Text = Format(Label9_3.Text * (amol.Text * 1 * cmol.Text) / (acon.Text / 100), strunit_set)
+            _Label9_3.Text = Format(ch3m.Text / (1 * ch3mw.Text) * (ccon.Text / 100), strunit_set)
+            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text * 1 * cmol.Text) / (bcon.Text / 100), strunit_set)
+            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text * 1 * cmol.Text) / (acon.Text / 100), strunit_set)
         End If
 
         If amass = True Then
@@ -83,21 +83,21 @@ Partial Public Class MainForm
             Label14.Text = "Mass remaining/Produced"
             ' CDbl throws on empty or non-numeric label text, which jumps straight to the handler.
             ' Any labels already converted stay in mass units.
-            If IsNothing(CDbl(Label7_1.Text)) = False Then
-                Label7_1.Text = Label7_1.Text * 1 * CDbl(ch1mw.Text)
-                Label8_6.Text = Label8_6.Text * 1 * CDbl(ch2mw.Text)
+            If IsNothing(CDbl(_Label7_1.Text)) = False Then
+                _Label7_1.Text = _Label7_1.Text * 1 * CDbl(ch1mw.Text)
+                _Label8_6.Text = _Label8_6.Text * 1 * CDbl(ch2mw.Text)
             End If
 
-            If IsNothing(CDbl(Label7_2.Text)) = False Then
-                Label7_2.Text = Label7_2.Text * 1 * CDbl(ch1mw.Text)
-                Label8_5.Text = Label8_5.Text * 1 * CDbl(ch2mw.Text)
+            If IsNothing(CDbl(_Label7_2.Text)) = False Then
+                _Label7_2.Text = _Label7_2.Text * 1 * CDbl(ch1mw.Text)
+                _Label8_5.Text = _Label8_5.Text * 1 * CDbl(ch2mw.Text)
             End If
-            If IsNothing(CDbl(Label7_3.Text)) = False Then
-                Label7_3.Text = Label7_3.Text * 1 * CDbl(ch1mw.Text)
-                Label8_3.Text = Label8_3.Text * 1 * CDbl(ch2mw.Text)
+            If IsNothing(CDbl(_Label7_3.Text)) = False Then
+                _Label7_3.Text = _Label7_3.Text * 1 * CDbl(ch1mw.Text)
+                _Label8_3.Text = _Label8_3.Text * 1 * CDbl(ch2mw.Text)
             End If
             If IsNothing(spec) = False Then
-                Label9_3.Text = Label9_3.Text * 1 * CDbl(ch3mw.Text)
+                _Label9_3.Text = _Label9_3.Text * 1 * CDbl(ch3mw.Text)
             End If
             amass = False
             mmswap.CheckState = System.Windows.Forms.CheckState.Unchecked

@@ -747,9 +747,9 @@ Partial Public Class MainForm
             tabmain.SelectedTab = tabpage
 
             TabTarget = Me.CreateGraphics.MeasureString(Chr(32) & "x", tabmain.Font)
-            AddHandler webbrowser.EncryptionLevelChanged, AddressOf WebBrowser_EncryptionLevelChanged
-            AddHandler webbrowser.ProgressChanged, AddressOf WebBrowser_ProgressChanged
-            AddHandler webbrowser.StatusTextChanged, AddressOf StatusChanged
+            AddHandler webbrowser.EncryptionLevelChanged, AddressOf Webbrowser_Encrchanges
+            AddHandler webbrowser.ProgressChanged, AddressOf Webbrowser_Progchages
+            AddHandler webbrowser.StatusTextChanged, AddressOf Webbrowser_Statchanges
 
             ' This runs after the new tab is selected, so webfunctions finds this tab's browser
             ' and applies setwebvalues to it.

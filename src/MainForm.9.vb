@@ -3,7 +3,6 @@ Partial Public Class MainForm
 
 	Private d As Single
 	Private g As Single
-	Public Shared WithEvents DefInstance As MainForm
 
 	#Region "Unit Converter"
 

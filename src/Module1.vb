@@ -1,0 +1,3 @@
+Module Module1
+    Public seditctlrname As String
+End Module

@@ -1,0 +1,7 @@
+Public Class frminfo
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Throw New NotImplementedException()
+    End Sub
+End Class
