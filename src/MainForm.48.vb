@@ -1,0 +1,7 @@
+Partial Public Class MainForm
+    Private istrtext As Integer
+    Private result As Integer
+    Private webcontrolsnames As New ArrayList
+
+
+End Class

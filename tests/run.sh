@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Builds the program, its stubs and the tests, then runs the tests under Mono in Xvfb.
+# The xunit console runner is copied beside the tests, so that Application.StartupPath is
+# the folder that holds the program's data files, as it is for the program itself.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/Tests.vbproj -nologo -v q
+out=tests/bin/Debug/net48
+cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"/
+export MONO_IOMAP=all
+cd "$out"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe WindowsApplication4.Tests.dll -noshadow -parallel none "$@"
