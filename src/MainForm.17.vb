@@ -179,7 +179,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub QuitProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuitProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitProgramToolStripMenuItem.Click
         Me.Close()
 
     End Sub
@@ -342,7 +342,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         mnuselect = UCase("&help")
         MsgBox("The file version of help is no longer updated and does not have all the latest changes. The file help will still be displayed, but is outdated. For the latest changes view the online documentation. http://www.vendor.example/helponline.aspx", MsgBoxStyle.Information)
         appname = Application.StartupPath + "\help\chwch.chm"
@@ -352,7 +352,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         mnuselect = UCase("o&Line help")
         Dim url As String
         url = "http://www.vendor.example/helponline.aspx"
@@ -372,7 +372,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         mnuselect = "&HOME"
         Dim url As String
 
@@ -381,7 +381,7 @@ Partial Public Class MainForm
         Call launchie(url)
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         mnuselect = "&PRODUCTS"
         Dim url As String
         url = "http://www.vendor.example/products.aspx"
@@ -390,7 +390,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         mnuselect = "&SUPPORT"
         Dim url As String
         url = "http://www.vendor.example/helponline.aspx"
@@ -399,7 +399,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         mnuselect = "P&URCHASE"
         Dim url As String
         url = "http://www.vendor.example/purpage.aspx"
@@ -407,18 +407,18 @@ Partial Public Class MainForm
         Call launchie(url)
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem20.Click
         mnuselect = "&UNLOCK"
         ' The dialog is modal; this handler returns only after it closes.
         frmpass.DefInstance.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem21.Click
         mnuselect = "A&BOUT " + UCase(program_name)
         frmabout.DefInstance.ShowDialog()
     End Sub
 
-    Private Sub AudioToolsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AudioToolsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AudioToolsToolStripMenuItem.Click, SettingsToolStripMenuItem.Click
         My.Forms.frmsettings.ShowDialog()
     End Sub
 

@@ -413,7 +413,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
 
         frmsettings.ShowDialog()
 

@@ -321,7 +321,7 @@ Partial Public Class MainForm
         ToolStripBtnripfiles.Enabled = bvalue
     End Sub
 
-    Private Sub HelpFilesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub HelpFilesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HelpFilesToolStripMenuItem.Click
         optennewtab("http://www.helpcenter.example/helponline.aspx")
     End Sub
 
@@ -614,7 +614,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SymbolsUsedToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SymbolsUsedToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SymbolsUsedToolStripMenuItem.Click
         frmDisplayhelp.Show()
     End Sub
     Private Sub Treewebview_DoubleClick(sender As System.Object, e As System.EventArgs)

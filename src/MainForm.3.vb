@@ -177,6 +177,7 @@ Partial Public Class MainForm
                 installdate = install_date
                 frmsplash.DefInstance.Lab_date.Text = installdate
                 frmsplash.DefInstance.ShowDialog()
+                frmaboutregversion.ShowDialog()
 
 
                 main_form.ShowDialog()

@@ -49,26 +49,58 @@ Module mod_common
     Public am1_(23) As Double
 
     Public Sub setup_windows()
-        Throw New NotImplementedException()
+        ' The main window opens maximized on the first tab, with the side tree hidden until a tab
+        ' fills it.
+        With MainForm.DefInstance
+            .WindowState = FormWindowState.Maximized
+            .treeView1.Visible = False
+            .tabmain.SelectedIndex = 0
+        End With
     End Sub
 
     Public Sub cleardisplayres()
-        Throw New NotImplementedException()
+        ' Empties the results display of the solvers.
+        For Each ctrl As Control In MainForm.DefInstance.SplitContainer7.Panel2.Controls
+            If TypeOf ctrl Is Label Then ctrl.Text = ""
+        Next
     End Sub
 
     Public Sub changecolorback()
-        Throw New NotImplementedException()
+        ' The colours chosen in the settings dialog; each setting is named after the view it colours.
+        With MainForm.DefInstance
+            .mnuaudiovideoopts.BackColor = My.Settings.mnuaudiovideoopts
+            For Each page As TabPage In .TabControl1.TabPages
+                page.BackColor = My.Settings.TabControl1
+            Next
+            .treenetwork.BackColor = My.Settings.treenetwork
+            .lstmusicplay.BackColor = My.Settings.lstmusicplay
+            .panel_units.BackColor = My.Settings.panel_units
+        End With
     End Sub
 
     Public Sub changefontsize()
-        Throw New NotImplementedException()
+        ' The display font chosen in the settings dialog, on the media views.
+        With MainForm.DefInstance
+            .lbrip011.Font = My.Settings.lbrip011
+            .treenetwork.Font = My.Settings.lbrip011
+            .lstmusicplay.Font = My.Settings.lbrip011
+            .lstvwburn.Font = My.Settings.lbrip011
+            .vwriptrackslist.Font = My.Settings.lbrip011
+        End With
     End Sub
 
     Public Sub launchie(ByVal url As String)
-        Throw New NotImplementedException()
+        ' Opens the address in the system's web browser.
+        Try
+            System.Diagnostics.Process.Start(url)
+        Catch ex As Exception
+            MsgBox("Couldn't open default web browser, directly open your web browser and visit:  " & url, MsgBoxStyle.Information)
+        End Try
     End Sub
 
     Public Sub ascii_check()
-        Throw New NotImplementedException()
+        ' The refusal shown for a key that is not part of a number. It takes no argument, so the
+        ' key itself is not taken back.
+        MsgBox("Only numeric values can be entered here.", MsgBoxStyle.Information, program_name)
     End Sub
 End Module
