@@ -28,4 +28,17 @@ Public Module Dialogs
         Return seen
     End Function
 
+    ' Clicks a button as a user does: the form is shown and every tab page that holds the button
+    ' is brought to the front first, so that the button can be pressed.
+    Public Sub Press(ByVal button As Button)
+        Dim form As Form = button.FindForm()
+        If Not form.Visible Then form.Show()
+        Dim parent As Control = button.Parent
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        End While
+        button.PerformClick()
+    End Sub
+
 End Module

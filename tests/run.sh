@@ -8,5 +8,8 @@ dotnet build tests/Tests.vbproj -nologo -v q
 out=tests/bin/Debug/net48
 cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"/
 export MONO_IOMAP=all
+# The tests' own machine registry, with the program's key as an installer leaves it.
+export MONO_REGISTRY_PATH=$(mktemp -d)
+mkdir -p "$MONO_REGISTRY_PATH/LocalMachine/software/norvarix software design/datapro"
 cd "$out"
 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe WindowsApplication4.Tests.dll -noshadow -parallel none "$@"

@@ -1,0 +1,62 @@
+Public Class FrameTests
+
+    Private Shared Function SelectTab(ByVal name As String) As List(Of String)
+        Dim form As MainForm = MainForm.DefInstance
+        form.Show()
+        Return Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages(name))
+    End Function
+
+    <Fact>
+    Public Sub GateRefusesATabTheEditionDoesNotHoldAndGoesBackToTheFirstTab()
+        program_val = 2
+        Dim seen As List(Of String) = SelectTab("tabprosim")
+        Assert.Contains("This function is not available for this program. For further information visit www.vendor.example", seen)
+        Assert.Equal(0, MainForm.DefInstance.tabmain.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub GatedTabOpensBehindTheGateWithItsInstructions()
+        Try
+            program_val = 3
+            SelectTab("tabchemdesigner")
+            Dim form As MainForm = MainForm.DefInstance
+            Assert.Equal("tabchemdesigner", form.tabmain.SelectedTab.Name)
+            Assert.Equal("CHEMICAL &DESIGNER", mnuselect_previous)
+            Assert.StartsWith("Chemical designer:", form.rtxt_instr.Text)
+            Assert.False(form.treeView1.Visible)
+        Finally
+            program_val = 2
+            SelectTab("tabperiodic")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DiskHelpReportsAMissingHelpFile()
+        Dim seen As List(Of String) = Dialogs.Answering(Sub() MainForm.DefInstance.ToolStripMenuItem11.PerformClick())
+        Assert.Equal(2, seen.Count)
+        Assert.Contains("chwch.chm can not be found", seen(1))
+    End Sub
+
+    <Fact>
+    Public Sub SettingSavedInTheDialogIsReadAtTheNextStart()
+        StartTests.StartProgram()
+        Dim settings As New frmsettings()
+        settings.Show()
+        settings.txthomepage.Text = "http://localhost/start"
+        Dialogs.Press(settings.Button1)
+        strhome = ""
+        StartTests.StartProgram()
+        Assert.Equal("http://localhost/start", strhome)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultColoursChosenInTheDialogShowOnTheWindow()
+        Dim form As MainForm = MainForm.DefInstance
+        form.treenetwork.BackColor = Color.Red
+        Dim settings As New frmsettings()
+        Dialogs.Press(settings.btndefcolour)
+        settings.Close()
+        Assert.Equal(Control.DefaultBackColor, form.treenetwork.BackColor)
+        Assert.Equal(Control.DefaultBackColor, WindowsApplication4.My.MySettings.Default.treenetwork)
+    End Sub
+End Class
