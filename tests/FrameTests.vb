@@ -38,6 +38,14 @@ Public Class FrameTests
     End Sub
 
     <Fact>
+    Public Sub SymbolsUsedShowsTheSymbolsFile()
+        MainForm.DefInstance.SymbolsUsedToolStripMenuItem.PerformClick()
+        Dim shown As frmDisplayhelp = Application.OpenForms.OfType(Of frmDisplayhelp)().Single()
+        Assert.Contains("viscosity", shown.rchSymboltxt.Text)
+        shown.Close()
+    End Sub
+
+    <Fact>
     Public Sub SettingSavedInTheDialogIsReadAtTheNextStart()
         StartTests.StartProgram()
         Dim settings As New frmsettings()
