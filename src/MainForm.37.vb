@@ -163,4 +163,21 @@ Partial Public Class MainForm
             programissue(ex.Message.ToString, "treeView1_AfterSelect")
         End Try
     End Sub
+
+    Private Sub tabmain_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tabmain.KeyPress
+        ' On the calculator, keys typed while the tabs hold the focus go to the display, and Enter
+        ' evaluates it as the = key does.
+        If tabmain.SelectedTab.Name.ToLower <> "tabcalculator" Then Exit Sub
+        If e.KeyChar = ControlChars.Cr Then
+            Call prom_solve()
+        ElseIf Not Char.IsControl(e.KeyChar) Then
+            Call AddExpM(e.KeyChar)
+        End If
+        e.Handled = True
+    End Sub
+
+    Private Sub MainForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' The tab that is open when the window first shows is set up as if it had been chosen.
+        Call tabmain_SelectedIndexChanged(tabmain, e)
+    End Sub
 End Class

@@ -7,9 +7,12 @@ cd "$(dirname "$0")/.."
 dotnet build tests/Tests.vbproj -nologo -v q
 out=tests/bin/Debug/net48
 cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"/
+# The tests run in the runner's own application domain, so the runner reads the tests' config
+# (the program's appSettings and binding redirects).
+cp "$out"/WindowsApplication4.Tests.dll.config "$out"/xunit.console.exe.config
 export MONO_IOMAP=all
 # The tests' own machine registry, with the program's key as an installer leaves it.
 export MONO_REGISTRY_PATH=$(mktemp -d)
 mkdir -p "$MONO_REGISTRY_PATH/LocalMachine/software/norvarix software design/datapro"
 cd "$out"
-xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe WindowsApplication4.Tests.dll -noshadow -parallel none "$@"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe WindowsApplication4.Tests.dll -noshadow -parallel none -appdomains denied "$@"
