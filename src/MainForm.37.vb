@@ -61,9 +61,9 @@ Partial Public Class MainForm
             Case 22
                 text = "Media: browse the tree for media files, double-click to play, and build play lists and music lists."
             Case 23
-                text = "CD burning: add files to the burn list, check the total size against the disc's free space, then burn."
-            Case 24
                 text = "CD ripping: list the tracks of the disc, tick the ones to rip, choose the output folder and rip."
+            Case 24
+                text = "CD burning: add files to the burn list, check the total size against the disc's free space, then burn."
             Case 25
                 text = "Web: type an address and press Go. Bookmarks are kept in the tree on the left."
             Case 26
