@@ -65,6 +65,11 @@ Public Class FrameTests
         Dialogs.Press(settings.btndefcolour)
         settings.Close()
         Assert.Equal(Control.DefaultBackColor, form.treenetwork.BackColor)
-        Assert.Equal(Control.DefaultBackColor, WindowsApplication4.My.MySettings.Default.treenetwork)
+        Dim saved As WindowsApplication4.My.MySettings = WindowsApplication4.My.MySettings.Default
+        Assert.Equal(Control.DefaultBackColor, saved.treenetwork)
+        ' The save keeps the settings that were not changed, for the next start.
+        saved.Reload()
+        Assert.Equal(Color.Black, saved.colourchemdestext)
+        Assert.NotNull(saved.lbrip011)
     End Sub
 End Class
