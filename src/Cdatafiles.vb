@@ -94,7 +94,8 @@ Module Cdatafiles
                     End While
 
                     sr.Close()
-                    .DataGridViewData.RowCount = qty
+                    ' The grid's last row is its new-entry row, which holds no data, so one more.
+                    .DataGridViewData.RowCount = qty + 1
                     ' Skip the header line, which was already used for the column titles.
                     strDefault = sr1.ReadLine()
                     While sr1.Peek > 0
@@ -358,6 +359,8 @@ Module Cdatafiles
                         End If
                         ws = ""
                         For y = 0 To (.DataGridViewData.Rows.Count - 1)
+                            ' The grid's new-entry row holds no data.
+                            If .DataGridViewData.Rows(y).IsNewRow Then Exit For
                             For x = 0 To .DataGridViewData.Columns.Count - 1
                                 ' An empty cell (Nothing) joins as an empty string, so it saves as
                                 ' an empty field between commas. A value containing a comma would
@@ -426,7 +429,11 @@ Module Cdatafiles
     End Sub
 
     Public Sub set_invisible_panels()
-        Throw New NotImplementedException()
+        ' Hides the panels of the data files and informational charts tabs until a node shows one.
+        With MainForm.DefInstance
+            .pan_datafiles.Visible = False
+            .impan.Visible = False
+        End With
     End Sub
 
 End Module

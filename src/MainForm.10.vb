@@ -17,7 +17,7 @@ Partial Public Class MainForm
             Case "grain/ft^3"
                 ' Fixed units pass one constant factor per caption, whatever the target chosen in
                 ' ComboBox_units.
-                units_solutions(txtunitinput.Text, 0.001)
+                units_solutions(txtunitinput.Text, 0.0022884)
             Case "fl bf"
                 units_solutions(txtunitinput.Text, 1.3558)
             Case "mile^2"
@@ -75,7 +75,7 @@ Partial Public Class MainForm
                         Case "Year"
                             ' The factor is the number of minutes per target unit: Day gives 24 ×
                             ' 60 = 1440 and Hour gives 60.
-                            units_solutions(txtunitinput.Text, 525900)
+                            units_solutions(txtunitinput.Text, 525960)
                         Case "Day"
                             units_solutions(txtunitinput.Text, 1440)
                         Case "Hour"
@@ -236,8 +236,8 @@ Partial Public Class MainForm
                             label3.Text = (1.8 * (txtunitinput.Text - 273.15) + 32).ToString
                             Label4.Text = "9/5 * (X - 273.15) + 32"
                         Case "Rankine"
-                            label3.Text = (5 / 9 * (txtunitinput.Text - 459.67) + 32).ToString
-                            Label4.Text = "5/9 * (X - 459.67) + 32"
+                            label3.Text = (txtunitinput.Text - 459.67).ToString
+                            Label4.Text = "X - 459.67"
                         Case "Celsius"
                             ' For example, 100 gives 1.8 × 100 + 32 = 212.
                             label3.Text = (1.8 * (txtunitinput.Text) + 32).ToString

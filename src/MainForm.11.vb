@@ -65,7 +65,7 @@ Partial Public Class MainForm
             units_solutions(txtunitinput.Text, 1.0)
 
         ElseIf u = "kcal/lb C" Then
-            units_solutions(txtunitinput.Text, 4186.3)
+            units_solutions(txtunitinput.Text, 9230.4)
 
         ElseIf u = "kcal/h ft C" Then
             units_solutions(txtunitinput.Text, 3.8156)
@@ -205,7 +205,7 @@ Partial Public Class MainForm
             units_solutions(txtunitinput.Text, 1.0)
 
         ElseIf u = "bar/(kg/m^3)" Then
-            units_solutions(txtunitinput.Text, 101330.0)
+            units_solutions(txtunitinput.Text, 100000.0)
 
         ElseIf u = "m^3/day" Then
             units_solutions(txtunitinput.Text, 0.000011574)
@@ -256,7 +256,7 @@ Partial Public Class MainForm
             units_solutions(txtunitinput.Text, 4186.3)
 
         ElseIf u = "cm^3/s" Then
-            units_solutions(txtunitinput.Text, 0.000000001)
+            units_solutions(txtunitinput.Text, 0.000001)
 
         ElseIf u = "lb/ft s" Then
             units_solutions(txtunitinput.Text, 1.4882)
@@ -383,7 +383,7 @@ Partial Public Class MainForm
             units_solutions(txtunitinput.Text, 0.83613)
 
         ElseIf u = "oz" Then
-            units_solutions(txtunitinput.Text, 0.02832)
+            units_solutions(txtunitinput.Text, 0.02835)
 
         ElseIf u = "hp(metric)" Then
             units_solutions(txtunitinput.Text, 735.48)
@@ -415,7 +415,7 @@ Partial Public Class MainForm
         Dim u As String = radioButton11.Text
 
         If u = "hp-hr(British)" Then
-            units_solutions(txtunitinput.Text, 268450000.0)
+            units_solutions(txtunitinput.Text, 2684500.0)
 
         ElseIf u = "mm" Then
             units_solutions(txtunitinput.Text, 0.001)

@@ -371,7 +371,7 @@ Partial Public Class MainForm
         Select Case unit_string
 
             Case "atm"
-                meas = 1101330
+                meas = 101330
                 units_solutions(txtunitinput.Text, meas)
             Case "yard"
                 meas = 0.9144
@@ -451,6 +451,7 @@ Partial Public Class MainForm
             ' form like -1.5E-3 needs.
             Case Asc("/"), 32 To 44, 58 To 62, 64 To 68, 70 To 100, 102 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         ' eventArgs.Handled is set only when the key code is 0. Every other key reaches the text
         ' box.
@@ -460,7 +461,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub txtunitinput_equs_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_equ2.KeyPress, TextBox_equ3.KeyPress, TextBox_equ4.KeyPress, TextBox_equ5.KeyPress
+    Private Sub txtunitinput_equs_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_equ1.KeyPress, TextBox_equ2.KeyPress, TextBox_equ3.KeyPress, TextBox_equ4.KeyPress, TextBox_equ5.KeyPress, TextBox_equ6.KeyPress, TextBox_equ7.KeyPress, TextBox_equ8.KeyPress, TextBox_equ9.KeyPress, TextBox_equ10.KeyPress
         Dim s() As Control
 
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
@@ -540,7 +541,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub P_cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_cal.Click
 
         ' SelectedNode must be set; otherwise reading Parent throws before anything else runs.
         Dim parentNode As TreeNode = treeView1.SelectedNode.Parent
@@ -595,7 +596,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btn_chem_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_1.Click
 
         Select Case btn_chem_1.Text
             Case "Non-ring"
@@ -617,7 +618,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btn_chem_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_2.Click
 
         Select Case btn_chem_2.Text
             Case "Ring"
@@ -638,7 +639,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btn_chem_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_3.Click
 
         Select Case btn_chem_3.Text
             Case "Halogen"
@@ -652,7 +653,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub btn_chem_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_4.Click
         Select Case btn_chem_4.Text
             Case "Oxygen"
                 oxy.DefInstance.ShowDialog()
@@ -664,7 +665,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btn_chem_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_5.Click
         Select Case btn_chem_5.Text
             ' These two labels differ only in letter case. They reach different forms only while
             ' string comparison is binary.
@@ -676,7 +677,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btn_chem_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_6.Click
         Select Case btn_chem_6.Text
             Case "Sulphur"
                 sul.DefInstance.ShowDialog()
@@ -686,7 +687,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btn_chem_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_7.Click
 
         ' This button opens the same dialog whatever its text.
         mis.DefInstance.ShowDialog()

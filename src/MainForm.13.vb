@@ -19,7 +19,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub btn_chem_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_chem_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_8.Click
 
         ' Node text is compared upper-cased, so each Case label must be written in capitals. Any
         ' other node text does nothing.
@@ -125,7 +125,7 @@ Partial Public Class MainForm
             ichkdrag = regKey.GetValue("chkdrag", 0)
             ichksearch = regKey.GetValue("chksearch", 0)
             ichkshortcut = regKey.GetValue("chkshortcut", 0)
-            irvists = regKey.GetValue("rvisits", 0)
+            irvists = regKey.GetValue("rvisits", 10)
             icache = regKey.GetValue("chkcache", 0)
             strhome = regKey.GetValue("homepage", "http://www.chemtools.example/")
             ioreitmain = regKey.GetValue("oreitmain", 0)
@@ -236,7 +236,12 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub pb1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pb1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb1.MouseDown
+        ' The point where a pan starts; pb1_MouseMove drags the chart from it.
+        m_PanStartPoint = New Point(e.X, e.Y)
+    End Sub
+
+    Private Sub pb1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb1.MouseMove
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' AutoScrollPosition reads back negative offsets but is set with positive ones, which
@@ -252,12 +257,12 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub pb1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pb1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pb1.Paint
         Dim myPen As New Pen(Color.Red, 3)
         Dim g As Graphics
         g = e.Graphics
     End Sub
-    Private Sub en_okay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles en_okay.Click
+    Private Sub en_okay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Val returns 0 for empty or non-numeric text, so such input fails this check and shows
         ' the message.
         If Val(pstreams.Text) > 0 And Val(fstreams.Text) > 0 Then
@@ -298,7 +303,7 @@ Partial Public Class MainForm
             Call MsgBox("Error !, The values of feed & product streams must be greater than 0,(> 0), Please adjust the stream values before continuing.", MsgBoxStyle.Information + MsgBoxStyle.ApplicationModal, program_name & " - Heat Cal.")
         End If
     End Sub
-    Private Sub h_change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h_change.Click
+    Private Sub h_change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error GoTo eee
 
 
@@ -324,7 +329,7 @@ eee:
 
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error GoTo eee
 
 
@@ -407,7 +412,7 @@ eee:
         End Select
 
     End Sub
-    Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
+    Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 
         '******** PRINT OUT HEAT EXCHANGE EQUIPMENT RESULTS *****************

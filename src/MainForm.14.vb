@@ -336,15 +336,13 @@ exitpro:
             ReDim prod(1, Me.pstreams.Text)
             ReDim heat(1, Me.pchange.Text)
             Me.n_num_lab.Enabled = True
-            Me.Label4.Enabled = True
+            Me.Label21.Enabled = True
             Me._Label10_1.Enabled = True
             Me.nstream.Enabled = True
-            Me.Label11.Enabled = True
-            Me.Label5.Enabled = True
-            Me.Label6.Enabled = True
+            Me.Label22.Enabled = True
             Me._Label7_0.Enabled = True
             Me._Label8_0.Enabled = True
-            Me.Label15.Enabled = True
+            Me.Label43.Enabled = True
             Me.ncomp.Enabled = True
             Me.Text4.Enabled = True
             Me.com_name.Enabled = True
@@ -392,7 +390,7 @@ exitpro:
             Me.n_num_lab.Text = (comp_count)
             MsgBox("Enter product data for stream " & Val(nstream.Text))
 
-            Label4.Text = "PRODUCT STREAM"
+            Label21.Text = "PRODUCT STREAM"
             prod_comp.Enabled = True
             Me.ncomp.Text = (comp_count)
         End If
@@ -444,11 +442,9 @@ errpro:
             ' stream fields are disabled.
             _Label7_0.Text = "Heat Evolved + or -"
             _Label8_0.Text = "Flowrate (kmol/hr)"
-            Label6.Enabled = False
             com_name.Enabled = False
-            Label4.Enabled = False
+            Label21.Enabled = False
             ncomp.Enabled = False
-            Label11.Enabled = False
             nstream.Enabled = False
             Label38.Enabled = False
             Label39.Enabled = False
@@ -508,16 +504,17 @@ errpro:
         next_comp.Enabled = False
         prod_comp.Enabled = False
         h_change.Enabled = False
-        Label11.Text = "Number of components"
-        Label5.Text = "Temperature"
-        Label5.Enabled = False
-        Label6.Text = "Component Name"
-        Label6.Enabled = False
+        Label39.Text = "Number of components"
+        Label21.Text = "For Feed Stream :"
+        Label22.Text = "Temperature"
+        Label22.Enabled = False
+        Label38.Text = "Component Name"
+        Label38.Enabled = False
         _Label7_0.Text = "Component Flowrate"
         _Label7_0.Enabled = False
         _Label8_0.Text = "Component Heat Capacity"
         _Label8_0.Enabled = False
-        Label15.Enabled = False
+        Label43.Enabled = False
         Me.ncomp.Text = 0
         Me.Text4.Text = 0
         Me.Text4.Enabled = True

@@ -99,7 +99,7 @@ Partial Public Class MainForm
             Case "02"
                 mass_str_int = _stream_info_4.Text * _stream_info_5.Text / 100
                 mass_str_int1 = _stream_info_4.Text * (_stream_info_1.Text / 100)
-                mass_str_int2 = _stream_info_3.Text / 100 - _stream_info_1.Text / 100
+                mass_str_int2 = Math.Abs(_stream_info_3.Text / 100 - _stream_info_1.Text / 100)
                 If mass_str_int = mass_str_int1 Then
                     t_mass_str2 = mass_str_int
                 Else

@@ -15,9 +15,9 @@ Partial Public Class MainForm
         If IsNothing(CDbl(amol.Text)) = True Or IsNothing(CDbl(bmol.Text)) = True Or IsNothing(CDbl(cmol.Text)) = True Then MsgBox("A,B,C must be > 0", vbExclamation, "Chemical Eq.") : Exit Sub
 
         If amass = False Then
-            Label12.Text = "Mole Given"
-            Label13.Text = "Mole Required"
-            Label14.Text = "Mole remaining/Produced"
+            Label71.Text = "Mole Given"
+            Label72.Text = "Mole Required"
+            Label73.Text = "Mole remaining/Produced"
         End If
         _Label7_5.Text = ch1.Text
         _Label8_7.Text = ch2.Text
@@ -45,7 +45,7 @@ Partial Public Class MainForm
                 _Label9_3.Text = Format(cmol.Text / (1 * bmol.Text), strunit_set) * _Label8_6.Text
                 buy = Format(_Label7_1.Text - rat1, strunit_set)
                 _Label7_3.Text = Format(buy, strunit_set)
-                _Label8_3.Text = Format(_Label8_6.Text - rat2, strunit_set)
+                _Label8_3.Text = 0
             ElseIf A >= 0 And B < 0 Then
                 _Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * _Label7_1.Text, strunit_set)
                 buy = Format(_Label8_6.Text - rat2, strunit_set)
@@ -78,9 +78,9 @@ Partial Public Class MainForm
         End If
 
         If amass = True Then
-            Label12.Text = "Mass Given"
-            Label13.Text = "Mass Required"
-            Label14.Text = "Mass remaining/Produced"
+            Label71.Text = "Mass Given"
+            Label72.Text = "Mass Required"
+            Label73.Text = "Mass remaining/Produced"
             ' CDbl throws on empty or non-numeric label text, which jumps straight to the handler.
             ' Any labels already converted stay in mass units.
             If IsNothing(CDbl(_Label7_1.Text)) = False Then
@@ -419,7 +419,7 @@ Error_Handler:
         mol_clear.Enabled = True
     End Sub
 
-    Private Sub Command5_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command5.Click
+    Private Sub Command5_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error GoTo Error_Handler
         strip = False
         rect = True

@@ -25,7 +25,7 @@ Partial Public Class MainForm
     Dim appargs As String
 
 #Region "Menu setups"
-    Private Sub tcal_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcal.MouseClick
+    Private Sub tcal_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcal.Click
         Dim treeparent As TreeNode
         Dim equ As String
 
@@ -97,7 +97,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btnspreadsheets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnspreadsheets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnspreadsheets.Click
         mnuselect_previous = UCase("spreadsheets")
         Call spreadsheet_setup()
         With Me
@@ -118,7 +118,7 @@ Partial Public Class MainForm
         Call process_start(appname, appargs)
     End Sub
 
-    Private Sub btnunitspro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnunitspro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnunitspro.Click
         Call chk_user()
         appname = Application.StartupPath + "\units.exe"
         appargs = ""
@@ -147,6 +147,11 @@ Partial Public Class MainForm
                     appargs = ""
                     Call displayinstructions(19, "")
                     Call process_start(appname, appargs)
+                ' The chemistry program's designer and simulator have no button here.
+                Case UCase("ChemDesigner")
+                    Call btnchemdesign_Click(Nothing, Nothing)
+                Case UCase("Prosim")
+                    Call btnprosim_Click(Nothing, Nothing)
 
                 ' This branch repeats btnspreadsheets_Click; changes to one should be mirrored in
                 ' the other.
@@ -516,17 +521,20 @@ Partial Public Class MainForm
         End Try
     End Sub
 
+    ' The form stands for the drive chosen on the burn tab.
     Public ReadOnly Property driveSpecifier() As String Implements WMPLib.IWMPCdrom.driveSpecifier
         Get
+            Return ToolStripcmdburncd.Text.Remove(ToolStripcmdburncd.Text.Length - 1, 1)
         End Get
     End Property
 
     Public Sub eject() Implements WMPLib.IWMPCdrom.eject
-
+        AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(driveSpecifier).eject()
     End Sub
 
     Public ReadOnly Property Playlist() As WMPLib.IWMPPlaylist Implements WMPLib.IWMPCdrom.Playlist
         Get
+            Return AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(driveSpecifier).Playlist
         End Get
     End Property
 
@@ -581,7 +589,7 @@ Partial Public Class MainForm
 
 #Region "All web events go here for the treewebview"
 
-    Private Sub Treewebview_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs)
+    Private Sub Treewebview_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs) Handles Treewebview.AfterLabelEdit
         Try
             ' The inner Try covers a cancelled edit: e.Label is then Nothing, and because Or
             ' evaluates both sides, Trim raises NullReferenceException before the If decides. That
@@ -609,14 +617,14 @@ Partial Public Class MainForm
             programissue(ex.Message.ToString, "Treewebview_AfterLabelEdit")
         End Try
     End Sub
-    Private Sub Treewebview_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub Treewebview_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles Treewebview.AfterSelect
 
     End Sub
-    Public Sub Treewebview_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs)
+    Public Sub Treewebview_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles Treewebview.ItemDrag
         menuwebsearch.DoDragDrop(e.Item(), DragDropEffects.Move)
 
     End Sub
-    Public Sub Treewebview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragEnter
         Try
 
             ' Text drags copy. Everything else, including files and nodes, shows as a move.
@@ -639,7 +647,7 @@ Partial Public Class MainForm
         e.Effect = DragDropEffects.Move
     End Sub
 
-    Public Sub Treewebview_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragDrop
         'This section deals with the simple drag/drop operations for item=DataFormats.Text    'sender is the object being dragged
         Dim ltemp1 As ArrayList = New ArrayList
         Dim en As ArrayList = New ArrayList
@@ -755,11 +763,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub Treewebview_Dragover(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_Dragover(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragOver
 
     End Sub
 
-    Private Sub Treewebview_NodeMouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseHoverEventArgs)
+    Private Sub Treewebview_NodeMouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseHoverEventArgs) Handles Treewebview.NodeMouseHover
 
     End Sub
 

@@ -149,7 +149,6 @@ Partial Public Class MainForm
                                     newnode.ImageIndex = 8
                                 End If
 
-                                newnode.Expand()
                             End If
 
 
@@ -321,9 +320,9 @@ Partial Public Class MainForm
 
                             For i = 0 To arrextensions.Length - 1
 
-                                ' Unlike AfterSelect, files are matched against arrextensions by
-                                ' exact string comparison and all get icon 1.
-                                If ext = arrextensions(i) Then
+                                ' Unlike AfterSelect, files are matched against arrextensions
+                                ' (entries end in the "1" of a ticked type) and all get icon 1.
+                                If ext.ToLower & "1" = arrextensions(i) Then
 
                                     Dim newnode As TreeNode
 
@@ -557,7 +556,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim arrmus As New ArrayList
         Dim li As ListViewItem
         Dim filen As String = ""
@@ -581,7 +580,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub PlaySelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PlaySelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlaySelectedToolStripMenuItem.Click
         Dim i As Integer
         Dim filen As String = ""
         Dim fpath As String = ""
@@ -620,14 +619,14 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub cmdmlists_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdmlists_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmlists.SelectedIndexChanged
         Dim ipp As ToolStripComboBox
         Dim str As String
 
         Try
             ipp = cmdmlists
-            ' With nothing selected, SelectedItem is Nothing and the exception goes to
-            ' programissue.
+            ' Removing the selected list (Mono raises this event then) leaves nothing to play.
+            If IsNothing(ipp.SelectedItem) Then Exit Sub
             str = ipp.SelectedItem.ToString
 
             pmusiclist(str)
@@ -637,7 +636,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click, ToolStripMenuItem6.MouseHover
         Dim itemMenu As New ToolStripMenuItem
         Dim str As String
         Dim i As Integer
@@ -679,7 +678,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Hoover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Hoover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.MouseHover
         Dim itemMenu As New ToolStripMenuItem
         Dim str As String
         Dim i As Integer
@@ -727,7 +726,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         Try
             My.Forms.frmplaylistname.ShowDialog()
         Catch ex As Exception
@@ -735,7 +734,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub FromPlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FromPlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromPlayToolStripMenuItem.Click
         Dim i As Integer
         Dim filen As String = ""
         Dim fpath As String = ""
@@ -762,7 +761,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FromMusicListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FromMusicListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromMusicListToolStripMenuItem.Click
         Dim i As Integer
         Dim filen As String = ""
         Dim fpath As String = ""

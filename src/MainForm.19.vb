@@ -95,14 +95,14 @@ Partial Public Class MainForm
         End Try
 
     End Sub
-    Private Sub timmusic_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub timmusic_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timmusic.Tick
 
 
         play_current_item_info()
 
 
     End Sub
-    Private Sub mnumediaplayer_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub mnumediaplayer_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mnumediaplayer.Opening
         Dim ienum As Integer
         ienum = AxWindowsMediaPlayer1.playState
         Select Case ienum
@@ -186,7 +186,7 @@ Partial Public Class MainForm
             Return iumb
         End Try
     End Function
-    Private Sub YesClearToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub YesClearToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YesClearToolStripMenuItem.Click, ToolStripbtnclearmusiclist.Click
         Dim imsg As Integer = 0
 
         Try
@@ -223,12 +223,12 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub statsStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub statsStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statsStripMenuItem11.Click, ToolStripMenuItem8.Click
         frminfo.ShowDialog()
 
     End Sub
 
-    Private Sub AddFilesToPlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddFilesToPlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFilesToPlayToolStripMenuItem.Click, ToolStripBtnAddtoPlayNow.Click
 
         Dim iworknode As TreeNode = treenetwork.SelectedNode ' set node to work on
         Dim arrarynames As New ArrayList
@@ -280,7 +280,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RefreshViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshViewToolStripMenuItem.Click, ToolStripBtnrefreshview.Click
 
         Try
 
@@ -298,7 +298,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripadditem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripadditem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripadditem.Click, ToolStripBtnadditem.Click
 
         Try
 
@@ -312,7 +312,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripremoveitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripremoveitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripremoveitem.Click, ToolStripBtnremoveitem.Click
 
         Dim nodtoremove As TreeNode = treenetwork.SelectedNode
 
@@ -413,13 +413,13 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+    Public Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click, ToolStripmnusettings.Click
 
         frmsettings.ShowDialog()
 
     End Sub
 
-    Private Sub timermenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub timermenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timermenu.Tick
 
         panvidcontrols.Hide()
 
@@ -467,7 +467,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub ZoomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZoomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomToolStripMenuItem.Click
 
         Try
 
@@ -592,7 +592,7 @@ Partial Public Class MainForm
 
     ' Method to handle the timer event. 
     Private Sub timeripping_Tick(ByVal sender As System.Object,
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles timeripping.Tick
 
         Dim theMedia As IWMPMedia
         Dim objdrive As IWMPCdrom

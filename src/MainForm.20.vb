@@ -14,7 +14,7 @@ Partial Public Class MainForm
     ''' on either tab. The message box appears on each switch to those tabs while the player is
     ''' missing.
     ''' </summary>
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
 
         Select Case TabControl1.SelectedIndex
             Case 1, 2

@@ -32,7 +32,7 @@ Partial Public Class MainForm
 
 
     'Progess and status of Burning
-    Private Sub timburning_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub timburning_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timburning.Tick
         Dim mcdromburn As WMPLib.IWMPCdromBurn
         ' The drive specifier is the button text with its last character dropped, so "E:\" becomes
         ' "E:". An empty button text makes Remove throw here, outside any Try.
@@ -218,25 +218,25 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub ToolStripMenuItem10_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub ToolStripMenuItem10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem10.Click
 
         Call webfunctions(1)
 
 
     End Sub
 
-    Public Sub webmenugoforward_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub webmenugoforward_Click(ByVal sender As Object, ByVal e As EventArgs) Handles webmenugoforward.Click
         Call webfunctions(2)
 
     End Sub
 
-    Private Sub menuwebsearch_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
+    Private Sub menuwebsearch_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles menuwebsearch.DragEnter
 
     End Sub
 
 
 
-    Private Sub menuwebsearch_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub menuwebsearch_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles menuwebsearch.MouseDown
 
         MouseDownweb = True
         istrtext = menuwebsearch.SelectionStart
@@ -244,7 +244,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub menuwebsearch_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub menuwebsearch_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles menuwebsearch.MouseMove
         ' A drag starts only if the button went down in the box and ichkdrag is 1. The flag is
         ' cleared on the first move, so each press gives at most one drag.
         If MouseDownweb And ichkdrag = 1 Then
@@ -255,7 +255,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub menuwebsearch_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub menuwebsearch_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles menuwebsearch.MouseUp
         Try
             ' This restores a selection from the start position saved on mouse down. Errors from
             ' out-of-range positions are ignored.
@@ -272,21 +272,21 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub menuwebgo_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub menuwebgo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuwebgo.Click
         Call webfunctions(0)
 
     End Sub
 
-    Public Sub menuwebrefresh_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub menuwebrefresh_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuwebrefresh.Click
         Call webfunctions(4)
 
     End Sub
-    Public Sub menuwebstop_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub menuwebstop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuwebstop.Click
         Call webfunctions(3)
 
     End Sub
 
-    Private Sub Treewebview_BeforeLabelEdit(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs)
+    Private Sub Treewebview_BeforeLabelEdit(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs) Handles Treewebview.BeforeLabelEdit
         Try
             ' Editing is blocked for any node whose path contains "FAVS" in any case. That
             ' includes nodes merely named like it, such as "MyFavs".
@@ -302,7 +302,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub WebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub WebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WebPageToolStripMenuItem.Click
         Call optennewtab(strhome)
 
     End Sub
@@ -390,13 +390,13 @@ Partial Public Class MainForm
                             End If
 
                             ' Visited addresses go under the first root node of Treewebview.
-                            ' irvists caps how many are kept.
+                            ' irvists caps how many are kept; the oldest goes first.
                             If Treewebview.Nodes(0).Nodes.Count < irvists Then
 
                                 Treewebview.Nodes(0).Nodes.Add(orguri.ToString)
 
                             Else
-                                Treewebview.Nodes(0).Nodes.RemoveAt(irvists)
+                                Treewebview.Nodes(0).Nodes.RemoveAt(0)
                                 Treewebview.Nodes(0).Nodes.Add(orguri.ToString)
 
 
@@ -554,11 +554,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub AddCurrentWebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCurrentWebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddCurrentWebPageToolStripMenuItem.Click
         Call webfunctions(5)
     End Sub
 
-    Private Sub CreateNewMainEntryToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CreateNewMainEntryToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CreateNewMainEntryToolStripMenuItem.Click
         Try
             Treewebview.Nodes.Add("New Node", "New Node")
             GetAllNodes_savefile(Treewebview)
@@ -602,7 +602,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToolStripMenuItemiefavs_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItemiefavs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemiefavs.Click
         GetFavourites()
     End Sub
 
@@ -651,7 +651,7 @@ Partial Public Class MainForm
             ' Only subfolders of Favorites are read, one level deep. Shortcuts directly in
             ' Favorites and in deeper folders are not listed. Each call adds the folders again as
             ' new root nodes.
-            For Each stringarray1 In System.IO.Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.Favorites))
+            For Each stringarray1 In System.IO.Directory.GetDirectories(favouritesfolder())
 
                 di = New DirectoryInfo(stringarray1)
                 newTN = New TreeNode
@@ -682,7 +682,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItemopenctab_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItemopenctab_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemopenctab.Click
         Try
             If IsNothing(Treewebview.SelectedNode) = False Then
 
@@ -699,7 +699,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItemOpenNewtab_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItemOpenNewtab_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemOpenNewtab.Click
         Try
             If IsNothing(Treewebview.SelectedNode) = False Then
 
@@ -778,27 +778,27 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenInNewTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenInNewTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenInNewTabToolStripMenuItem.Click
         Call webfunctions(18)
     End Sub
 
-    Private Sub AddToFavsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddToFavsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddToFavsToolStripMenuItem.Click
         Call webfunctions(5)
     End Sub
 
-    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintToolStripMenuItem.Click
         Call webfunctions(6)
     End Sub
 
-    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintPreviewToolStripMenuItem.Click
         Call webfunctions(7)
     End Sub
 
-    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveAsToolStripMenuItem.Click
         Call webfunctions(9)
     End Sub
 
-    Private Sub WebBrowser1_EncryptionLevelChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub WebBrowser1_EncryptionLevelChanged(ByVal sender As Object, ByVal e As EventArgs) Handles WebBrowser1.EncryptionLevelChanged
         Try
             encryptbrowser(WebBrowser1.EncryptionLevel, WebBrowser1.EncryptionLevel.ToString)
 
@@ -809,46 +809,46 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub WebBrowser1_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser1_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         mnuencrptstatus.Text = WebBrowser1.StatusText
     End Sub
 
-    Private Sub ViewSourceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ViewSourceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ViewSourceToolStripMenuItem.Click
         Call webfunctions(10)
 
     End Sub
 
-    Private Sub CopyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopyToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub mnuRegainIfExpired_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuRegainIfExpired_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRegainIfExpired.Click
         Call webfunctions(16)
 
     End Sub
 
-    Private Sub mnuRegainPageAgain_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuRegainPageAgain_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRegainPageAgain.Click
         Call webfunctions(15)
 
     End Sub
 
-    Private Sub mnuUseCachePage_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuUseCachePage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuUseCachePage.Click
         Call webfunctions(14)
     End Sub
 
-    Private Sub mnucopyweb_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnucopyweb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnucopyweb.Click
         Call webfunctions(11)
     End Sub
 
-    Private Sub mnupasteweb_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnupasteweb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnupasteweb.Click
         Call webfunctions(12)
     End Sub
 
-    Private Sub mnucutweb_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnucutweb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnucutweb.Click
         Call webfunctions(13)
     End Sub
 
-    Private Sub mnuprintdialog_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuprintdialog_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuprintdialog.Click
         Call webfunctions(8)
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Public Class MainForm
     Inherits Form
     Implements IWMPCdrom
 
-    Private Sub menuwebsearch_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub menuwebsearch_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles menuwebsearch.KeyDown
         If e.KeyCode = Keys.Enter Then
             webfunctions(0)
         End If
@@ -61,7 +61,7 @@ Partial Public Class MainForm
                             ' Each child node gets a numbered file, so "News" with three
                             ' children gives News_0.url, News_1.url and News_2.url in the
                             ' Favorites folder.
-                            spath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Favorites), sdisplayname & "_" & st_int.ToString & ".url")
+                            spath = Path.Combine(favouritesfolder(), sdisplayname & "_" & st_int.ToString & ".url")
                             ' A .url file is INI format, so writing key URL in section
                             ' [InternetShortcut] makes it a shortcut. An existing file of the
                             ' same name gets its URL key replaced.
@@ -75,7 +75,7 @@ Partial Public Class MainForm
                     Next
                 Else
                     If Uri.TryCreate(snode.Text, UriKind.RelativeOrAbsolute, suri) Then
-                        spath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Favorites), sdisplayname & ".url")
+                        spath = Path.Combine(favouritesfolder(), sdisplayname & ".url")
                         WritePrivateProfileString("InternetShortcut", "URL", suri.ToString(), spath)
                     Else
                         Throw New ArgumentException("Please provide a valid url")
@@ -88,7 +88,7 @@ Partial Public Class MainForm
     End Sub
 #End Region
 
-    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
         'check not windows tree properties
         Dim snode As TreeNode = Treewebview.SelectedNode
         Try
@@ -116,10 +116,10 @@ Partial Public Class MainForm
             programissue(ex.Message.ToString, "DeleteToolStripMenuItem_Click")
         End Try
     End Sub
-    Private Sub ToolStripMenuItemWritetoiefavs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemWritetoiefavs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemWritetoiefavs.Click
         frmiedialogfavs.ShowDialog()
     End Sub
-    Public Sub ToolStripBtnswitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripBtnswitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnswitch.Click, ToolStripMnuItemswitchwebmedia.Click, ToolStripMenuItemswwebmedia.Click
         Try
             ' Exactly one of the browser and the player is visible; each click swaps them.
             If WebBrowser2.Visible = True Then
@@ -135,7 +135,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Public Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripbtnopen.Click
         Dim filechk As String = "", drecks As New ArrayList, streamss As New ArrayList
         Dim siduri As Uri = Nothing
         Try
@@ -184,22 +184,22 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         'refresh
         webfunctions(4)
     End Sub
 
-    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardToolStripMenuItem.Click
         'go forward
-        webfunctions(1)
-    End Sub
-
-    Private Sub BackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        'go back
         webfunctions(2)
     End Sub
 
-    Private Sub LaunchInWebrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToolStripMenuItem.Click
+        'go back
+        webfunctions(1)
+    End Sub
+
+    Private Sub LaunchInWebrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LaunchInWebrowserToolStripMenuItem.Click
         Dim sp As Uri = Nothing, str As String = ""
         Try
             If Not IsNothing(treenetwork.SelectedNode) Then
@@ -225,7 +225,7 @@ Partial Public Class MainForm
 
 
     '''''' play video handlers
-    Public Sub ToolStripavstop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavstop.Click
+    Public Sub ToolStripavstop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavstop.Click, StopToolStripMenuItem.Click
         Try
             Select Case AxWindowsMediaPlayer1.playState
                 ' Stop only acts while something is active; in any other state nothing
@@ -241,7 +241,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Public Sub ToolStripavplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavplay.Click
+    Public Sub ToolStripavplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavplay.Click, PlayToolStripMenuItem1.Click
         Dim newCtl As IWMPControls3 = CType(AxWindowsMediaPlayer1.Ctlcontrols, IWMPControls3)
         Try
             With AxWindowsMediaPlayer1
@@ -295,7 +295,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToolStripavrr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavrr.Click
+    Private Sub ToolStripavrr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavrr.Click, frevStripMenuItem7.Click
         Dim newCtl As IWMPControls3 = CType(AxWindowsMediaPlayer1.Ctlcontrols, IWMPControls3)
         Try
             With AxWindowsMediaPlayer1
@@ -343,7 +343,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavr.Click
+    Private Sub ToolStripavr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavr.Click, prevStripMenuItem7.Click
         Dim newCtl As IWMPControls3 = CType(AxWindowsMediaPlayer1.Ctlcontrols, IWMPControls3)
         Try
             With AxWindowsMediaPlayer1
@@ -363,7 +363,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavf.Click
+    Private Sub ToolStripavf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavf.Click, nextStripMenuItem7.Click
         Dim newCtl As IWMPControls3 = CType(AxWindowsMediaPlayer1.Ctlcontrols, IWMPControls3)
         Try
 
@@ -384,7 +384,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripavff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavff.Click
+    Private Sub ToolStripavff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavff.Click, forwStripMenuItem7.Click
         Dim newCtl As IWMPControls3 = CType(AxWindowsMediaPlayer1.Ctlcontrols, IWMPControls3)
         Try
 
@@ -426,7 +426,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavrandom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavrandom.Click
+    Private Sub ToolStripavrandom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavrandom.Click, randStripMenuItem7.Click
         Dim settingCtl As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' The button colour is the only record of the shuffle state. Changing Color.Green
@@ -444,7 +444,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavcplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavcplay.Click
+    Private Sub ToolStripavcplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavcplay.Click, cplayStripMenuItem7.Click
         Dim settingCtl As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' The loop state is kept only in the Cyan back colour, the same way shuffle is
@@ -461,7 +461,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStriparwind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStriparwind.Click
+    Private Sub ToolStriparwind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStriparwind.Click, rwindStripMenuItem7.Click
         Dim settingCtl As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' The autoRewind state is kept only in the DarkSalmon back colour.
@@ -478,7 +478,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavmute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavmute.Click
+    Private Sub ToolStripavmute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripavmute.Click, ToolStripMenuItem7.Click
         Dim settingCtl As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' Image 11 means muted and image 12 means unmuted. The image index is the only
@@ -553,7 +553,7 @@ Partial Public Class MainForm
     End Sub
 #End Region
 #Region "Web Events"
-    Private Sub WebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub WebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.StatusTextChanged
         mnuencrptstatus.Text = WebBrowser1.StatusText
     End Sub
 
@@ -627,11 +627,11 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Public Sub ToolStripBtnimportcdrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripBtnimportcdrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnimportcdrom.Click
         Get_CDRomFiles()
     End Sub
 
-    Public Sub ToolStripBtnfileexplorer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnfileexplorer.Click
+    Public Sub ToolStripBtnfileexplorer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnfileexplorer.Click, ToolStripbtnexplorer.Click, WindowsExploreToolStripMenuItem.Click, FileExplorerToolStripMenuItem.Click
         Try
             Call Process.Start("explorer.exe")
         Catch ex As Exception

@@ -14,7 +14,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
     Implements IWMPCdrom
 
-    Private Sub ToolStripbtnburnselectedburn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripbtnburnselectedburn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripbtnburnselectedburn.Click
         Dim arraydrivegather As New ArrayList
 
         Dim sdrivecontents As String = ""
@@ -169,7 +169,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripBtnmusiclistmenu_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripBtnmusiclistmenu_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripBtnmusiclistmenu.Click
 
         ' These three entries are hidden before the shared menu is shown from this button.
         ToolStripMenuItem5.Visible = False
@@ -180,7 +180,7 @@ Partial Public Class MainForm
         mnuplaylistview.BringToFront()
     End Sub
 
-    Private Sub ToolStripBtnstopburn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripBtnstopburn_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripBtnstopburn.Click
 
         Dim mydrives As New ArrayList
 
@@ -205,7 +205,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub btnerasecd_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnerasecd_Click(sender As System.Object, e As System.EventArgs) Handles btnerasecd.Click
 
         Dim mydrives As New ArrayList
         If ToolStripcmdburncd.Text.Contains("Select") = True Then
@@ -286,7 +286,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripbtnrefresh_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripbtnrefresh_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripbtnrefresh.Click
         Dim w As Integer = 0
         w = ToolStripcmdburncd.SelectedIndex
         ' Assigning a different index and then the old one raises SelectedIndexChanged, which
@@ -325,7 +325,7 @@ Partial Public Class MainForm
         optennewtab("http://www.helpcenter.example/helponline.aspx")
     End Sub
 
-    Private Sub MoveToBurnViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MoveToBurnViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveToBurnViewToolStripMenuItem.Click
         Dim lisurlfind As String
         Dim nothing1 As New TreeNode, nothing2 As TreeNode
         Dim arrrsearchdrive As String = ""
@@ -370,7 +370,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FilesizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FilesizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilesizeToolStripMenuItem.Click
         Dim lisurlfind As String = ""
         Dim arrrmeta As New ArrayList
 
@@ -468,7 +468,7 @@ Partial Public Class MainForm
         End Try
 
     End Sub
-    Private Sub AddSubItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddSubItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSubItemToolStripMenuItem.Click
         Try
             If IsNothing(treenetwork.SelectedNode) = False Then
                 ' Level < 1 lets only root nodes take children, which keeps the tree at two
@@ -485,7 +485,7 @@ Partial Public Class MainForm
             programissue(ex.Message.ToString, "AddSubItemToolStripMenuItem_Click")
         End Try
     End Sub
-    Private Sub AddSubNodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddSubNodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSubNodeToolStripMenuItem.Click
         Try
             If IsNothing(Treewebview.SelectedNode) = False Then
                 If Treewebview.SelectedNode.Level < 1 Then
@@ -500,7 +500,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Sub ToolStripMenuhome_Click(sender As System.Object, e As System.EventArgs)
+    Sub ToolStripMenuhome_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuhome.Click
         Try
             menuwebsearch.Text = strhome
             'Call routine to load webpage via Webview function.
@@ -617,7 +617,7 @@ Partial Public Class MainForm
     Private Sub SymbolsUsedToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SymbolsUsedToolStripMenuItem.Click
         frmDisplayhelp.Show()
     End Sub
-    Private Sub Treewebview_DoubleClick(sender As System.Object, e As System.EventArgs)
+    Private Sub Treewebview_DoubleClick(sender As System.Object, e As System.EventArgs) Handles Treewebview.DoubleClick
         Dim lresults As DialogResult
         Dim nstring As String
         Dim lstrtemp, strname As String
@@ -643,7 +643,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub Button23_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button23_Click(sender As System.Object, e As System.EventArgs) Handles Button23.Click
         ' Exactly one of ldeg and lrad is visible after each click.
         If ldeg.Visible = True Then
             ldeg.Visible = False
@@ -654,15 +654,15 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Button19_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click
         OperatorM_Click(5)
     End Sub
 
-    Private Sub Button18_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button18_Click(sender As System.Object, e As System.EventArgs) Handles Button18.Click
         OperatorM_Click(6)
     End Sub
 
-    Private Sub Button17_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles btninv.Click
         If inv.Visible = True Then
             inv.Visible = False
         Else
@@ -670,41 +670,41 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         ' A power of 0.5 is the square root, for example 9^0.5 = 3.
         AddExpM("^0.5")
     End Sub
 
-    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
         AddExpM("^2")
     End Sub
 
-    Private Sub Button16_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click, YxToolStripMenuItem.Click
         AddExpM("^")
     End Sub
 
-    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         ' Appends scientific-notation text, for example 2*10^3 = 2000.
         AddExpM("*10^")
     End Sub
 
-    Private Sub facon_Click(sender As System.Object, e As System.EventArgs) Handles FaradayConstantToolStripMenuItem.Click
+    Private Sub facon_Click(sender As System.Object, e As System.EventArgs) Handles FaradayConstantToolStripMenuItem.Click, facon.Click
         nlabel.Text = "Faraday constant (C/mol)"
         ' 9.6485309 * 10 ^ 4 is 96485.309.
         AddExpM("9.6485309 * 10 ^ 4")
     End Sub
 
-    Private Sub btnce_Click(sender As System.Object, e As System.EventArgs) Handles ElementaryChargeToolStripMenuItem.Click
+    Private Sub btnce_Click(sender As System.Object, e As System.EventArgs) Handles ElementaryChargeToolStripMenuItem.Click, btnce.Click
         nlabel.Text = "Elementary charge (C)"
         AddExpM("1.60217738 * 10 ^ -19")
     End Sub
 
-    Private Sub cme_Click(eventSender As System.Object, eventArgs As System.EventArgs) Handles ELectronMassToolStripMenuItem.Click
+    Private Sub cme_Click(eventSender As System.Object, eventArgs As System.EventArgs) Handles ELectronMassToolStripMenuItem.Click, cme.Click
         nlabel.Text = "Electron mass (kg)"
         AddExpM("9.1093897 * 10 ^ -31")
     End Sub
 
-    Private Sub btnratio_Click(eventSender As System.Object, eventArgs As System.EventArgs) Handles RatiOProtonToElectronMassToolStripMenuItem.Click
+    Private Sub btnratio_Click(eventSender As System.Object, eventArgs As System.EventArgs) Handles RatiOProtonToElectronMassToolStripMenuItem.Click, btnratio.Click
         nlabel.Text = "Ratio proton mass to electron mass"
         AddExpM("1836.152701")
     End Sub

@@ -99,66 +99,66 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub calc_Operator_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub calc_Operator_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calc_Operator_4.Click
         'equating
         Call OperatorM_Click(4)
     End Sub
 
-    Private Sub _Number_7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_7.Click
 
         Call NumberM_Click(7)
 
     End Sub
 
-    Private Sub _Number_8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_8.Click
 
         Call NumberM_Click(8)
 
     End Sub
 
-    Private Sub _Number_9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_9.Click
 
         Call NumberM_Click(9)
 
     End Sub
 
-    Private Sub _Number_4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_4.Click
 
         Call NumberM_Click(4)
 
     End Sub
 
-    Private Sub _Number_5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_5.Click
 
         Call NumberM_Click(5)
 
     End Sub
 
-    Private Sub _Number_6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_6.Click
 
         Call NumberM_Click(6)
 
     End Sub
 
-    Private Sub _Number_3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_3.Click
 
         Call NumberM_Click(3)
 
     End Sub
 
-    Private Sub _Number_2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_2.Click
 
         Call NumberM_Click(2)
 
     End Sub
 
-    Private Sub _Number_1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_1.Click
 
         Call NumberM_Click(1)
 
     End Sub
 
-    Private Sub _Number_0_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _Number_0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Number_0.Click
 
         Call NumberM_Click(0)
 
@@ -184,101 +184,101 @@ Partial Public Class MainForm
         richcalcdisplay.Focus()
     End Sub
 
-    Private Sub bohrcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BoHrRadiusToolStripMenuItem.Click
+    Private Sub bohrcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BoHrRadiusToolStripMenuItem.Click, bohrcon.Click
         ' nlabel names the last constant inserted; resetcalc clears it.
         nlabel.Text = "Bohr radius (m)"
         Call AddExpM("5.29177249 * 10 ^ -11")
     End Sub
 
-    Private Sub pmeacon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeRmeabilityConstantToolStripMenuItem.Click
+    Private Sub pmeacon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeRmeabilityConstantToolStripMenuItem.Click, pmeacon.Click
         nlabel.Text = "Permeability constant (H/m)"
         Call AddExpM("1.25663706143 * 10 ^ -6")
     End Sub
 
 
-    Private Sub boltcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoltzmannConstantToolStripMenuItem.Click
+    Private Sub boltcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoltzmannConstantToolStripMenuItem.Click, boltcon.Click
         nlabel.Text = "Boltzmann constant (J/k)"
         Call AddExpM("1.380657 * 10 ^ -23")
     End Sub
-    Private Sub volmcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MolarVolumeToolStripMenuItem.Click
+    Private Sub volmcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MolarVolumeToolStripMenuItem.Click, volmcon.Click
         nlabel.Text = "Molar volume of ideal gas at STP (m^3/mol)"
         Call AddExpM("2.24 * 10 ^ -2")
     End Sub
-    Private Sub rybergcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RydbergConstantToolStripMenuItem.Click
+    Private Sub rybergcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RydbergConstantToolStripMenuItem.Click, rybergcon.Click
         nlabel.Text = "Rydberg constant (m^-1)"
-        Call AddExpM("1.0973731534 * 10 ^ -1")
+        Call AddExpM("1.0973731534 * 10 ^ 7")
     End Sub
-    Private Sub dalton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtomicMassToolStripMenuItem.Click
+    Private Sub dalton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtomicMassToolStripMenuItem.Click, dalton.Click
         nlabel.Text = "Atomic mass unit constant g"
         Call AddExpM("1.661 * 10 ^ -24")
     End Sub
-    Private Sub lght_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedOfLightToolStripMenuItem.Click
+    Private Sub lght_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedOfLightToolStripMenuItem.Click, lght.Click
         nlabel.Text = "Speed of light,vacuum (m/s)"
         Call AddExpM("299792458")
     End Sub
-    Private Sub cav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AVogadrosNumberToolStripMenuItem.Click
+    Private Sub cav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AVogadrosNumberToolStripMenuItem.Click, cav.Click
         nlabel.Text = "Avogadros Number"
         Call AddExpM("6.0221367 * 10 ^ 23")
     End Sub
-    Private Sub epson_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PermIttivityConstantToolStripMenuItem.Click
+    Private Sub epson_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PermIttivityConstantToolStripMenuItem.Click, epson.Click
         nlabel.Text = "Permittivity constant (F/m)"
         Call AddExpM("8.85418781762 * 10 ^ -12")
     End Sub
-    Private Sub gav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GravitationalConstantToolStripMenuItem.Click
+    Private Sub gav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GravitationalConstantToolStripMenuItem.Click, gav.Click
         nlabel.Text = "Gravitational constant (m^3/s^2.kg)"
         Call AddExpM("6.6726 * 10 ^ -11")
     End Sub
-    Private Sub rgas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UNiversalGasConstantToolStripMenuItem.Click
+    Private Sub rgas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UNiversalGasConstantToolStripMenuItem.Click, rgas.Click
         nlabel.Text = "Universal gas constant (J/mol.k)"
         Call AddExpM("8.31451")
     End Sub
-    Private Sub kn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StefanbotlzmanConstantToolStripMenuItem.Click
+    Private Sub kn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StefanbotlzmanConstantToolStripMenuItem.Click, kn.Click
         nlabel.Text = "Stefan-Bottzman constant (W/m^2.K^4)"
         Call AddExpM("5.6705 * 10 ^ -8")
     End Sub
-    Private Sub curie_const_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurieConstantToolStripMenuItem.Click
+    Private Sub curie_const_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurieConstantToolStripMenuItem.Click, curie_const.Click
         nlabel.Text = "Curie constant disintegrations s^-1"
         Call AddExpM("3.7 * 10 ^ 10")
     End Sub
-    Private Sub mve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeutronMassToolStripMenuItem.Click
+    Private Sub mve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeutronMassToolStripMenuItem.Click, mve.Click
         nlabel.Text = "Neutron mass (kg)"
         Call AddExpM("1.6749 * 10 ^ -27")
     End Sub
-    Private Sub grav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GraVitationToolStripMenuItem.Click
+    Private Sub grav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GraVitationToolStripMenuItem.Click, grav.Click
         nlabel.Text = "Gravitational constant (m/s^2)"
         Call AddExpM("9.81")
     End Sub
-    Private Sub planke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlancKConstantToolStripMenuItem.Click
+    Private Sub planke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlancKConstantToolStripMenuItem.Click, planke.Click
         nlabel.Text = "Planck constant (J.s)"
         Call AddExpM("6.6260754 * 10 ^ -34")
     End Sub
-    Private Sub remecon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElecTronToolStripMenuItem.Click
+    Private Sub remecon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles remecon.Click
         nlabel.Text = "Electron charge to mass ratio (C/kg)"
         Call AddExpM("1.75881961 * 10 ^ 11")
     End Sub
-    Private Sub ccpi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ccpi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccpi.Click
         ' Pi to eleven decimals; unlike the named constants it leaves nlabel unchanged.
         Call AddExpM("3.14159265359")
     End Sub
     'toobar button for *
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         ' Operator codes used here: 0 is /, 1 is *, 2 is +, 3 is -, 4 is =.
         Call OperatorM_Click(1)
     End Sub
     'toobar button for -
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         Call OperatorM_Click(3)
     End Sub
     'toobar button for +
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         Call OperatorM_Click(2)
     End Sub
     'toobar button for /
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         Call OperatorM_Click(0)
     End Sub
     'tooltip button for clear
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         'clear
         richcalcdisplay.Text = ""
         ' Operands are cleared here, not in resetcalc, so only this clear button zeroes them.
@@ -323,7 +323,7 @@ Partial Public Class MainForm
         nlabel.Text = ""
     End Sub
     'clear entry
-    Private Sub CancelEntry_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CancelEntry_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelEntry.Click
         'clear entry
         richcalcdisplay.Text = ""
         ' The backspace goes to whichever control has focus when it is processed, not necessarily
@@ -332,7 +332,7 @@ Partial Public Class MainForm
 
     End Sub
     'copy to clipboard
-    Private Sub ToolStripBtncopycalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripBtncopycalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtncopycalc.Click
         'called on click event for the toolstripbutton
         Dim obj As New DataObject
         obj.SetData(DataFormats.Text, richcalcdisplay.Text) 'sets the data to be copied
@@ -341,7 +341,7 @@ Partial Public Class MainForm
         Clipboard.SetDataObject(obj) 'tells the clipboard object to acquire the data
     End Sub
     'paste from clipboard
-    Private Sub ToolStripBtnpastecalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripBtnpastecalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnpastecalc.Click
         Dim iData As IDataObject 'object is used to hold the data being pasted
         iData = Clipboard.GetDataObject
         ' Only the presence of a text format is checked; any text found replaces the whole
@@ -353,7 +353,7 @@ Partial Public Class MainForm
         End If
     End Sub
     'trignometric  calculator function
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         ' The visibility of hyp is the mode state here; trig is kept in step with it as "hype" or
         ' "normal".
         If hyp.Visible = True Then
@@ -364,7 +364,7 @@ Partial Public Class MainForm
             hyp.Visible = True
         End If
     End Sub
-    Private Sub DegToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DegToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DegToolStripMenuItem1.Click
         ' Exactly one of ldeg and lrad is visible, and it marks the angle mode. Both the Deg and
         ' Rad items flip it, so choosing the same item twice switches back.
         If ldeg.Visible = True Then
@@ -375,7 +375,7 @@ Partial Public Class MainForm
             ldeg.Visible = True
         End If
     End Sub
-    Private Sub HypToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HypToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HypToolStripMenuItem1.Click
         If hyp.Visible = True Then
             trig = "normal"
             hyp.Visible = False
@@ -384,7 +384,7 @@ Partial Public Class MainForm
             hyp.Visible = True
         End If
     End Sub
-    Private Sub RadToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadToolStripMenuItem1.Click
         If ldeg.Visible = True Then
             ldeg.Visible = False
             lrad.Visible = True
@@ -393,38 +393,38 @@ Partial Public Class MainForm
             ldeg.Visible = True
         End If
     End Sub
-    Private Sub SqrtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SqrtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SqrtToolStripMenuItem.Click
         ' Square root is written as a power, e.g. "16^0.5" evaluates to 4.
         Call AddExpM("^0.5")
     End Sub
-    Private Sub SqrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SqrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SqrToolStripMenuItem.Click
         Call AddExpM("^2")
     End Sub
-    Private Sub ToolStripMenuItem14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
         Call NumberM_Click(0)
     End Sub
-    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem23.Click
         Call NumberM_Click(1)
     End Sub
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         Call NumberM_Click(2)
     End Sub
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         Call NumberM_Click(3)
     End Sub
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         Call NumberM_Click(4)
     End Sub
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
         Call NumberM_Click(5)
     End Sub
-    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         Call NumberM_Click(6)
     End Sub
-    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
         Call NumberM_Click(7)
     End Sub
-    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem36.Click
         Call NumberM_Click(8)
     End Sub
     Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
@@ -449,7 +449,7 @@ Partial Public Class MainForm
 
     'toobar button
     Private Sub XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XToolStripMenuItem.Click
-        Call OperatorM_Click(3)
+        Call OperatorM_Click(2)
     End Sub
 
     'toobar button

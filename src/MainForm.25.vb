@@ -13,7 +13,7 @@ Partial Public Class MainForm
     Public WithEvents grddata As System.Windows.Forms.DataGridView
 
     'Evaluates the expression(Expression), with variable objects derived from the src(ObjSrc) and stores the variable objects in the des(ObjDes)
-    Function EvalExpgr(ByVal Expression As String, ByRef Result As Double, ByVal OffSet As Short, ByVal ObjSrc As Object, ByVal ObjDes As Object, Optional ByVal z As Double = Nothing) As Boolean
+    Function EvaluateExp(ByVal Expression As String, ByRef Result As Double, ByVal OffSet As Short, ByVal ObjSrc As Object, ByVal ObjDes As Object, Optional ByVal z As Double = Nothing) As Boolean
         ' Returns True only after a full evaluation. Every syntax error shows a message and
         ' returns False with Result left at 0.
         On Error GoTo ErrorMsg
@@ -60,7 +60,7 @@ Partial Public Class MainForm
 
         ExpLen = Len(WrkStr)
 
-        EvalExpgr = False
+        EvaluateExp = False
         CurrPos = 0
         NumPropsStored = 0
         Str0 = ""
@@ -162,11 +162,10 @@ ParentCheck:
                         If CurrChar = "-" Or CurrChar = "+" Then
                             If CurrChar = "-" Then Negative = Not Negative
                             Continue For
-                        ElseIf CurrChar = "S" Or CurrChar = "s" Then
-                            If CurrChar = "-" Then Negative = Not Negative
-                            CurrPos = CurrPos + 2
-                            Continue For
-                        ElseIf CurrChar <> "S" And CurrChar <> "T" And CurrChar <> "C" Then
+                        ElseIf CurrChar = "S" Or CurrChar = "T" Or CurrChar = "C" Then
+                            ' A function takes its operand from the right; a 0 stands in on its left.
+                            Str0 = "0"
+                        Else
                             MsgBox("A number must exist before the operation ( " & CurrChar & " ).", MsgBoxStyle.Exclamation, "Error in Syntax")
                             Exit Function
                         End If
@@ -178,8 +177,8 @@ ParentCheck:
                         Exit Function
                     End If
 MultOperator:
-                    ' When a pending minus meets "^", a separate -1 term joined by "*" is stored
-                    ' first, so the sign applies to the whole power and not to its base. Example:
+                    ' When a pending minus meets "^" or a function, a separate -1 term joined by "*"
+                    ' is stored first, so the sign applies to the whole power or function. Example:
                     ' "-2^2" stores -1 "*" 2 "^" 2 and gives -4, not 4.
                     Do
                         'Storing the generated array into the NumProps
@@ -187,7 +186,7 @@ MultOperator:
                         ReDim Preserve NumPropsMul(0 To NumPropsStored)
                         ReDim Preserve ObjDet(0 To NumPropsStored)
                         'Changing the general format from a-x forms to (a)(-1)(x) form .ie; factoring the negative values by multiplying whenever the "^" operation is encountered
-                        If Not (Negative And CurrChar = "^") Then Exit Do
+                        If Not (Negative And InStr("^STC", CurrChar) > 0) Then Exit Do
                         NumPropsMul(NumPropsStored) = "-1"
                         ObjDet(NumPropsStored) = "*"
                         Negative = False
@@ -289,7 +288,7 @@ MultOperator:
                 Case "^"
                     NumPropsMul(CurrPos + 1) = NumPropsMul(CurrPos)
                 Case "e", "E"
-                    NumPropsMul(CurrPos + 1) = NumPropsMul(CurrPos) * 10 ^ NumPropsMul(CurrPos + 1)
+                    NumPropsMul(CurrPos + 1) = NumPropsMul(CurrPos)
                 Case "*"
                     NumPropsMul(CurrPos + 1) = NumPropsMul(CurrPos) * NumPropsMul(CurrPos + 1)
                 Case "/"
@@ -409,13 +408,13 @@ MultOperator:
                 Case "T"
                     Select Case trig
                         Case "normal"
-                            If lrad.Visible And btntanx.Text = "tanx" Then
+                            If lrad.Visible And btntanx.Text = "Tanx" Then
                                 If Not inv.Visible Then
                                     ans = Math.Tan(NumPropsMul(CurrPos + 1))
                                 Else
                                     ans = Math.Atan(NumPropsMul(CurrPos + 1))
                                 End If
-                            ElseIf ldeg.Visible And btntanx.Text = "tanx" Then
+                            ElseIf ldeg.Visible And btntanx.Text = "Tanx" Then
                                 If Not inv.Visible Then
                                     degree = NumPropsMul(CurrPos + 1) * pi / 180
                                     ans = Math.Tan(degree)
@@ -484,7 +483,7 @@ MultOperator:
             End Select
         Next
 
-        EvalExpgr = True
+        EvaluateExp = True
         Exit Function
 
 ' Runtime errors, such as a failed number conversion or an overflow, land here and return False.
@@ -514,8 +513,13 @@ ErrorMsg:
     End Sub
 
 
+    Private Sub btnsinx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsinx.Click, btncosx.Click, btntanx.Click
+        ' The key's caption names the function, e.g. "sinx" inserts "sin(".
+        AddExpM(LCase(Mid(CType(sender, Button).Text, 1, 3)) & "(")
+    End Sub
+
     Private Sub mprocon_Click(ByVal sender As System.Object, _
-ByVal e As System.EventArgs) Handles ProtonMassToolStripMenuItem.Click
+ByVal e As System.EventArgs) Handles ProtonMassToolStripMenuItem.Click, mprocon.Click
 
         nlabel.Text = "Proton mass (kg)"
         AddExpM("1.672623 * 10 ^ -27")
@@ -534,7 +538,7 @@ ByVal e As System.EventArgs) Handles ProtonMassToolStripMenuItem.Click
         statsStripMenuItem11.Visible = True
     End Sub
 
-    Private Sub Decimal_Renamed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Decimal_Renamed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Decimal_Renamed.Click
         AddExpM(".")
     End Sub
 

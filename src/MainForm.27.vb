@@ -19,7 +19,7 @@ Partial Public Class MainForm
     ''' When an input or output cell is edited, the linked item's row gets the reverse link in its
     ''' first free slot, so a link appears on both items.
     ''' </summary>
-    Private Sub grddata_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub grddata_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grddata.CellEndEdit
 
         'This routine helps to verify cell value and see if
         'any other item in the grid is having same value
@@ -478,7 +478,7 @@ Partial Public Class MainForm
     ''' Starts a timed run: reads the process time in minutes, works out the finish time shown in
     ''' ldstarttime, and starts Tprosim.
     ''' </summary>
-    Public Sub btnstartgo_Click(sender As System.Object, e As System.EventArgs)
+    Public Sub btnstartgo_Click(sender As System.Object, e As System.EventArgs) Handles btnstartgo.Click
 
         Dim expectedtime As Integer = 0
         Dim totexpectime As String = ""
@@ -512,7 +512,7 @@ Partial Public Class MainForm
                         setminute = setminute - 60
                     ElseIf setminute = 60 Then
                         sethour = Hour(TimeOfDay) + 1
-                        setminute = Minute(TimeOfDay)
+                        setminute = 0
                     End If
 
                 Else
@@ -520,7 +520,12 @@ Partial Public Class MainForm
                     ' started at 10:20 gives hour 11 and minute 20 + 30 = 50.
                     sethour = Hour(TimeOfDay) + Int(CDbl(setdivide))
                     setminute = Minute(TimeOfDay) + Int((setdivide - Int(CDbl(setdivide))) * 60.0)
+                    If setminute >= 60 Then
+                        sethour = sethour + 1
+                        setminute = setminute - 60
+                    End If
                 End If
+                sethour = sethour Mod 24
 
                 setsecond = Second(TimeOfDay)
 

@@ -308,7 +308,7 @@ Partial Public Class MainForm
     End Sub
     ''' <summary>
     ''' Gathers flow the same way as pump_start, except that a manual first input takes its value
-    ''' from avalues(19).
+    ''' from this row's coltxtmanualvalue.
     ''' </summary>
     Public Sub control_start(ByVal avalues As ArrayList, ByVal irow As Integer)
         Dim e As PaintEventArgs = Nothing
@@ -329,9 +329,9 @@ Partial Public Class MainForm
 
             If values1(1).ToString.ToLower <> "<select>" And (Not .Rows(irow).Cells("colItemInput").ReadOnly) Then
                 If values1(1).ToString.ToLower = "manual" Then
-                    ' A non-numeric avalues(19) leaves flowinput at 0.
-                    If IsNumeric(avalues(19)) Then
-                        flowinput = CDbl(avalues(19))
+                    ' A non-numeric manual value leaves flowinput at 0.
+                    If IsNumeric(.Rows(irow).Cells("coltxtmanualvalue").Value) Then
+                        flowinput = CDbl(.Rows(irow).Cells("coltxtmanualvalue").Value)
                     End If
                 Else
                     tempstr3 = values1(1).ToString.Split("_")

@@ -89,9 +89,9 @@ Partial Public Class MainForm
                         If Not IsNothing(.Rows(i).Cells("colitemname").Value) And Not IsNothing(.Rows(i).Cells("colitemnumber").Value) Then
                             If .Rows(i).Cells("colitemname").Value.ToString.ToLower = "vessel" And .Rows(i).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower Then
                                 If IsNumeric(.Rows(i).Cells("colvesselvolume").Value) Then
-                                    vesselvolume = CType(.Rows(i).Cells("colvesselvolume").Value, Double)
+                                    fv1 = CType(.Rows(i).Cells("colvesselvolume").Value, Double)
                                 Else
-                                    vesselvolume = 0
+                                    fv1 = 0
                                 End If
                                 'Vessel current volume 
                                 If IsNumeric(.Rows(i).Cells("coltotvolume").Value) Then
@@ -99,8 +99,8 @@ Partial Public Class MainForm
                                 Else
                                     vesselvolume = 0
                                 End If
-                                'Value can be closed
-                                valvecloseperatend = 100 * (vesselvolume / vesselvolume)
+                                'Value can be closed: the vessel's fill percent (fv1 holds its total volume)
+                                valvecloseperatend = 100 * (vesselvolume / fv1)
                                 'Vessel percentage
                                 If IsNumeric(.Rows(i).Cells("colvessflowoutpercent").Value) Then
                                     pervolutea = CType(.Rows(i).Cells("colvessflowoutpercent").Value, Double)
@@ -208,9 +208,9 @@ Partial Public Class MainForm
                         If Not IsNothing(.Rows(i).Cells("colitemname").Value) And Not IsNothing(.Rows(i).Cells("colitemnumber").Value) Then
                             If .Rows(i).Cells("colitemname").Value.ToString.ToLower = "vessel" And .Rows(i).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower Then
                                 If IsNumeric(.Rows(i).Cells("colvesselvolume").Value) Then
-                                    vesselvolume = CType(.Rows(i).Cells("colvesselvolume").Value, Double)
+                                    fv1 = CType(.Rows(i).Cells("colvesselvolume").Value, Double)
                                 Else
-                                    vesselvolume = 0
+                                    fv1 = 0
                                 End If
                                 'Vessel current volume 
                                 If IsNumeric(.Rows(i).Cells("coltotvolume").Value) Then
@@ -218,8 +218,8 @@ Partial Public Class MainForm
                                 Else
                                     vesselvolume = 0
                                 End If
-                                'Value can be closed
-                                valvecloseperatend = 100 * (vesselvolume / vesselvolume)
+                                'Value can be closed: the vessel's fill percent (fv1 holds its total volume)
+                                valvecloseperatend = 100 * (vesselvolume / fv1)
                                 'Vessel percentage
                                 If IsNumeric(.Rows(i).Cells("colvessflowoutpercent").Value) Then
                                     pervolutea = CType(.Rows(i).Cells("colvessflowoutpercent").Value, Double)
@@ -388,25 +388,25 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub btnsettingsgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnsettingsgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsettingsgo.Click
         processsettings.ShowDialog()
     End Sub
 
-    Private Sub LineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LineToolStripMenuItem.Click
         ' Each drawing tool sets only its own flag, so earlier flags stay as they were.
         Me.Cursor = Cursors.Cross
         proddline = True
     End Sub
-    Private Sub SquareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SquareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SquareToolStripMenuItem.Click
         Me.Cursor = Cursors.Cross
         proddsquare = True
     End Sub
-    Private Sub CircleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CircleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CircleToolStripMenuItem.Click
         Me.Cursor = Cursors.Cross
         proddcircle = True
     End Sub
 
-    Public Sub ToolStripButton1printpreview_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1printpreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1printpreview.Click
         ' The preview is landscape and covers the whole window.
         PrintForm1.PrinterSettings.DefaultPageSettings.Landscape = True
         PrintForm1.PrintAction = System.Drawing.Printing.PrintAction.PrintToPreview

@@ -71,8 +71,8 @@ Partial Public Class MainForm
 
 #End Region
 
-    Private Sub TextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
-
+    Private Sub TextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TextToolStripMenuItem.Click
+        createlabel(False, Nothing)
     End Sub
 
 
@@ -177,7 +177,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub grddata_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub grddata_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles grddata.DataError
         Try
 
         Catch ex As Exception
@@ -207,7 +207,7 @@ Partial Public Class MainForm
     ''' Writes one line per grid item, per stored graphic and per text label, with fields joined by
     ''' "|^|". The loader reads every field by its position, so field order must match the readers.
     ''' </summary>
-    Public Sub ToolStripButton1savedesign_Click(sender As System.Object, e As System.EventArgs)
+    Public Sub ToolStripButton1savedesign_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton1savedesign.Click
 
 
         Dim sfd As New SaveFileDialog()
@@ -314,7 +314,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub ToolStripButton2OpenDesign_Click(sender As System.Object, e As System.EventArgs)
+    Public Sub ToolStripButton2OpenDesign_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2OpenDesign.Click
 
         Dim myStream As Stream = Nothing
         Dim srOpenDesign As StreamReader
@@ -571,7 +571,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub grddata_UserDeletedRow(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub grddata_UserDeletedRow(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grddata.UserDeletedRow
 
 
         Dim sitemname As String = ""
@@ -672,7 +672,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public Sub ToolStripButton2cleareverything_Click(sender As System.Object, e As System.EventArgs)
+    Public Sub ToolStripButton2cleareverything_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2cleareverything.Click
 
         deletedisplay(True)
 

@@ -11,7 +11,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
     Implements WMPLib.IWMPCdrom
 
-    Private Sub DeleteToolStripMenuItemprosim_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DeleteToolStripMenuItemprosim_Click(sender As System.Object, e As System.EventArgs) Handles DeleteToolStripMenuItemprosim.Click
         Dim intX As Integer
         Dim intY As Integer
         Dim arrlines As New ArrayList
@@ -336,7 +336,7 @@ Partial Public Class MainForm
             Return False
         End Try
     End Function
-    Public Sub ToolStripButton2chemnew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton2chemnew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2chemnew.Click
         ' The design is saved before it is cleared.
         chemsavefile()
         clearchemdesign()

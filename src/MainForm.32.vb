@@ -24,7 +24,7 @@ Partial Public Class MainForm
 
     '-------------------------Page 2 Begin --------------------------------------
     '-------------------------Chemical Design------------------------------------
-    Public Sub ToolStripButton3chemopen_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub ToolStripButton3chemopen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3chemopen.Click
         Dim stream As Stream = Nothing
         Dim Readermyitems As StreamReader
         Dim OpenFileDialog1 As New OpenFileDialog
@@ -51,7 +51,10 @@ Partial Public Class MainForm
                             typecontrol = parts(0)
                             Select Case typecontrol
                                 Case "Item:"
+                                    ' Item lines hold tag, name, "display name^image", top and left.
+                                    scrtlname = parts(2)
                                     createpiccontrolchemdes(scrtlname)
+                                    rtncontrols(arrchemdesitem(arrchemdesitem.Count - 1), "tabchemdesigner")(0).Location = New Point(parts(4), parts(3))
                                 Case "Graphics:"
                                     ' "Graphics:|^|" is 12 characters, the prefix the save routine
                                     ' writes before each graphics entry. Skipping 12 gives back
@@ -95,17 +98,21 @@ Partial Public Class MainForm
         ' listed, "ring^x.png" becomes "ring_3". The name is built before it is added to
         ' arrchemdesitem below, and that add is what moves the count on.
         newPictureBox1.Name = parts(0) & "_" & arrchemdesitem.Count + 1
+        ' The save routine writes the Tag back out, so an opened design makes the same picture.
+        newPictureBox1.Tag = psection
         newPictureBox1.Location = New Point(100, 200)
-        tabmain.TabPages("tabchemdesigner").Controls.Add(newPictureBox1)
         ' An "app\" prefix marks an image in the program's own image folder, so "app\ring.png"
-        ' becomes StartupPath\image\ring.png. Paths without "app\" are used as given.
+        ' becomes StartupPath\image\ring.png. Paths without "app\" are used as given. Path.Combine,
+        ' as GDI+ takes the path as it is written.
         If parts(1).Contains("app\") Then
             parts(1) = parts(1).Replace("app\", "")
-            parts(1) = Application.StartupPath & "\image\" & parts(1)
+            parts(1) = Path.Combine(Application.StartupPath, "image", parts(1))
         End If
         ' Image.FromFile throws for a missing or unreadable file. It keeps the file open for as
         ' long as the image lives. The menu click handlers catch and report the error.
         newPictureBox1.Image = Image.FromFile(parts(1))
+        ' Added to the page only once its image has loaded, so a failed insert leaves nothing.
+        tabmain.TabPages("tabchemdesigner").Controls.Add(newPictureBox1)
         newPictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         AddHandler newPictureBox1.MouseDoubleClick, AddressOf chemdescrlt
         AddHandler newPictureBox1.MouseDown, AddressOf PictureBox1_MouseDown
@@ -162,8 +169,8 @@ Partial Public Class MainForm
                 If arrctrls.Length > 0 Then
                     Picc = arrctrls(0)
                     itop = arrctrls(0).Top : ileft = arrctrls(0).Left
-                    stext = Picc.Image.ToString() : simg = Picc.ImageLocation.ToString()
-                    sline = "Item:|^|" & seditctlrname & "|^|" & stext & "|^|" & simg & itop & "|^|" & ileft
+                    stext = Picc.Name : simg = Picc.Tag.ToString()
+                    sline = "Item:|^|" & seditctlrname & "|^|" & stext & "|^|" & simg & "|^|" & itop & "|^|" & ileft
                     SW.WriteLine(sline)
                     sline = ""
                 End If
@@ -465,11 +472,8 @@ Partial Public Class MainForm
                 .Title = "Select a image file"
                 If .ShowDialog() = DialogResult.OK Then
                     Try
-                        ' This keeps the text after the last backslash. "C:\pics\a.png" gives
-                        ' "\a.png" (from index 7, length 6), and the trim leaves "a.png". A name
-                        ' with no backslash makes Substring throw, and the inner Catch reports it.
-                        file = .FileName.Substring(.FileName.LastIndexOf("\"), .FileName.Length - .FileName.LastIndexOf("\"))
-                        file = file.TrimStart("\"c)
+                        ' The file name without its folder: "C:\pics\a.png" gives "a.png".
+                        file = Path.GetFileName(.FileName)
                         ctrltext = file & "^" & .FileName  'save the file name and its path
                         createpiccontrolchemdes(ctrltext)
                         ' Append mode keeps earlier entries. Each accepted image adds one
@@ -506,7 +510,7 @@ Partial Public Class MainForm
 
     '------------------------ End Chemical Designer
     '-----------------------------Page 1 --------------------------------------
-    Private Sub Splitprosim_Panel2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Splitprosim_Panel2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Splitprosim.Panel2.Click
         Dim arrctrls() As Control
         Dim item As String = ""
         Dim icpic As PictureBox
@@ -536,7 +540,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Splitprosim_Panel2_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+    Private Sub Splitprosim_Panel2_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles Splitprosim.Panel2.DragDrop
         Dim pv As PaintEventArgs
         Dim g As Object = Nothing
         Try

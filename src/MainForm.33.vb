@@ -13,7 +13,7 @@ Partial Public Class MainForm
     ''' record. Drawing runs only while the cursor is Cross or Help. Selection runs independently on
     ''' its own counter, but both share ifirstpointx and ifirstpointy.
     ''' </summary>
-    Private Sub Splitprosim_Panel2_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Splitprosim_Panel2_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Splitprosim.Panel2.MouseDown
         Dim paintargs As System.Windows.Forms.PaintEventArgs = Nothing
         Try
             Dim ol_ As String = "1"
@@ -108,7 +108,7 @@ Partial Public Class MainForm
     ''' straight onto the panel. It is not stored, so the next repaint erases it. Previews show only
     ''' between the first and second click (counter = 1).
     ''' </summary>
-    Private Sub Splitprosim_Panel2_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Splitprosim_Panel2_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Splitprosim.Panel2.MouseMove
         Dim paintargs As System.Windows.Forms.PaintEventArgs = Nothing
         Dim offsetX As Single
         Dim offsetY As Single
@@ -150,7 +150,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub Splitprosim_Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Splitprosim_Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Splitprosim.Panel2.MouseUp
         Dim paintargs As System.Windows.Forms.PaintEventArgs = Nothing
         Try
             Call drawlines(sender, paintargs)
@@ -163,7 +163,7 @@ Partial Public Class MainForm
     Private Sub Splitprosim_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs)
     End Sub
 
-    Private Sub Splitprosim_Panel2_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Splitprosim_Panel2_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Splitprosim.Panel2.Paint
         Try
             ' The panel is cleared to white before the stored records are replayed, so the repaint
             ' shows only what is in the record lists.
@@ -175,14 +175,14 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Public Sub ToolStripButton1NewDesign_Click(sender As System.Object, e As System.EventArgs)
+    Public Sub ToolStripButton1NewDesign_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton1NewDesign.Click
         grddata.Rows.Add()
     End Sub
 
     Private Sub ToolStripButton1TrashDesign_Click_1(sender As Object, e As System.EventArgs)
         deletedisplay(False)
     End Sub
-    Private Sub SelectToolToolStripMenuItem_Click_1(sender As Object, e As System.EventArgs)
+    Private Sub SelectToolToolStripMenuItem_Click_1(sender As Object, e As System.EventArgs) Handles SelectToolToolStripMenuItem.Click
         If bselect = True Then
             bselect = False
         Else
@@ -190,7 +190,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ColorToolStripMenuItem_MouseHover(sender As Object, e As System.EventArgs)
+    Private Sub ColorToolStripMenuItem_MouseHover(sender As Object, e As System.EventArgs) Handles ColorToolStripMenuItem.MouseHover
         Dim stream As Stream = Nothing
         Dim sr As StreamReader
         Dim colourname As String = ""
@@ -349,6 +349,8 @@ Partial Public Class MainForm
     ''' </summary>
     Public Sub ToolStripButton2newgraph_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2newgraph.Click
         If checkformopen("frmGraphData") = True Then
+            ' A current cell left set makes Mono's grid fail while its columns are cleared.
+            frmGraphData.graphdataview.CurrentCell = Nothing
             frmGraphData.graphdataview.Columns.Clear()
             frmGraphData.graphdataview.Rows.Clear()
             frmGraphData.Close()

@@ -171,7 +171,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Brings frmGraphData forward, showing it first if checkformopen reports it is not open.
     ''' </summary>
-    Public Sub ToolStripButton2Settingsgraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2Settingsgraph.Click
+    Public Sub ToolStripButton2Settingsgraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2Settingsgraph.Click, DataToolStripMenuItem.Click
 
         If checkformopen("frmGraphData") Then
             frmGraphData.BringToFront()
@@ -231,10 +231,24 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub ToolStripButton2opengraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2opengraph.Click
+        Dim chartdata As New OpenFileDialog()
+
+        chartdata.InitialDirectory = Application.StartupPath & "\examples"
+        chartdata.Filter = "Graph files (*.chg)|*.chg|All files (*.*)|*.*"
+        chartdata.FilterIndex = 1
+        chartdata.RestoreDirectory = True
+
+        If chartdata.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            opengraphfile(chartdata.FileName)
+        End If
+
+    End Sub
+
+    ' Reads a graph file into PChart1; a graph file dropped on the chart comes here too.
+    Public Sub opengraphfile(ByVal sgraphfile As String)
         Dim newchart, plot3d As Boolean
         Dim chartareanamecnt As Integer
         Dim chartxstream As StreamReader
-        Dim chartdata As New OpenFileDialog()
         chartxstream = Nothing
 
         Dim Tempstring2, settingsstring As String
@@ -251,15 +265,9 @@ Partial Public Class MainForm
         chartareanamecnt = 0
         plot3d = False
 
-        chartdata.InitialDirectory = Application.StartupPath & "\examples"
-        chartdata.Filter = "Graph files (*.chg)|*.chg|All files (*.*)|*.*"
-        chartdata.FilterIndex = 1
-        chartdata.RestoreDirectory = True
-
-        If chartdata.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
 
-                chartxstream = New StreamReader(chartdata.OpenFile())
+                chartxstream = New StreamReader(sgraphfile)
 
                 ' Series, titles and areas are cleared before reading. A failure partway through
                 ' leaves a partly rebuilt chart.
@@ -459,7 +467,7 @@ Partial Public Class MainForm
                                     End If
 
                                 Case "Palette:"
-                                    PChart1.Series(seriesname).Palette = ChartColorPalette.None
+                                    PChart1.Series(seriesname).Palette = CType(CInt(Tempstring2), ChartColorPalette)
 
                                 Case "BorderDashStyle:"
                                     PChart1.Series(seriesname).BorderDashStyle = CType(CInt(Tempstring2), ChartDashStyle)
@@ -497,15 +505,13 @@ Partial Public Class MainForm
             Catch ex As Exception
                 ' Reports the error with the handler name. The chart keeps whatever was built
                 ' before the failure.
-                genfunctions.programissue(ex.Message.ToString, "ToolStripButton2opengraph_Click")
+                genfunctions.programissue(ex.Message.ToString, "opengraphfile")
                 Exit Sub
             Finally
                 If Not IsNothing(chartxstream) Then
                     chartxstream.Close()
                 End If
             End Try
-
-        End If
 
     End Sub
 

@@ -82,7 +82,7 @@ Partial Public Class MainForm
         If str = "add new item" Then
             ToolStripButton1NewDesign_Click(sender, e)
         ElseIf str = "select tool" Then
-            SelectToolToolStripMenuItem1_Click(sender, e)
+            SelectToolToolStripMenuItem_Click_1(sender, e)
         ElseIf str = "delete" Then
             DeleteToolStripMenuItemprosim_Click(sender, e)
         ElseIf str = "line" Then
@@ -142,7 +142,7 @@ Partial Public Class MainForm
 
     End Sub
 #End Region
-    Private Sub tabchemdesigner_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tabchemdesigner_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabchemdesigner.Click
 
         Dim crtls() As Control = Nothing
         Dim str As String = ""
@@ -181,7 +181,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub tabchemdesigner_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub tabchemdesigner_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tabchemdesigner.DragDrop
         Try
             ' Erase to white, then redraw every stored item so the canvas matches the item lists
             ' after the drop.
@@ -192,7 +192,7 @@ Partial Public Class MainForm
             MsgBox("tabchemdesigner_DragDrop" & ex.Message.ToString)
         End Try
     End Sub
-    Private Sub tabchemdesigner_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tabchemdesigner_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tabchemdesigner.MouseDown
         Dim wdtha As Single = 0
         Dim hghta As Single = 0
         Dim prevline As String = "1"
@@ -321,7 +321,7 @@ Partial Public Class MainForm
             MsgBox("tabchemdesigner_MouseDown" & ex.Message.ToString)
         End Try
     End Sub
-    Private Sub tabchemdesigner_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tabchemdesigner_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tabchemdesigner.MouseMove
         Try
             ' Rubber-band preview between the two clicks. Refresh erases the previous preview,
             ' which is drawn straight to the screen and is never stored.
@@ -383,14 +383,14 @@ Partial Public Class MainForm
         End Try
 
     End Sub
-    Private Sub tabchemdesigner_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tabchemdesigner_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tabchemdesigner.MouseUp
         Try
             drawgrapics("tabchemdesigner")
         Catch ex As Exception
             MsgBox("tabchemdesigner_MouseUp" & ex.Message.ToString)
         End Try
     End Sub
-    Private Sub tabchemdesigner_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub tabchemdesigner_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles tabchemdesigner.Paint
 
         Try
             ' Clears to white and redraws all stored items. Everything on the canvas comes from

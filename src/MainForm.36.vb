@@ -236,10 +236,9 @@ Partial Public Class MainForm
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as Printchemdes_Click. It has no Handles clause, so it only runs where it is
-    ''' wired up elsewhere.
+    ''' Same steps as Printchemdes_Click.
     ''' </summary>
-    Public Sub ToolStripButton1print_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1print_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1print.Click
 
 
         ' Landscape is set again on every call, so each print uses it whatever was chosen before.
@@ -269,7 +268,7 @@ Partial Public Class MainForm
         PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
     End Sub
 
-    Public Sub ToolStripButton1stop_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1stop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1stop.Click
         Me.Tprosim.Stop()
     End Sub
 
@@ -326,7 +325,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub aI_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles aI.MouseClick, aI.MouseHover
-        getperiodic_data(1, "aI", sender)
+        getperiodic_data(1, "al", sender)
 
     End Sub
 
@@ -691,7 +690,123 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub tI_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles tI.MouseClick, tI.MouseHover
+        getperiodic_data(1, "tl", sender)
+    End Sub
+
+    Private Sub be_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles be.MouseClick, be.MouseHover
+        getperiodic_data(1, "be", sender)
+    End Sub
+
+    Private Sub ca_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ca.MouseClick, ca.MouseHover
+        getperiodic_data(1, "ca", sender)
+    End Sub
+
+    Private Sub ce_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ce.MouseClick, ce.MouseHover
+        getperiodic_data(1, "ce", sender)
+    End Sub
+
+    Private Sub lbfl_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbfl.MouseClick, lbfl.MouseHover
+        getperiodic_data(1, "fl", sender)
+    End Sub
+
+    Private Sub lblv_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblv.MouseClick, lblv.MouseHover
+        getperiodic_data(1, "lv", sender)
+    End Sub
+
+    Private Sub lbuuo_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbuuo.MouseClick, lbuuo.MouseHover
+        getperiodic_data(1, "uuo", sender)
+    End Sub
+
+    Private Sub lbuup_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbuup.MouseClick, lbuup.MouseHover
+        getperiodic_data(1, "uup", sender)
+    End Sub
+
+    Private Sub lbuus_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbuus.MouseClick, lbuus.MouseHover
+        getperiodic_data(1, "uus", sender)
+    End Sub
+
+    Private Sub lbuut_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbuut.MouseClick, lbuut.MouseHover
+        getperiodic_data(1, "uut", sender)
+    End Sub
+
+    Private Sub lbw_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbw.MouseClick, lbw.MouseHover
+        getperiodic_data(1, "w", sender)
+    End Sub
+
+    Private Sub te_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles te.MouseClick, te.MouseHover
         getperiodic_data(1, "te", sender)
+    End Sub
+
+    Private Sub ti1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ti1.MouseClick, ti1.MouseHover
+        getperiodic_data(1, "ti", sender)
+    End Sub
+
+    Private Sub tm_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles tm.MouseClick, tm.MouseHover
+        getperiodic_data(1, "tm", sender)
+    End Sub
+
+    Private Sub u_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles u.MouseClick, u.MouseHover
+        getperiodic_data(1, "u", sender)
+    End Sub
+
+    Private Sub une_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles une.MouseClick, une.MouseHover
+        getperiodic_data(1, "mt", sender)
+    End Sub
+
+    Private Sub unh_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles unh.MouseClick, unh.MouseHover
+        getperiodic_data(1, "sg", sender)
+    End Sub
+
+    Private Sub unn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles unn.MouseClick, unn.MouseHover
+        getperiodic_data(1, "rg", sender)
+    End Sub
+
+    Private Sub uno_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles uno.MouseClick, uno.MouseHover
+        getperiodic_data(1, "hs", sender)
+    End Sub
+
+    Private Sub unp_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles unp.MouseClick, unp.MouseHover
+        getperiodic_data(1, "db", sender)
+    End Sub
+
+    Private Sub unq_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles unq.MouseClick, unq.MouseHover
+        getperiodic_data(1, "rf", sender)
+    End Sub
+
+    Private Sub uns_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles uns.MouseClick, uns.MouseHover
+        getperiodic_data(1, "bh", sender)
+    End Sub
+
+    Private Sub uub_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles uub.MouseClick, uub.MouseHover
+        getperiodic_data(1, "cn", sender)
+    End Sub
+
+    Private Sub uun_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles uun.MouseClick, uun.MouseHover
+        getperiodic_data(1, "ds", sender)
+    End Sub
+
+    Private Sub v_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles v.MouseClick, v.MouseHover
+        getperiodic_data(1, "v", sender)
+    End Sub
+
+    Private Sub xe_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles xe.MouseClick, xe.MouseHover
+        getperiodic_data(1, "xe", sender)
+    End Sub
+
+    Private Sub y_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles y.MouseClick, y.MouseHover
+        getperiodic_data(1, "y", sender)
+    End Sub
+
+    Private Sub yb_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles yb.MouseClick, yb.MouseHover
+        getperiodic_data(1, "yb", sender)
+    End Sub
+
+    Private Sub zn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles zn.MouseClick, zn.MouseHover
+        getperiodic_data(1, "zn", sender)
+    End Sub
+
+    Private Sub zr_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles zr.MouseClick, zr.MouseHover
+        getperiodic_data(1, "zr", sender)
     End Sub
 
 End Class

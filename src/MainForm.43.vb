@@ -3,11 +3,8 @@ Partial Public Class MainForm
     Private trig As String
     Private do_once As Boolean
 
-    Public Function EvaluateExp(ByVal Expression As String, ByRef Result As Double, ByVal OffSet As Short, ByVal ObjSrc As Object, ByVal ObjDes As Object) As Boolean
-        Throw New NotImplementedException()
-    End Function
-
     Public Function IsOperation(ByVal op As String) As Boolean
-        Throw New NotImplementedException()
+        ' An operator, a function letter or an opening bracket: a bracket after it needs no implied "*".
+        Return "*/+-^(STCEe".Contains(op)
     End Function
 End Class

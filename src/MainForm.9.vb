@@ -56,7 +56,7 @@ Select Case radioButton1.Text
 	Case "kg/m h"
 		units_solutions(txtunitinput.Text,0.0002778)
 	Case "ft^2/h"
-		units_solutions(txtunitinput.Text,0.000010936)
+		units_solutions(txtunitinput.Text,0.000025806)
 	Case "lb/h ft^2"
 		units_solutions(txtunitinput.Text,0.000084667)
 	Case "kg/h m^2"
@@ -81,7 +81,7 @@ Select Case radioButton1.Text
 			Case "Hour"
 				units_solutions(txtunitinput.Text,0.0001141)
 			Case "Minute"
-				units_solutions(txtunitinput.Text,0.000009101)
+				units_solutions(txtunitinput.Text,0.000001901)
 			Case "Second"
 				units_solutions(txtunitinput.Text,0.000000032)
 		End Select
@@ -112,12 +112,13 @@ Select Case radioButton1.Text
 				' 0.555555556 is 5/9, the size of one Rankine degree in kelvin.
 				units_solutions(txtunitinput.Text, 0.555555556)
 			Case "Celsius"
-				units_solutions(txtunitinput.Text, 273.15)
+				label3.Text = (txtunitinput.Text + 273.15).ToString
+				Label4.Text = "X + 273.15"
 			Case "Fahrenheit"
 				' The text goes straight into arithmetic, so non-numeric input throws
 				' InvalidCastException here. Keep Label4 matching the expression.
-				label3.Text = ((5/9)*(txtunitinput.Text - 32 + 273.15)).ToString
-				Label4.Text = "5/9 * ((X - 32) + 273.15)"
+				label3.Text = ((5/9)*(txtunitinput.Text - 32) + 273.15).ToString
+				Label4.Text = "5/9 * (X - 32) + 273.15"
 		End Select
 		End With
 	Case "N m/kg"
@@ -158,12 +159,12 @@ Select Case radioButton2.Text
 		units_solutions(txtunitinput.Text,37260)
 	Case "Btu/lb"
 		units_solutions(txtunitinput.Text,2326)
-	Case "kcal/h ft^2"
+	Case "kcal/h m^2"
 		units_solutions(txtunitinput.Text,1.163)
 	Case "J/sm^2 k"
 		units_solutions(txtunitinput.Text,1)
 	Case "tonne/day"
-		units_solutions(txtunitinput.Text,115.74)
+		units_solutions(txtunitinput.Text,0.011574)
 	Case "lb/h ft^2"
 		units_solutions(txtunitinput.Text,0.00135622)
 	Case "l/kg"
@@ -177,7 +178,7 @@ Select Case radioButton2.Text
 	Case "lb/ft h"
 		units_solutions(txtunitinput.Text,0.00041338)
 	Case "cm^2/s (or stroke)"
-		units_solutions(txtunitinput.Text,0.000025806)
+		units_solutions(txtunitinput.Text,0.0001)
 	Case "kg/h m^2"
 		units_solutions(txtunitinput.Text,0.00027778)	
 	Case "lb/h ft^2"

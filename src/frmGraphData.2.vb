@@ -41,16 +41,17 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub ToolStripbtnplotdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripbtnplotdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripbtnplotdata.Click, ToolStripMenuItem1plotgraph.Click
         DrawPlotGraph()
 
     End Sub
 
-    Private Sub ToolStripcleardata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripcleardata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripcleardata.Click, ToolStripMenuItem1cleardata.Click
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
 
         Try
+            graphdataview.CurrentCell = Nothing
             graphdataview.Columns.Clear()
             graphdataview.Rows.Clear()
             mychart.Series.Clear()
@@ -68,7 +69,7 @@ Partial Public Class frmGraphData
 
     End Sub
 
-    Private Sub ToolStrippastedata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStrippastedata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrippastedata.Click, PasteClipboardDataToolStripMenuItem.Click
         MainForm.DefInstance.paste_data(0, "")
     End Sub
 
@@ -206,7 +207,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub tabgraphsettings_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tabgraphsettings_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabgraphsettings.SelectedIndexChanged
         Dim counter As Integer = 0
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
@@ -240,7 +241,7 @@ Partial Public Class frmGraphData
     End Sub
 
 
-    Private Sub ComboBox1series_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1series_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1series.SelectedIndexChanged
         Dim seriesselectedname As String = ComboBox1series.Text.ToString
         Dim mycht As New DataVisualization.Charting.Chart
         Dim n As Integer = 0
@@ -282,7 +283,7 @@ Partial Public Class frmGraphData
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llpointcolor.LinkClicked
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
         ' Any result other than Cancel applies the colour. The link's BackColor serves as the
@@ -297,7 +298,7 @@ Partial Public Class frmGraphData
     ''' <summary>
     ''' Text that is not in the list leaves the series marker unchanged.
     ''' </summary>
-    Private Sub cmdmarkerstyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdmarkerstyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmarkerstyle.SelectedIndexChanged
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
         Select Case cmdmarkerstyle.Text.ToString
@@ -324,7 +325,7 @@ Partial Public Class frmGraphData
         End Select
     End Sub
 
-    Private Sub llpointfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub llpointfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llpointfont.LinkClicked
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
         If MainForm.DefInstance.FontDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
@@ -333,7 +334,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub llmarkerbordercolor_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub llmarkerbordercolor_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llmarkerbordercolor.LinkClicked
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
         If MainForm.DefInstance.ColorDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
@@ -342,7 +343,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub llmarkerpointcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub llmarkerpointcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llmarkerpointcolour.LinkClicked
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
         If MainForm.DefInstance.ColorDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
@@ -351,7 +352,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub nummarkersize_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nummarkersize_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nummarkersize.ValueChanged
         Dim mychart As New DataVisualization.Charting.Chart
         mychart = MainForm.DefInstance.PChart1
         ' Value is a Decimal and is converted to Integer implicitly, which rounds half to even.
@@ -359,7 +360,7 @@ Partial Public Class frmGraphData
         mychart.Series.Item(ComboBox1series.Text).MarkerSize = nummarkersize.Value
     End Sub
 
-    Private Sub nummarkerstep_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nummarkerstep_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nummarkerstep.ValueChanged
         Dim mychart As New DataVisualization.Charting.Chart
         Try
             ' An empty series name is skipped so no series is looked up by an empty name.

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Partial Public Class frmGraphData
     Inherits System.Windows.Forms.Form
 
-    Private Sub nummarkerborderwidth_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nummarkerborderwidth_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nummarkerborderwidth.ValueChanged
         Dim curseries As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
         Try
             ' Border and label settings apply to the series named in the combo box. An empty name
@@ -24,7 +24,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub numborderwidth_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub numborderwidth_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numborderwidth.ValueChanged
         Dim curseries As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
         Try
             If ComboBox1series.Text <> "" Then
@@ -38,7 +38,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub TextBox1xaxistb_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1xaxistb_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1xaxistb.TextChanged
         Dim curseries As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         Try
@@ -56,7 +56,7 @@ Partial Public Class frmGraphData
     End Sub
 
 
-    Private Sub txtboxgraphtitle_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtboxgraphtitle_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxgraphtitle.TextChanged
         Try
             If bonload = False Then
                 setgraphtitles()
@@ -112,7 +112,7 @@ Partial Public Class frmGraphData
 
     End Sub
 
-    Private Sub txtboxgraphtitleleft_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtboxgraphtitleleft_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxgraphtitleleft.TextChanged
         Try
             If bonload = False Then
                 setgraphtitles()
@@ -122,7 +122,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub txtboxgraphtitleright_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtboxgraphtitleright_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxgraphtitleright.TextChanged
         Try
             If bonload = False Then
                 setgraphtitles()
@@ -132,7 +132,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub txtboxgraphtitlebottom_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtboxgraphtitlebottom_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxgraphtitlebottom.TextChanged
         Try
             If bonload = False Then
                 setgraphtitles()
@@ -142,7 +142,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub LinkLabel4topcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel4topcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4topcolour.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
         curchart = MainForm.DefInstance.PChart1
 
@@ -162,7 +162,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub LinkLabel3leftcolor_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel3leftcolor_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3leftcolor.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -181,7 +181,7 @@ Partial Public Class frmGraphData
         End Try
     End Sub
 
-    Private Sub LinkLabel2rightcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2rightcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2rightcolour.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -193,7 +193,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub LinkLabel1bottomcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1bottomcolour_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1bottomcolour.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -204,7 +204,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub LinkLabel8topfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel8topfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8topfont.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -216,7 +216,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub LinkLabel7leftfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel7leftfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7leftfont.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -226,7 +226,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub LinkLabel6rightfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel6rightfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6rightfont.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -236,7 +236,7 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
-    Private Sub LinkLabel5bottomfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel5bottomfont_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5bottomfont.LinkClicked
         Dim curchart As DataVisualization.Charting.Chart = New DataVisualization.Charting.Chart
 
         curchart = MainForm.DefInstance.PChart1
@@ -423,7 +423,7 @@ Partial Public Class frmGraphData
 
     End Sub
 
-    Private Sub ToolStripButton1insertrow_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1insertrow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1insertrow.Click
         Try
             ' Rows cannot be added to a grid with no columns, so the first row also creates a
             ' first column, "series_0".
@@ -441,7 +441,7 @@ Partial Public Class frmGraphData
 
     End Sub
 
-    Private Sub ToolStripButton2insertcolumn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2insertcolumn.Click
+    Private Sub ToolStripButton2insertcolumn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2insertcolumn.Click, AddNewColumnToolStripMenuItem.Click
         'code for adding columns to table
 
         Try
@@ -461,7 +461,7 @@ Partial Public Class frmGraphData
 
     End Sub
 
-    Private Sub ToolStripMenuItem1deleterow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1deleterow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1deleterow.Click
         Dim cntr As Integer = 0
         Dim myselectedrows As ArrayList = New ArrayList
         Dim string4 As String = ""
@@ -503,16 +503,23 @@ Partial Public Class frmGraphData
 
     End Sub
 
-    Private Sub ToolStripMenuItem1deletecolumn_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1deletecolumn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1deletecolumn.Click
         Dim cntr As Integer = 0
+        Dim seriesname As String = ""
         Dim myselectedrows As ArrayList = New ArrayList
         Dim string4 As String = ""
         Try
             ' Column 0 is never deleted, and -1 means no column is selected.
             If iselectedcolumn <> 0 And iselectedcolumn <> -1 Then
-                ' The series is found by the column Name, so its points are cleared before the
-                ' column is removed and the name is lost.
-                MainForm.DefInstance.PChart1.Series(graphdataview.Columns(iselectedcolumn).Name).Points.Clear()
+                ' The column's series, named as DrawPlotGraph names it, has its points cleared
+                ' before the column is removed and the name is lost. A column never plotted has none.
+                seriesname = graphdataview.Columns(iselectedcolumn).HeaderText
+                If CheckBoxlegenddata.Checked = True AndAlso IsNothing(graphdataview.Item(iselectedcolumn, 0).Value) = False Then
+                    seriesname = graphdataview.Item(iselectedcolumn, 0).Value.ToString
+                End If
+                If MainForm.DefInstance.PChart1.Series.IsUniqueName(seriesname) = False Then
+                    MainForm.DefInstance.PChart1.Series(seriesname).Points.Clear()
+                End If
                 graphdataview.Columns.RemoveAt(iselectedcolumn)
 
             End If

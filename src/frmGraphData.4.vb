@@ -175,7 +175,7 @@ Private Sub btnaddgraph_Click(ByVal sender As System.Object, _
                     ' step while it does not pass max. Example: min 0, max 1, step 0.25 gives x =
                     ' 0, 0.25, 0.5, 0.75, 1.
                     For snum = Convert.ToDouble(.minxaxis.Value) To Convert.ToDouble(.maxxaxis.Value) Step Convert.ToDouble(.numstep.Value)
-                        totalsnumber = (Math.Abs(Convert.ToDouble(.nNum1.Value) * (snum ^ Convert.ToDouble(.nNum2.Value)) - Convert.ToDouble(.nNum3.Value))).ToString
+                        totalsnumber = (Math.Abs(snum ^ Convert.ToDouble(.nNum1.Value) - Convert.ToDouble(.nNum2.Value))).ToString
                         ' Values are held as text joined by "_". The separator must never occur
                         ' inside a number's text, and a comma can be the decimal separator in the
                         ' current culture. Example: min 0, max 1, step 0.5 gives "_0_0.5_1".
@@ -512,18 +512,23 @@ Private Sub producedata(ByVal totalsnumber As String, ByVal sxnumbers As String)
         ' The new column's index equals the column count before it is added. Example: with 3
         ' columns the series is "seriesaddgaph_3" at index 3, the index written to below.
         totsem = graphdataview.Columns.Count
+        ' With x values on, an empty grid first gets the x column, so the y values do not land in it.
+        If totsem = 0 And CheckBox1graphxvalues.Checked = True Then
+            graphdataview.Columns.Add("series_0", "series_0")
+            totsem = 1
+        End If
 
         graphdataview.Columns.Add("seriesaddgaph_" & totsem.ToString, "seriesaddgaph_" & totsem.ToString)
-        ' Rows are added only when the point count exceeds the current row count, and then yaxpos
-        ' new rows are added.
-        If yaxpos > graphdataview.Rows.Count Then
-            ntotrow = graphdataview.Rows.Count - 1
-            graphdataview.Rows.Add(yaxpos)
-        End If
         If CheckBoxlegenddata.Checked = True Then
             bgra = 1
         Else
             bgra = 0
+        End If
+        ' Rows are added when the points, below the legend row if any, need more rows than the
+        ' grid holds above its new row.
+        If yaxpos + bgra > graphdataview.Rows.Count - 1 Then
+            ntotrow = graphdataview.Rows.Count - 1
+            graphdataview.Rows.Add(yaxpos + bgra - ntotrow)
         End If
 
         ' Runs over the x count. The y array has the same length because each loop pass in
@@ -566,7 +571,8 @@ Private Sub richtxt_readout_KeyPress(ByVal sender As Object, _
 End Sub
 
 Private Sub InsertRowToolStripMenuItem1_Click( _
-  ByVal sender As System.Object, ByVal e As System.EventArgs)
+  ByVal sender As System.Object, ByVal e As System.EventArgs) _
+  Handles InsertRowToolStripMenuItem.Click
 
     Dim i As Integer = 0
     Dim iend As Integer = -1
@@ -607,7 +613,8 @@ Private Sub InsertRowToolStripMenuItem1_Click( _
 End Sub
 
 Private Sub CopyRowsToolStripMenuItem_Click( _
-  ByVal sender As System.Object, ByVal e As System.EventArgs)
+  ByVal sender As System.Object, ByVal e As System.EventArgs) _
+  Handles CopyToClipboardToolStripMenuItem.Click
 
     Dim i As Integer = 0
 

@@ -11,13 +11,17 @@ Public Class frmgraphdisplay
     ''' value is set.
     ''' </summary>
     Private Sub btnapplygraph_Click(sender As System.Object, e As System.EventArgs) Handles btnapplygraph.Click
-        If Not txtxvaluept.Text.ToString = "" Then
-            MainForm.DefInstance.PChart1.Series(modpchart.strgraphseriesname).Points(CInt(modpchart.igraphptindexselected)).XValue = CDbl(txtxvaluept.Text)
-        End If
+        Try
+            If Not txtxvaluept.Text.ToString = "" Then
+                MainForm.DefInstance.PChart1.Series(modpchart.strgraphseriesname).Points(CInt(modpchart.igraphptindexselected)).XValue = CDbl(txtxvaluept.Text)
+            End If
 
-        If Not txtyvaluept.Text.ToString = "" Then
-            MainForm.DefInstance.PChart1.Series(modpchart.strgraphseriesname).Points(CInt(modpchart.igraphptindexselected)).YValues(0) = CDbl(txtyvaluept.Text)
-        End If
+            If Not txtyvaluept.Text.ToString = "" Then
+                MainForm.DefInstance.PChart1.Series(modpchart.strgraphseriesname).Points(CInt(modpchart.igraphptindexselected)).YValues(0) = CDbl(txtyvaluept.Text)
+            End If
+        Catch ex As Exception
+            programissue(ex.Message.ToString, "btnapplygraph_Click")
+        End Try
     End Sub
 
     ''' <summary>

@@ -47,7 +47,7 @@ Partial Friend Class frmunitset
     Private Sub btnok_Click(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) Handles btnok.Click
         Dim int As Integer
-        Dim istr As String = "0"
+        Dim istr As String = ""
         Dim regKey As RegistryKey = Nothing
 
         int = 0
@@ -55,13 +55,12 @@ Partial Friend Class frmunitset
             'Open write sub key. 
             regKey = Registry.LocalMachine.OpenSubKey(reg_key, True)
 
-            ' Each pass adds one zero to the leading "0", so the pattern always has one more
-            ' decimal place than chosen: 2 gives "0.000", and 0 skips the loop and gives "0.0".
+            ' One zero a decimal place: 2 gives "0.00", and 0 skips the loop and gives "0.".
             For int = 1 To Convert.ToInt32(numdecplaces.Value)
                 istr = istr & "0"
             Next
             If chkscinotation.Checked = True Then
-                ' For example, 2 with the box checked gives "0.000E+00".
+                ' For example, 2 with the box checked gives "0.00E+00".
                 strunit_set = "0." & istr & "E+00"
             Else
                 strunit_set = "0." & istr

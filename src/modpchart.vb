@@ -424,6 +424,8 @@ Module modpchart
 
             AddHandler menuserieslist.DropDownItems(5).Click, AddressOf IsVisibleChart_click
         End If
+        ' Items added on hover do not open by themselves, here and in the lists below.
+        menuserieslist.ShowDropDown()
     End Sub
     ''---- clear drop down list for series
     Sub chseriespresenthover_hover(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -475,6 +477,7 @@ Module modpchart
         For intmenuindex = 0 To menuserieslist.DropDownItems.Count - 1
             AddHandler menuserieslist.DropDownItems(intmenuindex).Click, AddressOf charttype_Click
         Next
+        menuserieslist.ShowDropDown()
     End Sub
 
     ''' <summary>
@@ -552,6 +555,7 @@ Module modpchart
             AddHandler menuserieslist.DropDownItems(intmenuindex).Click, AddressOf hatchtype_Click
         Next
 
+        menuserieslist.ShowDropDown()
     End Sub
 
     ''' <summary>
@@ -618,6 +622,7 @@ Module modpchart
             ' text.
             AddHandler menuserieslist.DropDownItems(intmenuindex).Click, AddressOf bordertype_Click
         Next
+        menuserieslist.ShowDropDown()
     End Sub
     ''' <summary>
     ''' Sets BorderDashStyle on the selected series from the clicked text. Text with no branch
@@ -714,6 +719,7 @@ Module modpchart
             AddHandler menuserieslist.DropDownItems(intmenuindex).Click, AddressOf palletetype_Click
         Next
 
+        menuserieslist.ShowDropDown()
     End Sub
 
 End Module

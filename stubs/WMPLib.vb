@@ -1,4 +1,4 @@
-' Stand-in for the Windows Media Player control and its COM interfaces (WMPLib, AxWMPLib): a player that keeps its state without sound, and one CD drive that is a folder (DATAPRO_CDROM, else "cdrom" in the temp folder).
+' Stand-in for the Windows Media Player control and its COM interfaces (WMPLib, AxWMPLib): a player that keeps its state without sound, and one CD drive that is a folder (DATAPRO_CDROM, else "cdrom" in the temp folder) holding a 700 MB disc; rips go to DATAPRO_RIP, else "rip" in the temp folder.
 Imports System.ComponentModel
 Imports System.IO
 Imports WMPLib
@@ -12,6 +12,10 @@ Namespace WMPLib
         wmppsPlaying = 3
         wmppsScanForward = 4
         wmppsScanReverse = 5
+        wmppsBuffering = 6
+        wmppsWaiting = 7
+        wmppsMediaEnded = 8
+        wmppsTransitioning = 9
         wmppsReady = 10
     End Enum
 
@@ -99,6 +103,7 @@ Namespace WMPLib
         Sub startBurn()
         Sub stopBurn()
         Sub [erase]()
+        Function getItemInfo(item As String) As String
     End Interface
 
     Public Interface IWMPCdromRip
@@ -114,15 +119,59 @@ Namespace WMPLib
         Function getByDriveSpecifier(driveSpecifier As String) As IWMPCdrom
     End Interface
 
-    ' A file or address; its length is not read, so duration is 0.
+    ' A file or address. A CD track's address is wmpcd://0/N, its file the Nth of the drive's folder.
+    ' The length of a WAV file is read from its header; other files count as 128 kbit/s.
     Friend Class MediaItem
         Implements IWMPMedia
         Private ReadOnly info As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Friend ReadOnly file As String
 
-        Public Sub New(url As String)
+        Public Sub New(url As String, Optional file As String = Nothing)
             sourceURL = url
-            name = Path.GetFileNameWithoutExtension(url)
+            If file Is Nothing AndAlso url.StartsWith("wmpcd://") Then
+                Dim files As String() = Directory.GetFiles(CdromDrive.Folder())
+                Array.Sort(files)
+                Dim n As Integer
+                If Integer.TryParse(LastPart(url), n) AndAlso n >= 1 AndAlso n <= files.Length Then file = files(n - 1)
+            End If
+            Me.file = If(file, url)
+            name = Path.GetFileNameWithoutExtension(LastPart(Me.file))
+            duration = Length(Me.file)
         End Sub
+
+        ' The part after the last "\" or "/".
+        Friend Shared Function LastPart(url As String) As String
+            Return url.Substring(url.LastIndexOfAny({"\"c, "/"c}) + 1)
+        End Function
+
+        Private Shared Function Length(file As String) As Double
+            Try
+                If Not IO.File.Exists(file) Then Return 0
+                Using r As New BinaryReader(IO.File.OpenRead(file))
+                    If r.BaseStream.Length >= 12 AndAlso Text.Encoding.ASCII.GetString(r.ReadBytes(4)) = "RIFF" Then
+                        r.ReadInt32()
+                        r.ReadBytes(4)
+                        Dim byteRate As Integer = 0
+                        While r.BaseStream.Position + 8 <= r.BaseStream.Length
+                            Dim id As String = Text.Encoding.ASCII.GetString(r.ReadBytes(4))
+                            Dim size As Integer = r.ReadInt32()
+                            Dim start As Long = r.BaseStream.Position
+                            If id = "fmt " Then
+                                r.ReadBytes(8)
+                                byteRate = r.ReadInt32()
+                            ElseIf id = "data" Then
+                                Return If(byteRate > 0, size / byteRate, 0)
+                            End If
+                            r.BaseStream.Position = start + size + (size And 1)
+                        End While
+                        Return 0
+                    End If
+                    Return r.BaseStream.Length / 16000
+                End Using
+            Catch ex As IOException
+                Return 0
+            End Try
+        End Function
 
         Public Property name As String Implements IWMPMedia.name
         Public ReadOnly Property sourceURL As String Implements IWMPMedia.sourceURL
@@ -189,15 +238,16 @@ Namespace WMPLib
         End Sub
     End Class
 
-    ' The one CD drive, also its own collection. One burn, rip or erase at a time; a timer copies
-    ' one file a tick, and a failed copy ends the job short of 100%.
+    ' The one CD drive, also its own collection. One burn, rip or erase at a time; a timer writes
+    ' 1 MB a tick and copies each file when its bytes are done; a failed copy ends the job short of 100%.
     Friend Class CdromDrive
         Implements IWMPCdrom, IWMPCdromBurn, IWMPCdromRip, IWMPCdromCollection
         Private ReadOnly player As AxWMPLib.AxWindowsMediaPlayer
-        Private WithEvents work As New Timer With {.Interval = 200}
+        Private WithEvents work As New Timer With {.Interval = 250}
         Private ReadOnly jobs As New Queue(Of Integer)
-        Private source As IWMPPlaylist, total As Integer, burning As Boolean
+        Private source As IWMPPlaylist, total As Integer, burning As Boolean, written As Long
         Private tracks As IWMPPlaylist, trackFiles As String
+        Private Const Capacity As Long = 737280000, CapacityTime As Integer = 4800
 
         Public Sub New(player As AxWMPLib.AxWindowsMediaPlayer)
             Me.player = player
@@ -210,8 +260,11 @@ Namespace WMPLib
             Return dir
         End Function
 
-        ' Nothing sets a rip folder, so rips go here.
-        Public Shared ReadOnly RipFolder As String = Path.Combine(Path.GetTempPath(), "rip")
+        ' The player's rip folder: the program has no way to set it.
+        Public Shared Function RipFolder() As String
+            Dim dir As String = Environment.GetEnvironmentVariable("DATAPRO_RIP")
+            Return If(String.IsNullOrEmpty(dir), Path.Combine(Path.GetTempPath(), "rip"), dir)
+        End Function
 
         Public ReadOnly Property driveSpecifier As String Implements IWMPCdrom.driveSpecifier
             Get
@@ -220,14 +273,17 @@ Namespace WMPLib
         End Property
 
         ' The tracks are listed again only when the folder's files change, so info set on them stays.
+        ' A file named "Track ..." is an unnamed track: it shows as Track and its number on the disc.
         Public ReadOnly Property Playlist As IWMPPlaylist Implements IWMPCdrom.Playlist
             Get
                 Dim files As String() = Directory.GetFiles(Folder())
                 Array.Sort(files)
                 If tracks Is Nothing OrElse String.Join("|", files) <> trackFiles Then
                     tracks = New MediaList(Path.GetFileName(Folder()))
-                    For Each f As String In files
-                        tracks.appendItem(New MediaItem(f))
+                    For i As Integer = 0 To files.Length - 1
+                        Dim track As New MediaItem("wmpcd://0/" & (i + 1).ToString(), files(i))
+                        If track.name.StartsWith("Track ", StringComparison.OrdinalIgnoreCase) Then track.name = "Track " & (i + 1).ToString()
+                        tracks.appendItem(track)
                     Next
                     trackFiles = String.Join("|", files)
                 End If
@@ -267,6 +323,23 @@ Namespace WMPLib
             SetBurn(WMPBurnState.wmpbsStopped)
             player.OnMediaChange()
         End Sub
+
+        ' Space in bytes and time in seconds of the disc: the files in the folder are its used part.
+        Public Function getItemInfo(item As String) As String Implements IWMPCdromBurn.getItemInfo
+            Dim used As Long = 0
+            For Each f As String In Directory.GetFiles(Folder())
+                used += New FileInfo(f).Length
+            Next
+            Select Case item.ToLower()
+                Case "totalspace" : Return Capacity.ToString()
+                Case "usedspace" : Return used.ToString()
+                Case "freespace" : Return Math.Max(0, Capacity - used).ToString()
+                Case "totaltime" : Return CapacityTime.ToString()
+                Case "usedtime" : Return (CapacityTime * Math.Min(used, Capacity) \ Capacity).ToString()
+                Case "freetime" : Return (CapacityTime * Math.Max(0, Capacity - used) \ Capacity).ToString()
+            End Select
+            Return ""
+        End Function
 
         Public Sub startRip() Implements IWMPCdromRip.startRip
             If work.Enabled Then Return
@@ -310,26 +383,38 @@ Namespace WMPLib
                 End If
             Next
             total = jobs.Count
+            written = 0
             If Not forBurn AndAlso total > 0 Then list.setItemInfo("CurrentRipTrackIndex", jobs.Peek().ToString())
             work.Start()
         End Sub
 
         Private Sub work_Tick(sender As Object, e As EventArgs) Handles work.Tick
+            Dim part As Double = 0
             If jobs.Count > 0 Then
-                Dim media As IWMPMedia = source.Item(jobs.Dequeue())
-                Dim target As String = If(burning, Folder(), RipFolder)
+                Dim media As IWMPMedia = source.Item(jobs.Peek())
+                Dim file As String = If(TryCast(media, MediaItem)?.file, media.sourceURL)
+                Dim target As String = If(burning, Folder(), RipFolder())
                 Try
-                    Directory.CreateDirectory(target)
-                    File.Copy(media.sourceURL, Path.Combine(target, Path.GetFileName(media.sourceURL)), True)
+                    Dim size As Long = New FileInfo(file).Length
+                    written += 1048576
+                    If written >= size Then
+                        Directory.CreateDirectory(target)
+                        IO.File.Copy(file, Path.Combine(target, If(burning, MediaItem.LastPart(file), media.name & Path.GetExtension(file))), True)
+                        jobs.Dequeue()
+                        written = 0
+                        If Not burning Then media.setItemInfo("RipProgress", "100")
+                        If Not burning AndAlso jobs.Count > 0 Then source.setItemInfo("CurrentRipTrackIndex", jobs.Peek().ToString())
+                    Else
+                        part = written / size
+                        If Not burning Then media.setItemInfo("RipProgress", CInt(part * 100).ToString())
+                    End If
                 Catch ex As Exception
                     If burning Then player.OnBurnError(ex.HResult)
                     Finish()
                     Return
                 End Try
-                If Not burning Then media.setItemInfo("RipProgress", "100")
-                If Not burning AndAlso jobs.Count > 0 Then source.setItemInfo("CurrentRipTrackIndex", jobs.Peek().ToString())
             End If
-            Dim done As Integer = If(total = 0, 100, (total - jobs.Count) * 100 \ total)
+            Dim done As Integer = If(total = 0, 100, CInt(Math.Floor((total - jobs.Count + part) * 100 / total)))
             If burning Then
                 burnProgress = done
                 SetBurn(burnState)
@@ -409,7 +494,9 @@ Namespace AxWMPLib
         Public Event CdromMediaChange(sender As Object, e As _WMPOCXEvents_CdromMediaChangeEvent)
 
         Private media As IWMPMedia, list As IWMPPlaylist, drive As CdromDrive
-        Private stateNow As WMPPlayState, position As Double
+        Private stateNow As WMPPlayState, position As Double, since As DateTime
+        ' Ends the item when its time is up.
+        Private WithEvents clock As New Timer With {.Interval = 250}
         Private ReadOnly modes As New Dictionary(Of String, Boolean)(StringComparer.OrdinalIgnoreCase)
         Private ReadOnly rng As New Random()
 
@@ -488,21 +575,61 @@ Namespace AxWMPLib
         End Property
 
         ' Loads an item; it plays if autoStart is on or something was playing.
-        Private Sub Open(item As IWMPMedia)
-            Dim go As Boolean = autoStart OrElse stateNow = WMPPlayState.wmppsPlaying
+        Private Sub Open(item As IWMPMedia, Optional go As Boolean = False)
+            go = go OrElse autoStart OrElse stateNow = WMPPlayState.wmppsPlaying
             media = item
-            position = 0
+            Seek(0)
             RaiseEvent OpenStateChange(Me, New _WMPOCXEvents_OpenStateChangeEvent With {.newState = 13})
             SetState(If(item IsNot Nothing AndAlso go, WMPPlayState.wmppsPlaying, WMPPlayState.wmppsReady))
         End Sub
 
+        ' The position moves with the clock: at the rate while playing, five times faster scanning.
+        Private Function Speed() As Double
+            Select Case stateNow
+                Case WMPPlayState.wmppsPlaying : Return rate
+                Case WMPPlayState.wmppsScanForward : Return 5
+                Case WMPPlayState.wmppsScanReverse : Return -5
+            End Select
+            Return 0
+        End Function
+
+        Private Function Pos() As Double
+            Return Math.Max(0, position + (DateTime.Now - since).TotalSeconds * Speed())
+        End Function
+
+        Private Sub Seek(value As Double)
+            position = Math.Max(0, value)
+            since = DateTime.Now
+        End Sub
+
         Private Sub SetState(state As WMPPlayState)
+            position = Pos()
+            since = DateTime.Now
             stateNow = state
+            clock.Enabled = Speed() <> 0
             RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent With {.newState = state})
         End Sub
 
+        ' At the end of an item: media ended, then the next item plays, or the player stops after the last.
+        Private Sub clock_Tick(sender As Object, e As EventArgs) Handles clock.Tick
+            If media Is Nothing OrElse media.duration <= 0 OrElse Pos() < media.duration Then Return
+            Seek(media.duration)
+            SetState(WMPPlayState.wmppsMediaEnded)
+            Dim i As Integer = -1
+            For k As Integer = 0 To If(list Is Nothing, 0, list.count) - 1
+                If list.Item(k) Is media Then i = k
+            Next
+            If list IsNot Nothing AndAlso (getMode("shuffle") OrElse getMode("loop") OrElse i + 1 < list.count) Then
+                SetState(WMPPlayState.wmppsTransitioning)
+                MoveBy(1, True)
+            Else
+                Seek(0)
+                SetState(WMPPlayState.wmppsStopped)
+            End If
+        End Sub
+
         ' Moves through the current playlist, at random with shuffle, wrapping round with loop.
-        Private Sub MoveBy(steps As Integer)
+        Private Sub MoveBy(steps As Integer, Optional go As Boolean = False)
             If list Is Nothing OrElse list.count = 0 Then Return
             Dim i As Integer = -1
             For k As Integer = 0 To list.count - 1
@@ -510,7 +637,7 @@ Namespace AxWMPLib
             Next
             i = If(getMode("shuffle"), rng.Next(list.count), i + steps)
             If getMode("loop") Then i = (i + list.count) Mod list.count
-            If i >= 0 AndAlso i < list.count Then Open(list.Item(i))
+            If i >= 0 AndAlso i < list.count Then Open(list.Item(i), go)
         End Sub
 
         Private Property currentItem As IWMPMedia Implements IWMPControls.currentItem
@@ -524,16 +651,16 @@ Namespace AxWMPLib
 
         Private Property currentPosition As Double Implements IWMPControls.currentPosition
             Get
-                Return position
+                Return Pos()
             End Get
             Set(value As Double)
-                position = Math.Max(0, value)
+                Seek(value)
             End Set
         End Property
 
         Private ReadOnly Property currentPositionString As String Implements IWMPControls.currentPositionString
             Get
-                Return If(media Is Nothing, "", TimeSpan.FromSeconds(position).ToString("mm\:ss"))
+                Return If(media Is Nothing, "", TimeSpan.FromSeconds(Pos()).ToString("mm\:ss"))
             End Get
         End Property
 
@@ -551,7 +678,7 @@ Namespace AxWMPLib
         End Sub
 
         Private Sub [stop]() Implements IWMPControls.stop
-            position = 0
+            Seek(0)
             SetState(WMPPlayState.wmppsStopped)
         End Sub
 

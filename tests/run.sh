@@ -16,11 +16,12 @@ export MONO_REGISTRY_PATH=$(mktemp -d)
 mkdir -p "$MONO_REGISTRY_PATH/LocalMachine/software/norvarix software design/datapro"
 cd "$out"
 rm -f results.xml
-status=0
-timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe WindowsApplication4.Tests.dll -noshadow -parallel none -appdomains denied -xml results.xml "$@" || status=$?
-# Mono may crash while it finalizes Windows Forms objects at exit, after the runner has written its
-# results; the run passes when the results show tests run and none failed.
-if [ "$status" -ne 0 ] && [ -s results.xml ] && grep -q 'total="[1-9]' results.xml && ! grep -qE '(failed|errors)="[1-9]' results.xml; then
-    status=0
+timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe WindowsApplication4.Tests.dll -noshadow -parallel none -appdomains denied -xml results.xml "$@" || true
+# The results decide: Mono may crash while it finalizes Windows Forms objects at exit, after the
+# runner has written them, and a run that ended early (the program's End) writes none.
+if [ -s results.xml ] && grep -q 'total="[1-9]' results.xml && ! grep -qE '(failed|errors)="[1-9]' results.xml; then
+    echo "$(grep -o '<assembly [^>]*' results.xml | sed -n 's/.* passed="\([0-9]*\)".*/\1/p') passed, 0 failed"
+    exit 0
 fi
-exit "$status"
+echo "the tests failed or did not finish" >&2
+exit 1
