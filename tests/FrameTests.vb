@@ -31,6 +31,18 @@ Public Class FrameTests
     End Sub
 
     <Fact>
+    Public Sub KeysTypedOnTheCalculatorTabAreEvaluated()
+        Dim form As MainForm = MainForm.DefInstance
+        SelectTab("tabcalculator")
+        form.richcalcdisplay.Text = ""
+        Dim press As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each key As Char In "7+8*2" & ControlChars.Cr
+            press.Invoke(form.tabmain, New Object() {New KeyPressEventArgs(key)})
+        Next
+        Assert.Equal("23", form.richcalcdisplay.Text)
+    End Sub
+
+    <Fact>
     Public Sub DiskHelpReportsAMissingHelpFile()
         Dim seen As List(Of String) = Dialogs.Answering(Sub() MainForm.DefInstance.ToolStripMenuItem11.PerformClick())
         Assert.Equal(2, seen.Count)
