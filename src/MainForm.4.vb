@@ -1884,7 +1884,7 @@ Partial Public Class MainForm
         '
         'radioButton21
         '
-        Me.radioButton21.Location = New System.Drawing.Point(536, 342)
+        Me.radioButton21.Location = New System.Drawing.Point(962, 117)
         Me.radioButton21.Name = "radioButton21"
         Me.radioButton21.Size = New System.Drawing.Size(164, 35)
         Me.radioButton21.TabIndex = 20

@@ -206,7 +206,7 @@ Public Class frmsettings
         Dim i As Integer
         Dim y As String
         Dim val As String = ""
-        Dim tmp As String = "0"
+        Dim tmp As String = ""
         Dim count As Integer = 0
         Try
             reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
@@ -371,8 +371,7 @@ Public Class frmsettings
 
             End If
 
-            ' tmp starts as "0", so 2 decimal places builds "0.000" and the saved format is
-            ' "0.0000" or "0.0000E+00".
+            ' One zero a decimal place: 2 decimal places give "0.00" or "0.00E+00".
             For count = 1 To CInt(numdecplaces.Value)
                 tmp = tmp + "0"
             Next

@@ -27,6 +27,7 @@ Public Class ExternalProgramsTests
     <InlineData("ChemDesigner", "chemmaths1.exe", "15,")>
     <InlineData("Prosim", "chemmaths1.exe", "20,")>
     Public Sub EachProgramStartsWithTheArgumentsTheCodeBuilds(ByVal node As String, ByVal program As String, ByVal leading As String)
+        Dim indexInUse As String = strindex
         strindex = "0.00"
         Dim seen As List(Of String) = Choose(node)
         Dim started As Process = MainForm.DefInstance.Processapps
@@ -36,6 +37,7 @@ Public Class ExternalProgramsTests
             Assert.Equal(If(leading = "", "", leading & strindex), started.StartInfo.Arguments)
             Assert.False(started.WaitForExit(500))
         Finally
+            strindex = indexInUse
             If Not started.HasExited Then started.Kill()
         End Try
     End Sub

@@ -2,6 +2,18 @@ Imports System.Reflection
 Imports Microsoft.Win32
 
 Public Class UnitsTests
+    Implements IDisposable
+
+    ' Each test converts with results to four decimals; the number format in use is restored after.
+    Private ReadOnly formatInUse As String = strunit_set
+
+    Public Sub New()
+        strunit_set = "0.0000"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        strunit_set = formatInUse
+    End Sub
 
     ' Starts the program if no test has yet and opens the Units tab (never gated), converting
     ' forward with results to four decimals.
@@ -14,7 +26,6 @@ Public Class UnitsTests
                               form.tabmain.SelectedTab = form.tabmain.TabPages("Tabunits")
                           End Sub)
         form.checkBox1.Checked = False
-        strunit_set = "0.0000"
         Return form
     End Function
 
@@ -54,6 +65,11 @@ Public Class UnitsTests
     <InlineData(0, False, "1")>
     Public Sub NumberFormatSetInTheDialogIsUsedForTheNextResult(ByVal places As Integer, ByVal scientific As Boolean, ByVal expected As String)
         Dim form As MainForm = OnUnitsTab()
+        Dim indexInUse As String = strindex
+        Dim saved As Object
+        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(reg_key)
+            saved = key.GetValue("unitstr")
+        End Using
         Try
             ' The Settings button sits on the programs tab, behind the edition gate.
             program_val = 0
@@ -74,7 +90,10 @@ Public Class UnitsTests
             Assert.Equal(expected, Convert(form, "Area", "12", 7))
         Finally
             program_val = 2
-            strunit_set = "0.0000"
+            strindex = indexInUse
+            Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(reg_key, True)
+                If saved Is Nothing Then key.DeleteValue("unitstr", False) Else key.SetValue("unitstr", saved)
+            End Using
         End Try
     End Sub
 
