@@ -191,6 +191,7 @@ Public Class DataFilesTests
         Dim form As MainForm = Open("Tabinfocharts")
         Dim charts As TreeNode = form.treeView1.Nodes(0)
         Assert.Equal("Informational Charts", charts.Text)
+        Choose(charts.Nodes(0))
         Assert.True(form.impan.Visible)
         Dim first As Image = form.pb1.Image
         Assert.NotNull(first)
