@@ -10,11 +10,9 @@ Public Class DataFilesTests
         If reg_key Is Nothing Then StartTests.StartProgram()
         Dim form As MainForm = MainForm.DefInstance
         program_val = 2
-        Dialogs.Answering(Sub()
-                              form.Show()
-                              form.tabmain.SelectedTab = form.tabmain.TabPages(If(tab = "tabperiodic", "Tabinfocharts", "tabperiodic"))
-                              form.tabmain.SelectedTab = form.tabmain.TabPages(tab)
-                          End Sub)
+        form.Show()
+        Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages(If(tab = "tabperiodic", "Tabinfocharts", "tabperiodic")))
+        Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages(tab))
         Return form
     End Function
 
