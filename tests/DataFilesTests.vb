@@ -13,6 +13,7 @@ Public Class DataFilesTests
         form.Show()
         Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages(If(tab = "tabperiodic", "Tabinfocharts", "tabperiodic")))
         Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages(tab))
+        Application.DoEvents()
         Return form
     End Function
 
@@ -190,6 +191,8 @@ Public Class DataFilesTests
         Dim charts As TreeNode = form.treeView1.Nodes(0)
         Assert.Equal("Informational Charts", charts.Text)
         Choose(charts.Nodes(0))
+        Application.DoEvents()
+        Assert.Equal("Tabinfocharts", form.tabmain.SelectedTab.Name)
         Assert.True(form.impan.Visible)
         Dim first As Image = form.pb1.Image
         Assert.NotNull(first)
