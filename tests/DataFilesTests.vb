@@ -190,7 +190,7 @@ Public Class DataFilesTests
         Dim form As MainForm = Open("Tabinfocharts")
         Dim charts As TreeNode = form.treeView1.Nodes(0)
         Assert.Equal("Informational Charts", charts.Text)
-        Choose(charts.Nodes(0))
+        Choose(charts.Nodes(1))
         Application.DoEvents()
         Assert.Equal("Tabinfocharts", form.tabmain.SelectedTab.Name)
         Assert.True(form.impan.Visible)
