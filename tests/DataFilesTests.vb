@@ -190,6 +190,7 @@ Public Class DataFilesTests
         Dim form As MainForm = Open("Tabinfocharts")
         Dim charts As TreeNode = form.treeView1.Nodes(0)
         Assert.Equal("Informational Charts", charts.Text)
+        form.Show()
         Choose(charts.Nodes(1))
         Application.DoEvents()
         Assert.Equal("Tabinfocharts", form.tabmain.SelectedTab.Name)
