@@ -4,12 +4,10 @@ Public Module Dialogs
 
     Public Function Answering(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal onOpen As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
-        Dim opened As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 150}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       ' A window is answered one tick after it shows, once it has finished opening.
-                                       If f.Modal AndAlso f.Visible AndAlso Not opened.Add(f) Then
+                                       If f.Modal AndAlso f.Visible Then
                                            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                            seen.Add(If(field IsNot Nothing, CStr(field.GetValue(f)), f.Text))
                                            If onOpen IsNot Nothing AndAlso field Is Nothing Then onOpen(f)

@@ -11,6 +11,8 @@ cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/n
 # (the program's appSettings and binding redirects).
 cp "$out"/WindowsApplication4.Tests.dll.config "$out"/xunit.console.exe.config
 export MONO_IOMAP=all
+# A home of their own, so that no settings or file dialog history of an earlier run is read.
+export HOME=$(mktemp -d)
 # The tests' own machine registry, with the program's key as an installer leaves it.
 export MONO_REGISTRY_PATH=$(mktemp -d)
 mkdir -p "$MONO_REGISTRY_PATH/LocalMachine/software/norvarix software design/datapro"
