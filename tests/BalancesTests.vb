@@ -6,9 +6,11 @@ Public Class BalancesTests
 
     ' The results are shown in the program's default number format; another test may have set
     ' a different one, which is given back afterwards.
-    Private ReadOnly format As String = strunit_set
+    Private ReadOnly format As String
 
     Public Sub New()
+        If reg_key Is Nothing Then StartTests.StartProgram()
+        format = strunit_set
         strunit_set = "0.0000"
     End Sub
 

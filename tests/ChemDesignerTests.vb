@@ -11,6 +11,7 @@ Public Class ChemDesignerTests
     Private ReadOnly shown As New List(Of String)
 
     Public Sub New()
+        If reg_key Is Nothing Then StartTests.StartProgram()
         f = MainForm.DefInstance
         program_val = 3
         Dialogs.Answering(Sub()

@@ -11,9 +11,8 @@ Public Class GraphsTests
     Private Shared ReadOnly AppSettings As Global.WindowsApplication4.My.MySettings = Global.WindowsApplication4.My.MySettings.Default
 
     Public Sub New()
+        If reg_key Is Nothing Then StartTests.StartProgram()
         f = MainForm.DefInstance
-        ' A run of this class alone shows the window before Sub Main set the globals; its
-        ' start-up reports are answered.
         If Not f.Visible Then Dialogs.Answering(Sub() f.Show())
         f.tabmain.SelectedTab = f.TabPgraphs
         AppSettings.gphxvalues = True

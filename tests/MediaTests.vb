@@ -25,6 +25,7 @@ Public Class MediaTests
 
     ' Opens the media tab as the user does; the player's settings and file types are the defaults.
     Friend Shared Function OpenMedia() As MainForm
+        If reg_key Is Nothing Then StartTests.StartProgram()
         Dim form As MainForm = MainForm.DefInstance
         Dialogs.Answering(Sub() form.Show())
         bmediaplayer = True

@@ -11,6 +11,7 @@ Public Class ProsimTests
     Private ReadOnly g As DataGridView
 
     Public Sub New()
+        If reg_key Is Nothing Then StartTests.StartProgram()
         f = MainForm.DefInstance
         program_val = 3
         Dialogs.Answering(Sub()

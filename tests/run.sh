@@ -13,6 +13,8 @@ cp "$out"/WindowsApplication4.Tests.dll.config "$out"/xunit.console.exe.config
 export MONO_IOMAP=all
 # A home of their own, so that no settings or file dialog history of an earlier run is read.
 export HOME=$(mktemp -d)
+# And a temporary folder of their own: the file dialogs open in it, and a large one is slow to list.
+export TMPDIR=$(mktemp -d)
 # The tests' own machine registry, with the program's key as an installer leaves it.
 export MONO_REGISTRY_PATH=$(mktemp -d)
 mkdir -p "$MONO_REGISTRY_PATH/LocalMachine/software/norvarix software design/datapro"
