@@ -113,9 +113,13 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Try
-            Processapps.StartInfo.FileName = path
-            Processapps.StartInfo.Arguments = args
-            Processapps.StartInfo.UseShellExecute = Not path.ToLower.EndsWith(".exe")
+            If path.ToLower.EndsWith(".exe") Then
+                Processapps.StartInfo.FileName = path
+                Processapps.StartInfo.Arguments = args
+                Processapps.StartInfo.UseShellExecute = False
+            Else
+                set_shell_open(Processapps.StartInfo, path, args)
+            End If
             Processapps.Start()
         Catch ex As Exception
             programissue(ex.Message.ToString, "process_start")

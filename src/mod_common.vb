@@ -92,10 +92,27 @@ Module mod_common
     Public Sub launchie(ByVal url As String)
         ' Opens the address in the system's web browser.
         Try
-            System.Diagnostics.Process.Start(url)
+            Dim browser As New ProcessStartInfo
+            set_shell_open(browser, url, "")
+            System.Diagnostics.Process.Start(browser)
         Catch ex As Exception
             MsgBox("Couldn't open default web browser, directly open your web browser and visit:  " & url, MsgBoxStyle.Information)
         End Try
+    End Sub
+
+    Public Sub set_shell_open(ByVal info As ProcessStartInfo, ByVal target As String, ByVal args As String)
+        ' Opens a document or an address with the system's handler. Mono's own shell execute runs a
+        ' document as a program and opens no address: there the desktop's opener (xdg-open) takes it.
+        info.FileName = target
+        info.Arguments = args
+        info.UseShellExecute = True
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' An address without its scheme, which Windows' shell takes as a web address.
+            If target.StartsWith("www.") Then target = "http://" & target
+            info.FileName = "xdg-open"
+            info.Arguments = """" & target.Replace("\", "/") & """"
+            info.UseShellExecute = False
+        End If
     End Sub
 
     Public Sub ascii_check()

@@ -41,4 +41,31 @@ Public Module Dialogs
         button.PerformClick()
     End Sub
 
+    ' Waits for the program that the system's opener started on that document or address, and ends
+    ' both, the opener first, so that it tries no other program. Returns whether one started.
+    Public Function Opened(ByVal target As String) As Boolean
+        Dim until As Date = Now.AddSeconds(20)
+        Do While Now < until
+            Dim openers As New List(Of Integer), viewers As New List(Of Integer)
+            For Each folder As String In IO.Directory.GetDirectories("/proc")
+                Try
+                    Dim line As String = IO.File.ReadAllText(folder & "/cmdline").Replace(ChrW(0), " ")
+                    Dim id As Integer = CInt(IO.Path.GetFileName(folder))
+                    If line.Contains(target) Then If line.Contains("xdg-open") Then openers.Add(id) Else viewers.Add(id)
+                Catch ex As Exception
+                End Try
+            Next
+            If viewers.Count > 0 Then
+                For Each id As Integer In openers.Concat(viewers)
+                    Try
+                        Process.GetProcessById(id).Kill()
+                    Catch ex As Exception
+                    End Try
+                Next
+                Return True
+            End If
+            Threading.Thread.Sleep(200)
+        Loop
+        Return False
+    End Function
 End Module

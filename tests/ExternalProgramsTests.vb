@@ -45,12 +45,8 @@ Public Class ExternalProgramsTests
     <Fact>
     Public Sub SpreadsheetOpensWithTheSystemsHandler()
         Dim seen As List(Of String) = Choose("Spreadsheets")
-        Dim form As MainForm = MainForm.DefInstance
-        Dim workbook As String = form.Processapps.StartInfo.FileName.Replace("\", "/")
-        Assert.True(File.Exists(workbook))
-        Assert.Equal(Path.Combine(Application.StartupPath, "spreadsheets", "HeatTransfer.xls"), Path.GetFullPath(workbook))
-        Assert.True(form.Processapps.StartInfo.UseShellExecute)
-        Assert.DoesNotContain(seen, Function(m) m.Contains("can not be found"))
+        Assert.Empty(seen)
+        Assert.True(Dialogs.Opened(Path.Combine(Application.StartupPath, "spreadsheets", "HeatTransfer.xls")))
     End Sub
 
     <Fact>

@@ -43,10 +43,17 @@ Public Class FrameTests
     End Sub
 
     <Fact>
-    Public Sub DiskHelpReportsAMissingHelpFile()
+    Public Sub DiskHelpOpensTheHelpFileInItsViewer()
         Dim seen As List(Of String) = Dialogs.Answering(Sub() MainForm.DefInstance.ToolStripMenuItem11.PerformClick())
-        Assert.Equal(2, seen.Count)
-        Assert.Contains("chwch.chm can not be found", seen(1))
+        Assert.Equal(1, seen.Count)
+        Assert.True(Dialogs.Opened(IO.Path.Combine(Application.StartupPath, "help", "chwch.chm")))
+    End Sub
+
+    <Fact>
+    Public Sub OnlineHelpOpensInTheWebBrowser()
+        Dim seen As List(Of String) = Dialogs.Answering(Sub() MainForm.DefInstance.ToolStripMenuItem12.PerformClick())
+        Assert.Empty(seen)
+        Assert.True(Dialogs.Opened("http://www.vendor.example/helponline.aspx"))
     End Sub
 
     <Fact>
