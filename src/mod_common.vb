@@ -101,7 +101,7 @@ Module mod_common
     End Sub
 
     Public Sub set_shell_open(ByVal info As ProcessStartInfo, ByVal target As String, ByVal args As String)
-        ' Opens a document or an address with the system's handler. Mono's own shell execute runs a
+        ' Sets info to open a document or an address with the system's handler. Mono's shell execute runs a
         ' document as a program and opens no address: there the desktop's opener (xdg-open) takes it.
         info.FileName = target
         info.Arguments = args
