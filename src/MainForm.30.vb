@@ -539,15 +539,7 @@ Partial Public Class MainForm
 
             Splitprosim.Panel2.Controls.Add(lblnew)
             'add dragdrop, mousedoubleclick, move and paint handlers
-            AddHandler lblnew.MouseDoubleClick, AddressOf Modlabel.showdatacrltlb
-            AddHandler lblnew.MouseDown, AddressOf Modlabel.PictureBox1lb_MouseDown
-            AddHandler lblnew.DragEnter, AddressOf Modlabel.PictureBox2lb_DragEnter
-            AddHandler lblnew.DragDrop, AddressOf Modlabel.PictureBox2lb_DragDrop
-            AddHandler lblnew.MouseMove, AddressOf Modlabel.PictureBox1lb_MouseMove
-            AddHandler lblnew.MouseUp, AddressOf Modlabel.PictureBox1lb_MouseUp
-            AddHandler lblnew.Paint, AddressOf Modlabel.Piccontrollb_Paint
-            AddHandler lblnew.MouseLeave, AddressOf Modlabel.PicBoxlb_MouseLeave
-            AddHandler lblnew.MouseClick, AddressOf Modlabel.PicBoxlb_MouseClick
+            Modlabel.addlabelhandlers(lblnew)
     
             lblnew.AllowDrop = True
 

@@ -80,15 +80,7 @@ Partial Public Class MainForm
             lblnew.AllowDrop = True
             tabchemdesigner.Controls.Add(lblnew)
             lblnew.BringToFront()
-            AddHandler lblnew.MouseDoubleClick, AddressOf Modlabel.showdatacrltlb
-            AddHandler lblnew.MouseDown, AddressOf Modlabel.PictureBox1lb_MouseDown
-            AddHandler lblnew.DragEnter, AddressOf Modlabel.PictureBox2lb_DragEnter
-            AddHandler lblnew.DragDrop, AddressOf Modlabel.PictureBox2lb_DragDrop
-            AddHandler lblnew.MouseMove, AddressOf Modlabel.PictureBox1lb_MouseMove
-            AddHandler lblnew.MouseUp, AddressOf Modlabel.PictureBox1lb_MouseUp
-            AddHandler lblnew.Paint, AddressOf Modlabel.Piccontrollb_Paint
-            AddHandler lblnew.MouseLeave, AddressOf Modlabel.PicBoxlb_MouseLeave
-            AddHandler lblnew.MouseClick, AddressOf Modlabel.PicBoxlb_MouseClick
+            Modlabel.addlabelhandlers(lblnew)
             arrlabelchemdesitems.Add(lblnew.Name)
         Catch ex As Exception
             programissue(ex.Message.ToString, "createchemdeslabel")

@@ -65,4 +65,17 @@ Module Modlabel
         sender.Text = ""
         seditctlrname = sender.Name
     End Sub
+
+    Public Sub addlabelhandlers(ByVal lblnew As Label)
+        ' The drag-drop, double-click, move and paint handlers of a PROSIM or designer label.
+        AddHandler lblnew.MouseDoubleClick, AddressOf Modlabel.showdatacrltlb
+        AddHandler lblnew.MouseDown, AddressOf Modlabel.PictureBox1lb_MouseDown
+        AddHandler lblnew.DragEnter, AddressOf Modlabel.PictureBox2lb_DragEnter
+        AddHandler lblnew.DragDrop, AddressOf Modlabel.PictureBox2lb_DragDrop
+        AddHandler lblnew.MouseMove, AddressOf Modlabel.PictureBox1lb_MouseMove
+        AddHandler lblnew.MouseUp, AddressOf Modlabel.PictureBox1lb_MouseUp
+        AddHandler lblnew.Paint, AddressOf Modlabel.Piccontrollb_Paint
+        AddHandler lblnew.MouseLeave, AddressOf Modlabel.PicBoxlb_MouseLeave
+        AddHandler lblnew.MouseClick, AddressOf Modlabel.PicBoxlb_MouseClick
+    End Sub
 End Module
