@@ -73,8 +73,8 @@ Partial Public Class MainForm
             ' Moles of the product come from its mass, molecular weight and purity. The required
             ' reactant amounts are then scaled back from it.
             _Label9_3.Text = Format(ch3m.Text / (1 * ch3mw.Text) * (ccon.Text / 100), strunit_set)
-            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text * 1 * cmol.Text) / (bcon.Text / 100), strunit_set)
-            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text * 1 * cmol.Text) / (acon.Text / 100), strunit_set)
+            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text / (1 * cmol.Text)) / (bcon.Text / 100), strunit_set)
+            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text / (1 * cmol.Text)) / (acon.Text / 100), strunit_set)
         End If
 
         If amass = True Then

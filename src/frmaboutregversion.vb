@@ -10,7 +10,7 @@ Public NotInheritable Class frmaboutregversion
     ''' </summary>
     Private Sub rtxt_instr_TextLink(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles rtxt_instr.LinkClicked
         Try
-            System.Diagnostics.Process.Start(e.LinkText)
+            launchie(e.LinkText)
         Catch ex As Exception
             ' If the shell cannot open the link, the address is shown for manual entry.
             MsgBox("Couldn't open default web browser, directly open your web browser and visit:  " & e.LinkText, MsgBoxStyle.Information)

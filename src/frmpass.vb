@@ -31,7 +31,7 @@ Friend Class frmpass
     Public Shared Property DefInstance() As frmpass
         Get
             ' A disposed default instance is replaced, so the form can be shown again after it has
-            ' been closed with Dispose.
+            ' been disposed.
             If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
                 ' The flag tells the constructor to store the new form as the default instance
                 ' before InitializeComponent runs.
@@ -77,9 +77,8 @@ Friend Class frmpass
                     End Try
                     MainForm.DefInstance.Text = program_name + "V " + reg_version + " - Registered"
                     MsgBox("Registration Successful")
-                    ' Disposing closes the dialog, and the next DefInstance access builds a fresh
-                    ' one.
-                    Me.Dispose()
+                    ' Closing ends the modal dialog and gives the main window back.
+                    Me.Close()
                 Else
                     MsgBox("Registration Number failed. Contact www.vendor.example")
                     ' On a wrong number the field is cleared and refocused so the user can retry
@@ -108,7 +107,7 @@ Friend Class frmpass
                     End Try
                     MainForm.DefInstance.Text = program_name + "V " + reg_version + " - Registered"
                     MsgBox("Registration Successful")
-                    Me.Dispose()
+                    Me.Close()
                 Else
                     MsgBox("Registration Number failed. Contact www.vendor.example")
                     txtpass.Clear()
@@ -134,7 +133,7 @@ Friend Class frmpass
                     End Try
                     MainForm.DefInstance.Text = program_name + "V " + reg_version + " - Registered"
                     MsgBox("Registration Successful")
-                    Me.Dispose()
+                    Me.Close()
                 Else
                     MsgBox("Registration Number failed. Contact www.vendor.example")
                     txtpass.Clear()
@@ -159,7 +158,7 @@ Friend Class frmpass
                     End Try
                     MainForm.DefInstance.Text = program_name + "V " + reg_version + " - Registered"
                     MsgBox("Registration Successful")
-                    Me.Dispose()
+                    Me.Close()
                 Else
                     MsgBox("Registration Number failed. Contact www.vendor.example")
                     txtpass.Clear()
@@ -171,7 +170,7 @@ Friend Class frmpass
 
     Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
         ' Closes the dialog without writing any registry values.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub frmpass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -206,6 +206,21 @@ Public Class BalancesTests
     End Sub
 
     <Fact>
+    Public Sub LimitingReagentWithAReagentUnknownScalesTheRequiredAmountsFromTheProduct()
+        ' 2 H2 + O2 -> 2 H2O: 36.03 g of water is 2 mol, which needs 2 mol H2 and 1 mol O2.
+        Dim form As MainForm = OpenBalance("Limiting Reagent")
+        form.amol.Text = "2" : form.bmol.Text = "1" : form.cmol.Text = "2"
+        form.ch1m.Text = "?" : form.ch2m.Text = "32" : form.ch3m.Text = "36.03"
+        form.ch1mw.Text = "2.016" : form.ch2mw.Text = "32" : form.ch3mw.Text = "18.015"
+        form.acon.Text = "100" : form.bcon.Text = "100" : form.ccon.Text = "100"
+        Assert.Empty(Click(form.calch))
+        Assert.Equal(2, Number(form._Label9_3.Text), 3)
+        Assert.Equal(2, Number(form._Label7_2.Text), 3)
+        Assert.Equal(1, Number(form._Label8_5.Text), 3)
+        form.ch1m.Text = "10"
+    End Sub
+
+    <Fact>
     Public Sub LimitingReagentWithTheProductAndAReagentUnknownIsRefused()
         Dim form As MainForm = OpenBalance("Limiting Reagent")
         form.ch1m.Text = "?"

@@ -269,18 +269,38 @@ Public Class GraphsTests
         Assert.Equal({5.0, 9.5, 4}, Ys("Flow"))
     End Sub
 
+    ' The print jobs the printer has been sent, done or waiting.
+    Private Shared Function PrintJobs() As Integer
+        Using p As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim jobs As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return jobs.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        End Using
+    End Function
+
+    ' Preview, print, preview, print in one run: each preview draws the chart on its pages, and each
+    ' print draws it for the printer and sends a job.
     <Fact>
-    Public Sub PrintPreviewShowsTheChartsPrintDocument()
+    Public Sub PreviewAndPrintEachDoWhatTheySay()
         EnterAndPlot(Plant)
-        Dim previewed As Object = Nothing
-        Dim look As Action(Of Form) = Sub(w)
-                                          If TypeOf w Is PrintPreviewDialog Then previewed = CType(w, PrintPreviewDialog).Document
-                                      End Sub
-        ' Without a printer the preview window reports it while it is being closed, so a second
-        ' answerer runs beside the first.
-        Dim seen As List(Of String) = Dialogs.Answering(Sub() Dialogs.Answering(Sub() f.ToolStripButton1graphprintpreview.PerformClick(), DialogResult.OK, look), DialogResult.OK, look)
-        Assert.Same(f.PChart1.Printing.PrintDocument, previewed)
-        Assert.DoesNotContain(seen, Function(t) t.StartsWith("An error has occurred"))
+        Dim doc As Drawing.Printing.PrintDocument = f.PChart1.Printing.PrintDocument
+        Dim drawn As New List(Of Boolean)
+        Dim page As Drawing.Printing.PrintPageEventHandler = Sub(s, e) drawn.Add(doc.PrintController.IsPreview)
+        AddHandler doc.PrintPage, page
+        Try
+            For Each preview As Boolean In {True, False, True, False}
+                drawn.Clear()
+                Dim jobs As Integer = PrintJobs()
+                Dim button As ToolStripButton = If(preview, f.ToolStripButton1graphprintpreview, f.ToolStripButton2printgraph)
+                ' A second answerer runs beside the first: a window may report while it is being closed.
+                Dim seen As List(Of String) = Dialogs.Answering(Sub() Dialogs.Answering(Sub() button.PerformClick()))
+                Assert.DoesNotContain(seen, Function(t) t.StartsWith("An error has occurred"))
+                Assert.Equal({preview}, drawn.ToArray())
+                Assert.Equal(If(preview, jobs, jobs + 1), PrintJobs())
+            Next
+        Finally
+            RemoveHandler doc.PrintPage, page
+        End Try
     End Sub
 
     ' An empty or text cell: without x values it becomes an empty point; with x values it is

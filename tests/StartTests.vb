@@ -28,6 +28,7 @@ Public Class StartTests
         Assert.DoesNotContain(seen, Function(t) t.StartsWith("An error has occurred"))
     End Sub
 
+    ' About > Unlock: a wrong code is refused, and Cancel gives the main window back.
     <Fact>
     Public Sub WrongUnlockCodeIsRefusedAndNothingIsRegistered()
         StartProgram()
@@ -37,6 +38,11 @@ Public Class StartTests
         Dim seen As List(Of String) = Dialogs.Answering(Sub() pass.btnpass.PerformClick())
         pass.Close()
         Assert.Equal({"Registration Number failed. Contact www.vendor.example"}, seen.ToArray())
+        Dim main As MainForm = MainForm.DefInstance
+        If Not main.Visible Then Dialogs.Answering(Sub() main.Show())
+        Dialogs.Answering(Sub() main.ToolStripMenuItem20.PerformClick(), DialogResult.OK, Sub(w) CType(w, frmpass).btncancel.PerformClick())
+        Assert.False(frmpass.DefInstance.Visible)
+        Assert.True(main.Enabled)
         Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(ProgramKey)
             Assert.Null(key.GetValue("cstart"))
             Assert.Null(key.GetValue("regnum"))

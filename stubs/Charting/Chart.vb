@@ -319,7 +319,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
     End Class
 
-    ' Prints the chart through a PrintDocument, scaled to the page margins.
+    ' Prints the chart through a PrintDocument, scaled to the page margins. Each print or preview
+    ' starts from the printer's own controller: Mono's print and preview dialogs leave theirs on the
+    ' document.
     Public Class PrintingManager
         Public ReadOnly Property PrintDocument As New PrintDocument
 
@@ -328,6 +330,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Public Sub Print(showPrintDialog As Boolean)
+            PrintDocument.PrintController = New StandardPrintController
             If showPrintDialog Then
                 Using d As New PrintDialog With {.Document = PrintDocument}
                     If d.ShowDialog() <> DialogResult.OK Then Return
@@ -337,6 +340,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Public Sub PrintPreview()
+            PrintDocument.PrintController = New StandardPrintController
             Using d As New PrintPreviewDialog With {.Document = PrintDocument}
                 d.ShowDialog()
             End Using
