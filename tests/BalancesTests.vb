@@ -185,18 +185,24 @@ Public Class BalancesTests
         Assert.Equal({"This Solution is not calculated for, at least two Percentages must be known"}, Click(form.dresults).ToArray())
     End Sub
 
+    ' 2 H2 + O2 -> 2 H2O on the Limiting Reagent balance: masses in g ("?" for the unknown), all pure.
+    Private Shared Function WaterReaction(ByVal h2 As String, ByVal o2 As String, ByVal water As String) As MainForm
+        Dim form As MainForm = OpenBalance("Limiting Reagent")
+        form.amol.Text = "2" : form.bmol.Text = "1" : form.cmol.Text = "2"
+        form.ch1.Text = "H2" : form.ch2.Text = "O2" : form.ch3.Text = "H2O"
+        form.ch1m.Text = h2 : form.ch2m.Text = o2 : form.ch3m.Text = water
+        form.ch1mw.Text = "2.016" : form.ch2mw.Text = "32" : form.ch3mw.Text = "18.015"
+        form.acon.Text = "100" : form.bcon.Text = "100" : form.ccon.Text = "100"
+        Return form
+    End Function
+
     <Theory>
     <InlineData("10", "100", 0, 0.6448, 4.9603)>
     <InlineData("10", "10", 4.3353, 0, 0.625)>
     Public Sub LimitingReagentLeavesTheExcessOfTheOther(ByVal h2 As String, ByVal o2 As String, ByVal h2left As Double, ByVal o2left As Double, ByVal water As Double)
-        ' 2 H2 + O2 -> 2 H2O, masses in g: the reagent used up has nothing left.
-        Dim form As MainForm = OpenBalance("Limiting Reagent")
+        ' The reagent used up has nothing left.
+        Dim form As MainForm = WaterReaction(h2, o2, "?")
         Assert.True(form.Frame9.Visible)
-        form.amol.Text = "2" : form.bmol.Text = "1" : form.cmol.Text = "2"
-        form.ch1.Text = "H2" : form.ch2.Text = "O2" : form.ch3.Text = "H2O"
-        form.ch1m.Text = h2 : form.ch2m.Text = o2 : form.ch3m.Text = "?"
-        form.ch1mw.Text = "2.016" : form.ch2mw.Text = "32" : form.ch3mw.Text = "18.015"
-        form.acon.Text = "100" : form.bcon.Text = "100" : form.ccon.Text = "100"
         Assert.Empty(Click(form.calch))
         Assert.Equal("Mole Given", form.Label71.Text)
         Assert.Equal("H2", form._Label7_5.Text)
@@ -207,12 +213,8 @@ Public Class BalancesTests
 
     <Fact>
     Public Sub LimitingReagentWithAReagentUnknownScalesTheRequiredAmountsFromTheProduct()
-        ' 2 H2 + O2 -> 2 H2O: 36.03 g of water is 2 mol, which needs 2 mol H2 and 1 mol O2.
-        Dim form As MainForm = OpenBalance("Limiting Reagent")
-        form.amol.Text = "2" : form.bmol.Text = "1" : form.cmol.Text = "2"
-        form.ch1m.Text = "?" : form.ch2m.Text = "32" : form.ch3m.Text = "36.03"
-        form.ch1mw.Text = "2.016" : form.ch2mw.Text = "32" : form.ch3mw.Text = "18.015"
-        form.acon.Text = "100" : form.bcon.Text = "100" : form.ccon.Text = "100"
+        ' 36.03 g of water is 2 mol, which needs 2 mol H2 and 1 mol O2.
+        Dim form As MainForm = WaterReaction("?", "32", "36.03")
         Assert.Empty(Click(form.calch))
         Assert.Equal(2, Number(form._Label9_3.Text), 3)
         Assert.Equal(2, Number(form._Label7_2.Text), 3)
