@@ -65,23 +65,11 @@ Public Class frmsplash
 
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Try
-            launchie("http://www.evrerel.example/")
-        Catch ex As Exception
-            ' The message repeats the address so the user can type it in; keep it the same as the
-            ' one above.
-            MsgBox("Couldn't open default web browser, directly open your web browser and visit http://www.evrerel.example/ ", MsgBoxStyle.Information)
-        End Try
+        launchie("http://www.evrerel.example/")
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Try
-            launchie("http://www.evrerel.example/purpage.aspx")
-        Catch ex As Exception
-            MsgBox("Couldn't open default web browser, directly open your web browser and visit http://www.evrerel.example/purpage.aspx ", MsgBoxStyle.Information)
-
-
-        End Try
+        launchie("http://www.evrerel.example/purpage.aspx")
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbcopyright.Click
