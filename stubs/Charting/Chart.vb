@@ -319,14 +319,23 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
     End Class
 
-    ' Prints the chart through a PrintDocument, scaled to the page margins. Each print or preview
+    ' Prints the chart through a PrintDocument, as a picture the size of the page margins (Mono's
+    ' printer surface places text at other coordinates than lines). Each print or preview
     ' starts from the printer's own controller: Mono's print and preview dialogs leave theirs on the
     ' document.
     Public Class PrintingManager
         Public ReadOnly Property PrintDocument As New PrintDocument
 
         Friend Sub New(chart As Chart)
-            AddHandler PrintDocument.PrintPage, Sub(s, e) chart.Render(e.Graphics, e.MarginBounds, False)
+            AddHandler PrintDocument.PrintPage,
+                Sub(s, e)
+                    Using bm As New Bitmap(e.MarginBounds.Width, e.MarginBounds.Height)
+                        Using g = Graphics.FromImage(bm)
+                            chart.Render(g, New Rectangle(Point.Empty, bm.Size), False)
+                        End Using
+                        e.Graphics.DrawImage(bm, e.MarginBounds)
+                    End Using
+                End Sub
         End Sub
 
         Public Sub Print(showPrintDialog As Boolean)
