@@ -329,10 +329,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Friend Sub New(chart As Chart)
             AddHandler PrintDocument.PrintPage,
                 Sub(s, e)
-                    Using bm As New Bitmap(e.MarginBounds.Width, e.MarginBounds.Height)
-                        Using g = Graphics.FromImage(bm)
-                            chart.Render(g, New Rectangle(Point.Empty, bm.Size), False)
-                        End Using
+                    Using bm = chart.ToBitmap(e.MarginBounds.Size)
                         e.Graphics.DrawImage(bm, e.MarginBounds)
                     End Using
                 End Sub
@@ -493,9 +490,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Private Function ToBitmap() As Bitmap
-            Dim bmp As New Bitmap(If(Width > 0, Width, 800), If(Height > 0, Height, 600))
+            Return ToBitmap(New Size(If(Width > 0, Width, 800), If(Height > 0, Height, 600)))
+        End Function
+
+        Friend Function ToBitmap(size As Size) As Bitmap
+            Dim bmp As New Bitmap(size.Width, size.Height)
             Using g = Graphics.FromImage(bmp)
-                Render(g, New Rectangle(0, 0, bmp.Width, bmp.Height), False)
+                Render(g, New Rectangle(Point.Empty, size), False)
             End Using
             Return bmp
         End Function
