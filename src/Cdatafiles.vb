@@ -116,6 +116,7 @@ Module Cdatafiles
                     End While
                 End If
 
+                sr.Close()
                 sr1.Close()
 
             End With
