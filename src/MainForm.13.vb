@@ -22,7 +22,8 @@ Partial Public Class MainForm
     Private Sub btn_chem_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_8.Click
 
         ' Node text is compared upper-cased, so each Case label must be written in capitals. Any
-        ' other node text does nothing.
+        ' other node text does nothing, and so does having no node selected.
+        If Me.treeView1.SelectedNode Is Nothing Then Exit Sub
         Select Case Me.treeView1.SelectedNode.Text.ToUpper
 
             Case "CRITICAL CONSTANTS PROPERTIES"
@@ -111,10 +112,10 @@ Partial Public Class MainForm
 
         Try
 
-            ' The key is opened writable under LocalMachine and created when absent. Any failure
+            ' The key is opened read-only under LocalMachine and created when absent. Any failure
             ' here or later jumps to the Catch, which skips the remaining settings, the layout and
             ' the player check.
-            regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
+            regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, False)
             If IsNothing(regKey) Then
                 regKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(reg_key)
             End If
@@ -232,6 +233,8 @@ Partial Public Class MainForm
 
         Catch ex As Exception
             programissue(ex.Message.ToString, "mainform_load")
+        Finally
+            If regKey IsNot Nothing Then regKey.Close()
         End Try
 
     End Sub
@@ -261,6 +264,7 @@ Partial Public Class MainForm
         Dim myPen As New Pen(Color.Red, 3)
         Dim g As Graphics
         g = e.Graphics
+        myPen.Dispose()
     End Sub
     Private Sub en_okay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Val returns 0 for empty or non-numeric text, so such input fails this check and shows
