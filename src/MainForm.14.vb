@@ -193,11 +193,12 @@ Partial Public Class MainForm
 
                 End Select
             End If
-' Any exception while setting up a tab is swallowed with no message, so a half-built side tree can
-' be left on screen.
+' Any exception while setting up a tab is reported through programissue, though a half-built side
+' tree can still be left on screen.
 exitpro:
 
         Catch ex As Exception
+            Call programissue(ex.Message.ToString, "tabmain_SelectedIndexChanged")
         End Try
 
 
@@ -235,11 +236,12 @@ exitpro:
             End If
         End Try
     End Sub
+    ' One ToolTip serves every element, so repeated lookups add no new components.
+    Private ToolTipList As New ToolTip
     Public Sub getperiodic_data(ByVal ioption As Integer, ByVal selementname As String, Optional ByVal sender As System.Object = Nothing)
         Dim sLine As String = ""
         Dim t_arr() As String = Nothing
 
-        Dim ToolTipList As ToolTip = New ToolTip()
         Dim displaymessage As String = ""
         Dim aretuned As Integer = 0
         Dim astored As Integer = 0
@@ -300,8 +302,8 @@ exitpro:
                                 displaymessage += "Thermal Conductivity (W/(m K)) : " & t_arr(25) & ControlChars.NewLine
 
 
-                                ' A new ToolTip is built on every call and attached to the first
-                                ' control that rtncontrols returns.
+                                ' The form's one ToolTip takes this element's title and text, on
+                                ' the first control that rtncontrols returns.
                                 With ToolTipList
                                     .ShowAlways = True
                                     .ToolTipTitle = "Item Name : " & t_arr(5).ToString.ToUpper
@@ -320,6 +322,7 @@ exitpro:
 exitpro:
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Call programissue(ex.Message.ToString, "getperiodic_data")
         End Try
     End Sub
@@ -329,12 +332,12 @@ exitpro:
             next_comp.Enabled = True
             ' h_count is the number of heat-change entries still to come. h_change counts it down
             ' to 0 before hsolution runs.
-            h_count = Me.pchange.Text
-            ' ReDim uses the raw text, not Val, so these boxes must hold whole numbers. For 3 feed
+            h_count = Val(Me.pchange.Text)
+            ' ReDim uses Val of the text, so these boxes should hold whole numbers. For 3 feed
             ' streams feed becomes (0..1, 0..3), so stream indexes 1 to 3 can be used.
-            ReDim feed(1, Me.fstreams.Text)
-            ReDim prod(1, Me.pstreams.Text)
-            ReDim heat(1, Me.pchange.Text)
+            ReDim feed(1, Val(Me.fstreams.Text))
+            ReDim prod(1, Val(Me.pstreams.Text))
+            ReDim heat(1, Val(Me.pchange.Text))
             Me.n_num_lab.Enabled = True
             Me.Label21.Enabled = True
             Me._Label10_1.Enabled = True
