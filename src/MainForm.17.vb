@@ -175,9 +175,9 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ncomp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ncomp.TextChanged
-        ' Empty text resets comp_count to 0. Any other text must parse as a number, because CDbl
-        ' raises InvalidCastException on input such as "2a" and there is no handler here.
-        If ncomp.Text <> "" And Not IsNothing(ncomp.Text) Then
+        ' Empty text, or text that is not numeric such as "2a" or a lone minus sign, resets
+        ' comp_count to 0.
+        If ncomp.Text <> "" And Not IsNothing(ncomp.Text) And IsNumeric(ncomp.Text) Then
             comp_count = CDbl(ncomp.Text)
         Else
             comp_count = 0
@@ -744,13 +744,16 @@ Partial Public Class MainForm
                             Next foundfile
                             dirs = System.IO.Directory.GetDirectories(filestring(sel))
                             For Each dirss In dirs
-                                files = System.IO.Directory.GetFiles(dirss)
-                                For Each foundfile In files
-                                    ltemp1 = checkext(foundfile)
-                                    If CBool(ltemp1(0)) Then
-                                        nTarget.Nodes.Add(foundfile, foundfile)
-                                    End If
-                                Next foundfile
+                                Try
+                                    files = System.IO.Directory.GetFiles(dirss)
+                                    For Each foundfile In files
+                                        ltemp1 = checkext(foundfile)
+                                        If CBool(ltemp1(0)) Then
+                                            nTarget.Nodes.Add(foundfile, foundfile)
+                                        End If
+                                    Next foundfile
+                                Catch ex As UnauthorizedAccessException
+                                End Try
                             Next dirss
                         Catch ex As UnauthorizedAccessException
                         End Try
