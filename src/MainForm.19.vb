@@ -506,7 +506,6 @@ Partial Public Class MainForm
 
             Try
 
-                Dim AxWMPLib1 As New AxWMPLib.AxWindowsMediaPlayer
                 Dim objdrive As IWMPCdrom
 
                 ' Return the cdrom letter only, to choose the right drive
@@ -547,9 +546,8 @@ Partial Public Class MainForm
                             lvi_index_number = "99"
                         End If
 
-                        ' If either number is not numeric, CInt throws and the whole loop ends in
-                        ' the Catch with no rip started.
-                        If lvi.Text = cdlist.Item(li).name Or CInt(lvi_index_number) = CInt(cd_array_number) Then
+                        ' If either number is not numeric, the row can only match by name.
+                        If lvi.Text = cdlist.Item(li).name OrElse tracknumbersmatch(lvi_index_number, cd_array_number) Then
                             If lvi.Checked Then
 
                                 cdlist.Item(li).setItemInfo("SelectedForRip", "True")
@@ -589,6 +587,11 @@ Partial Public Class MainForm
         End With
 
     End Sub
+
+    Private Function tracknumbersmatch(ByVal snum1 As String, ByVal snum2 As String) As Boolean
+        Dim inum1, inum2 As Integer
+        Return Integer.TryParse(snum1, inum1) AndAlso Integer.TryParse(snum2, inum2) AndAlso inum1 = inum2
+    End Function
 
     ' Method to handle the timer event. 
     Private Sub timeripping_Tick(ByVal sender As System.Object,
