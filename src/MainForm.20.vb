@@ -154,9 +154,11 @@ Partial Public Class MainForm
                             extension = pathname.Substring(dotposi + 1, pathname.Length - (dotposi + 1))
 
                             arrayext = checkext(pathname)
-                            childnode = e.Node.Nodes.Add(commonpath, pathname)
-                            childnode.ImageIndex = 31
-                            childnode.Expand()
+                            If e.Node.Nodes.Find(commonpath, False).Length = 0 Then
+                                childnode = e.Node.Nodes.Add(commonpath, pathname)
+                                childnode.ImageIndex = 31
+                                childnode.Expand()
+                            End If
                         Next
                         sender.selectednode.expand()
                     Catch ex As UnauthorizedAccessException
@@ -252,8 +254,10 @@ Partial Public Class MainForm
                                 commonpath = currentfile
                             End If
 
-                            childnode = e.Node.Nodes.Add(commonpath, pathname)
-                            childnode.ImageIndex = 31
+                            If e.Node.Nodes.Find(commonpath, False).Length = 0 Then
+                                childnode = e.Node.Nodes.Add(commonpath, pathname)
+                                childnode.ImageIndex = 31
+                            End If
                         Next
                     Catch ex As UnauthorizedAccessException
                     End Try
@@ -506,7 +510,7 @@ Partial Public Class MainForm
                             arrayext = checkext(pathname)
                             ' A file is listed only when the first element returned by checkext is
                             ' true. Other files in the folder get no node.
-                            If arrayext(0) Then
+                            If arrayext(0) AndAlso e.Node.Nodes.Find(commonpath, False).Length = 0 Then
                                 childnode = e.Node.Nodes.Add(commonpath, pathname)
                                 childnode.Tag = childnode.Checked
                                 childnode.ImageIndex = 1
@@ -628,7 +632,7 @@ Partial Public Class MainForm
                             ' The extension must equal an entry of arrextensions exactly. Exit For
                             ' stops at the first match, so each file is added once.
                             For z = 0 To arrextensions.Length - 1
-                                If extension = arrextensions(z) Then
+                                If extension = arrextensions(z) AndAlso e.Node.Nodes.Find(commonpath, False).Length = 0 Then
 
                                     childnode = e.Node.Nodes.Add(commonpath, pathname)
                                     childnode.Tag = childnode.Checked
