@@ -55,9 +55,8 @@ Partial Public Class MainForm
             If Not IsNothing(snode) Then
                 If snode.Nodes.Count > 0 Then
                     For Each stn As TreeNode In snode.Nodes
-                        ' With RelativeOrAbsolute, plain text is accepted as a relative URI,
-                        ' so most node texts pass this test.
-                        If Uri.TryCreate(stn.Text, UriKind.RelativeOrAbsolute, suri) Then
+                        ' Only absolute URIs pass this test, so plain text is rejected.
+                        If Uri.TryCreate(stn.Text, UriKind.Absolute, suri) Then
                             ' Each child node gets a numbered file, so "News" with three
                             ' children gives News_0.url, News_1.url and News_2.url in the
                             ' Favorites folder.
@@ -74,7 +73,7 @@ Partial Public Class MainForm
                         End If
                     Next
                 Else
-                    If Uri.TryCreate(snode.Text, UriKind.RelativeOrAbsolute, suri) Then
+                    If Uri.TryCreate(snode.Text, UriKind.Absolute, suri) Then
                         spath = Path.Combine(favouritesfolder(), sdisplayname & ".url")
                         WritePrivateProfileString("InternetShortcut", "URL", suri.ToString(), spath)
                     Else
@@ -158,9 +157,10 @@ Partial Public Class MainForm
                         ' empty selection also does nothing.
                         If iplaynow = 1 Then
                             If streamss.Count > 1 Then
-                                ' drecks still holds the checkext result of the last file in
-                                ' the dialog list, so the index-2 flag comes from that file.
+                                ' drecks is set to the checkext result of the first queued
+                                ' file, so the index-2 flag comes from that file.
                                 ' And evaluates both sides, so TryCreate always runs.
+                                drecks = checkext(CStr(streamss(0)))
                                 If Uri.TryCreate(CStr(streamss(0)), UriKind.RelativeOrAbsolute, siduri) And drecks(2) Then
                                     treenetwork.Nodes.Add(siduri.ToString(), siduri.ToString())
                                 Else
@@ -168,6 +168,7 @@ Partial Public Class MainForm
                                 End If
                             ElseIf streamss.Count = 1 Then
                                 'file
+                                drecks = checkext(CStr(streamss(0)))
                                 If Uri.TryCreate(CStr(streamss(0)), UriKind.RelativeOrAbsolute, siduri) And drecks(2) Then
                                     WebBrowser2.Navigate(siduri)
                                 Else
@@ -210,10 +211,10 @@ Partial Public Class MainForm
                 str = treenetwork.SelectedNode.Name
                 ' Names that do not start with one of these prefixes are sent as a search
                 ' query instead of an address.
-                If str.StartsWith("http://") Or str.StartsWith("https://") Or str.StartsWith("wwww") Then
+                If str.StartsWith("http://") Or str.StartsWith("https://") Or str.StartsWith("www") Then
                     WebBrowser2.Navigate(str)
                 Else
-                    WebBrowser2.Navigate("http://www.google.com/#hl=com&source=hp&q=" & str)
+                    WebBrowser2.Navigate("http://www.google.com/#hl=com&source=hp&q=" & Uri.EscapeDataString(str))
                 End If
             End If
         Catch ex As Exception
@@ -608,6 +609,7 @@ Partial Public Class MainForm
             ' Drives are read by index from 0 to numDrives - 1. When numDrives is 0, no drive
             ' is read.
             For icdromnum = 0 To numDrives - 1
+                drecks = New ArrayList
                 tsp = AxWindowsMediaPlayer1.cdromCollection.Item(icdromnum)
                 bplist = tsp.Playlist
                 With bplist
