@@ -623,8 +623,11 @@ Partial Public Class MainForm
         Dim lstrtemp, strname As String
         Dim uriadd As Uri
         Dim tview As New TreeView
-        ' The selected node is read late bound before the Try, so a double-click with no selected
-        ' node is not caught here.
+        ' The selected node is read late bound before the Try; a double-click with no selected
+        ' node does nothing.
+        If sender.selectednode Is Nothing Then
+            Exit Sub
+        End If
         strname = sender.selectednode.text
 
         lstrtemp = tview.Name
