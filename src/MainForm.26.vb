@@ -149,9 +149,10 @@ Partial Public Class MainForm
                     mPic.Height = mPicBoxOldHeight - mPointMovedV
                     mPic.Top = mPicBoxTopWhenMouseDown + mPointMovedV
                 End If
-                'allow pic box to shrink to minimum 10 but not move it
+                'allow pic box to shrink to minimum 10 and keep its right edge
                 If mPicBoxOldWidth - mPointMoved < 10 Then
                     mPic.Width = 10
+                    mPic.Left = mPicBoxLeftWhenMouseDown + mPicBoxOldWidth - 10
                     mDrawRect = True
 
                 ElseIf mPicBoxLeftWhenMouseDown + mPointMoved < 0 Then
@@ -315,6 +316,7 @@ Partial Public Class MainForm
 
                 If mPicBoxOldWidth - mPointMoved < 10 Then
                     mPic.Width = 10
+                    mPic.Left = mPicBoxLeftWhenMouseDown + mPicBoxOldWidth - 10
                     mDrawRect = True
 
                 ElseIf mPicBoxLeftWhenMouseDown + mPointMoved < 0 Then
@@ -337,10 +339,11 @@ Partial Public Class MainForm
 
                 mPointMoved = posPoint.X - mMousePointDownScrCo.X
 
-                'allow picture box to shrink to minimum 10 but not move anything.
+                'allow picture box to shrink to minimum 10 keeping the right edge.
                 'And then normal shrinking
                 If mPicBoxOldWidth - mPointMoved < 10 Then
                     mPic.Width = 10
+                    mPic.Left = mPicBoxLeftWhenMouseDown + mPicBoxOldWidth - 10
                     mDrawRect = True
                 ElseIf mPicBoxLeftWhenMouseDown + mPointMoved < 0 Then
                     mPic.Left = 0
@@ -406,10 +409,10 @@ Partial Public Class MainForm
     End Sub
     Private Sub PictureBox2_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
         ' At drop time the button is already released, so 8 means Ctrl alone. Only a Ctrl drop
-        ' keeps the target's image; any other drop clears it.
+        ' keeps the target's image; any other drop places the dragged bitmap on it.
         If e.KeyState = 8 Then
         Else
-            sender.Image = Nothing
+            sender.Image = e.Data.GetData(DataFormats.Bitmap)
 
         End If
 
@@ -576,18 +579,18 @@ Partial Public Class MainForm
 
         Select Case snamecreate.ToLower
             Case "pump"
-                ' Adds one plus the number just used. For new pumps from 0 the numbers go 0, 1, 3,
-                ' 7. On load the counter grows by one plus the loaded number.
-                cltrpumpcounter = cltrpumpcounter + (1 + icounter)
+                ' The counter becomes one past the highest number used. For new pumps from 0 the
+                ' numbers go 0, 1, 2, 3. On load a loaded number is never handed out again.
+                cltrpumpcounter = Max(cltrpumpcounter, icounter + 1)
             Case "flowmeter"
-                cltrflowmetercounter = cltrflowmetercounter + (1 + icounter)
+                cltrflowmetercounter = Max(cltrflowmetercounter, icounter + 1)
             Case "vessel"
-                cltrvesselcounter = cltrvesselcounter + (1 + icounter)
+                cltrvesselcounter = Max(cltrvesselcounter, icounter + 1)
             Case "tank"
             Case "two way valve"
-                clt2waycounter = clt2waycounter + (1 + icounter)
+                clt2waycounter = Max(clt2waycounter, icounter + 1)
             Case "three way valve"
-                cltr3waycounter = cltr3waycounter + (1 + icounter)
+                cltr3waycounter = Max(cltr3waycounter, icounter + 1)
 
         End Select
 
