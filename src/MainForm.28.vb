@@ -187,9 +187,13 @@ Partial Public Class MainForm
                 ' flow out over flow in. For example, with in 10, out 5 and totflowin 20, the
                 ' result is 40 proportional and 10 otherwise.
                 If .Rows(irow).Cells("colproport").Value = True Then
-                    .Rows(irow).Cells("colflowout").Value = totflowin * (totflowincomp / totflowincompindc)
+                    If totflowincompindc <> 0 Then
+                        .Rows(irow).Cells("colflowout").Value = totflowin * (totflowincomp / totflowincompindc)
+                    End If
                 Else
-                    .Rows(irow).Cells("colflowout").Value = totflowin * (totflowincompindc / totflowincomp)
+                    If totflowincomp <> 0 Then
+                        .Rows(irow).Cells("colflowout").Value = totflowin * (totflowincompindc / totflowincomp)
+                    End If
                 End If
 
             End If
@@ -249,7 +253,9 @@ Partial Public Class MainForm
                 Else
                     overfillval = 0
                 End If
-                percalcvalue = (totvolume / totalvolumevessel) * 100
+                If totalvolumevessel <> 0 Then
+                    percalcvalue = (totvolume / totalvolumevessel) * 100
+                End If
                 ' Once over the limit, the row is selected and its control turned red; nothing in
                 ' this method sets it back.
                 If percalcvalue > overfillval Then
@@ -296,7 +302,9 @@ Partial Public Class MainForm
                 ' a volume of 100 becomes 130; in a 200 vessel, colpervolume becomes 65.
                 .Rows(irow).Cells("colflowout").Value = (.Rows(irow).Cells("colvessflowoutpercent").Value * totflowin) / 100
                 .Rows(irow).Cells("coltotvolume").Value = totflowin + CDbl(.Rows(irow).Cells("coltotvolume").Value) - CDbl(.Rows(irow).Cells("colflowout").Value)
-                .Rows(irow).Cells("colpervolume").Value = (CDbl(.Rows(irow).Cells("coltotvolume").Value) / totalvolumevessel) * 100
+                If totalvolumevessel <> 0 Then
+                    .Rows(irow).Cells("colpervolume").Value = (CDbl(.Rows(irow).Cells("coltotvolume").Value) / totalvolumevessel) * 100
+                End If
 
             End With
             drawlines(lblname, e)
