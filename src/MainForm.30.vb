@@ -217,8 +217,8 @@ Partial Public Class MainForm
         Dim sgraphicsdata As String = ""
         Dim fntconvert As TypeConverter = TypeDescriptor.GetConverter(GetType(Font))
 
-        ' seditctlrname is reused below to hold each item's control name.
-        seditctlrname = ""
+        ' A local seditctlrname holds each item's control name below.
+        Dim seditctlrname As String = ""
         Dim crltlb()    As Control
         Dim ip          As Integer = 0
         Dim igrd        As Integer = 0      'row on a grid
@@ -243,8 +243,7 @@ Partial Public Class MainForm
         Try
             If sfd.ShowDialog() = DialogResult.OK Then
 
-                Dim strfile As StreamWriter
-                strfile = New StreamWriter(sfd.FileName, False)
+                Using strfile As New StreamWriter(sfd.FileName, False)
 
                 'Pull out all the control items first
 
@@ -305,6 +304,7 @@ Partial Public Class MainForm
                 End With ' datagrid
 
                 strfile.Close()
+                End Using
 
             End If
 
@@ -334,26 +334,24 @@ Partial Public Class MainForm
 
         If ofd.ShowDialog() = DialogResult.OK Then
             Try
-                srOpenDesign = New StreamReader(ofd.OpenFile())
+                myStream = ofd.OpenFile()
+                srOpenDesign = New StreamReader(myStream)
                 If Not IsNothing(srOpenDesign) Then
                     sopendata = srOpenDesign.ReadLine
                     Do While sopendata IsNot Nothing
                         ' Lines of 4 characters or fewer are ignored.
                         If sopendata.Length > 4 Then
-                            ' RemoveEmptyEntries drops empty fields, so every field after an empty
-                            ' one moves down an index.
-                            arritemdata = sopendata.Split(stringSeparators, StringSplitOptions.RemoveEmptyEntries)
+                            ' Empty fields are kept, so every field stays at its saved index.
+                            arritemdata = sopendata.Split(stringSeparators, StringSplitOptions.None)
                             Select Case arritemdata(0) ' piece of data begins with
                                 Case "Item:"
                                     ' When the grid holds only one row, the first row is filled.
-                                    ' Otherwise the row used is the last displayed row found
-                                    ' before the add.
+                                    ' Otherwise the row used is the one just added.
                                     If grddata.Rows.Count = 1 Then
                                         irow = 0
                                         grddata.Rows.Add()
                                     Else
-                                        irow = grddata.Rows.GetLastRow(DataGridViewElementStates.Displayed)
-                                        grddata.Rows.Add()
+                                        irow = grddata.Rows.Add()
                                     End If
                                     ' The whole line is passed so selectadditem can read the
                                     ' column=value pairs itself.

@@ -38,7 +38,8 @@ Partial Public Class MainForm
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
-                Readermyitems = New StreamReader(OpenFileDialog1.OpenFile())
+                stream = OpenFileDialog1.OpenFile()
+                Readermyitems = New StreamReader(stream)
                 If Not IsNothing(Readermyitems) Then
                     aLine = Readermyitems.ReadLine()
                     Do While aLine IsNot Nothing
@@ -63,9 +64,10 @@ Partial Public Class MainForm
                                     arrchemdesgcitem.Add(aLine.Substring(12, aLine.Length - 12))
                                 Case "Text:"
                                     ' The save routine writes Text lines as tag, name, text, font,
-                                    ' top, left and ARGB colour, in that order. parts is passed
-                                    ' whole in that layout.
-                                    createchemdeslabel(True, parts)
+                                    ' top, left and ARGB colour, in that order. The line is split
+                                    ' again with its empty fields kept, so an empty text keeps
+                                    ' its place.
+                                    createchemdeslabel(True, aLine.Split(stringSeparators, StringSplitOptions.None))
 
                             End Select
                         End If
@@ -131,7 +133,6 @@ Partial Public Class MainForm
 
     Public Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem.Click
         Dim saveFileDialog1 As New SaveFileDialog()
-        Dim SW As StreamWriter
         Dim arrctrlNames, arrctrlNames1 As New ArrayList()
         Dim typecontrol, sline, sitemname, ltemname As String
         Dim ictrlcnt As Integer
@@ -146,8 +147,8 @@ Partial Public Class MainForm
         Dim scriptlines As String()
         Dim stext, simg As String
         stext = "" : simg = ""
-        ' Resetting this leaves the second field of every Item line empty.
-        seditctlrname = ""
+        ' A local seditctlrname leaves the second field of every Item line empty.
+        Dim seditctlrname As String = ""
         saveFileDialog1.InitialDirectory = Application.StartupPath & "\examples"
         saveFileDialog1.Title = "Save Design File"
         saveFileDialog1.CheckFileExists = False
@@ -159,7 +160,7 @@ Partial Public Class MainForm
         saveFileDialog1.OverwritePrompt = True
         If saveFileDialog1.ShowDialog() = DialogResult.OK Then
             ' False overwrites any existing file. The dialog has already asked before overwriting.
-            SW = New StreamWriter(saveFileDialog1.FileName, False)
+            Using SW As New StreamWriter(saveFileDialog1.FileName, False)
 
             '-----------------
             For Each ltemname In arrchemdesitem
@@ -204,6 +205,7 @@ Partial Public Class MainForm
             Next
             '----------------------
             SW.Close()
+            End Using
         End If
     End Sub
 

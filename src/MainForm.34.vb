@@ -31,7 +31,6 @@ Partial Public Class MainForm
         tempdirectory = ""
         tempstrings = ""
         tempstring = ""
-        seditctlrname = ""
 
         Dim seriescnt As Integer = 0
         Try

@@ -270,6 +270,10 @@ Public Class ProsimTests
         Dim lbl As Label = f.Splitprosim.Panel2.Controls.OfType(Of Label).Last()
         lbl.Text = "Tank farm"
         lbl.Location = New Point(40, 250)
+        ' A second label is being edited while the design is saved, so it is saved empty.
+        Quiet(Sub() f.AddTextToolStripMenuItem.PerformClick())
+        Dim edited As Label = f.Splitprosim.Panel2.Controls.OfType(Of Label).Last()
+        Raise(edited, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
         Dim saved As New List(Of String)
         For r As Integer = 0 To 1
             saved.Add(String.Join(",", f.getsaveitemdata(r, False, Nothing).ToArray()))
@@ -277,6 +281,10 @@ Public Class ProsimTests
         Try
             Dialogs.Answering(Sub() f.ToolStripButton1savedesign.PerformClick(), DialogResult.OK, Sub(d) FillFileDialog(d, file))
             Assert.True(IO.File.Exists(file))
+            ' Return after the save still writes the typed text back to the edited label.
+            f.txttyping.Text = "Pump house"
+            Raise(f.txttyping, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+            Assert.Equal("Pump house", edited.Text)
             Quiet(Sub() f.ToolStripButton2cleareverything.PerformClick())
             Assert.Equal(1, g.Rows.Count)
             Assert.Null(ItemIcon("Vessel_0"))
@@ -290,9 +298,9 @@ Public Class ProsimTests
             Assert.Equal(New Point(320, 140), ItemIcon("Vessel_0").Location)
             Assert.NotNull(ItemIcon("Flowmeter_0"))
             Assert.Equal({"line|^|Black|^|0|^|1|^|5|^|6|^|50|^|60|^|0|^|0|^|0|^|1"}, Graphics().ToArray())
-            Dim back As Label = f.Splitprosim.Panel2.Controls.OfType(Of Label).Single()
-            Assert.Equal("Tank farm", back.Text)
-            Assert.Equal(New Point(40, 250), back.Location)
+            Dim back As Label() = f.Splitprosim.Panel2.Controls.OfType(Of Label).ToArray()
+            Assert.Equal({"Tank farm", ""}, back.Select(Function(l) l.Text).ToArray())
+            Assert.Equal(New Point(40, 250), back(0).Location)
         Finally
             IO.File.Delete(file)
         End Try
