@@ -746,7 +746,9 @@ Partial Public Class MainForm
 
             tabmain.SelectedTab = tabpage
 
-            TabTarget = Me.CreateGraphics.MeasureString(Chr(32) & "x", tabmain.Font)
+            Using g As Graphics = Me.CreateGraphics
+                TabTarget = g.MeasureString(Chr(32) & "x", tabmain.Font)
+            End Using
             AddHandler webbrowser.EncryptionLevelChanged, AddressOf Webbrowser_Encrchanges
             AddHandler webbrowser.ProgressChanged, AddressOf Webbrowser_Progchages
             AddHandler webbrowser.StatusTextChanged, AddressOf Webbrowser_Statchanges

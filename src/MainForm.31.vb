@@ -100,7 +100,9 @@ Partial Public Class MainForm
             End If
 
             dg = Nothing
-            Splitprosim.Panel2.CreateGraphics.Clear(System.Drawing.Color.White)
+            Using gclear As Graphics = Splitprosim.Panel2.CreateGraphics
+                gclear.Clear(System.Drawing.Color.White)
+            End Using
             ' pe is always Nothing here, so drawlines receives no PaintEventArgs.
             Call drawlines(sender, pe)
             bredraw = False
@@ -193,7 +195,11 @@ Partial Public Class MainForm
             e.Graphics.DrawRectangle(penWhite, rectBR)
             e.Graphics.DrawRectangle(penWhite, rectBL)
             e.Graphics.DrawRectangle(penWhite, rectL)
+            penWhite.Dispose()
+            penWhite2.Dispose()
         End If
+        penBorder.Dispose()
+        penBorder2.Dispose()
 
     End Sub
     Private Sub PicBox_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)

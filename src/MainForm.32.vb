@@ -551,7 +551,9 @@ Partial Public Class MainForm
             Splitprosim.Refresh()
             ' Drawing through CreateGraphics is not kept. The container's next Paint draws over
             ' this white clear.
-            Splitprosim.CreateGraphics().Clear(Color.White)
+            Using gclear As Graphics = Splitprosim.CreateGraphics()
+                gclear.Clear(Color.White)
+            End Using
             drawlines(sender, pv)
         Catch ex2 As Exception
             MsgBox("Splitprosim_DragDrop" & ex2.Message.ToString)
