@@ -70,6 +70,7 @@ Partial Public Class MainForm
                         proddline = False
                         proddcircle = False
                         proddsquare = False
+                        proddlines = False
                         Call drawlines(sender, paintargs)
                     Case Else
                 End Select
@@ -117,24 +118,32 @@ Partial Public Class MainForm
 
             If proddline = True And profirstpoint = 1 Then
                 Splitprosim.Panel2.Refresh()
-                Splitprosim.Panel2.CreateGraphics.DrawLine(Pens.Black, ifirstpointx, ifirstpointy, e.X, e.Y)
+                Using g As Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawLine(Pens.Black, ifirstpointx, ifirstpointy, e.X, e.Y)
+                End Using
             End If
             If proddsquare = True And profirstpoint = 1 Then
                 Splitprosim.Panel2.Refresh()
                 offsetX = Math.Abs(ifirstpointx - e.X)
                 offsetY = Math.Abs(ifirstpointy.ToString - e.Y)
-                Splitprosim.Panel2.CreateGraphics.DrawRectangle(Pens.Black, ifirstpointx, ifirstpointy, offsetX, offsetY)
+                Using g As Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawRectangle(Pens.Black, ifirstpointx, ifirstpointy, offsetX, offsetY)
+                End Using
             End If
             If proddcircle = True And profirstpoint = 1 Then
                 Splitprosim.Panel2.Refresh()
                 offsetX = Math.Abs(ifirstpointx - e.X)
                 offsetY = Math.Abs(ifirstpointy.ToString - e.Y)
-                Splitprosim.Panel2.CreateGraphics.DrawEllipse(Pens.Black, ifirstpointx, ifirstpointy, offsetX, offsetY)
+                Using g As Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawEllipse(Pens.Black, ifirstpointx, ifirstpointy, offsetX, offsetY)
+                End Using
             End If
 
             If proddlines = True And profirstpoint = 1 Then
                 Splitprosim.Panel2.Refresh()
-                Splitprosim.Panel2.CreateGraphics.DrawLine(Pens.Black, ifirstpointx, ifirstpointy, e.X, e.Y)
+                Using g As Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawLine(Pens.Black, ifirstpointx, ifirstpointy, e.X, e.Y)
+                End Using
             End If
 
             If bselect = True And proSelectfirstpoint = 1 Then
@@ -142,7 +151,9 @@ Partial Public Class MainForm
                 Me.Refresh()
                 offsetX = Math.Abs(ifirstpointx - e.X)
                 offsetY = Math.Abs(ifirstpointy.ToString - e.Y)
-                Splitprosim.Panel2.CreateGraphics.DrawRectangle(Pens.Red, ifirstpointx, ifirstpointy, offsetX, offsetY)
+                Using g As Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawRectangle(Pens.Red, ifirstpointx, ifirstpointy, offsetX, offsetY)
+                End Using
             End If
             Call drawlines(sender, paintargs)
         Catch ex As Exception
@@ -167,7 +178,7 @@ Partial Public Class MainForm
         Try
             ' The panel is cleared to white before the stored records are replayed, so the repaint
             ' shows only what is in the record lists.
-            Splitprosim.Panel2.CreateGraphics.Clear(Color.White)
+            e.Graphics.Clear(Color.White)
             Call drawlines(sender, e)
             bredraw = False
         Catch ex As Exception
@@ -268,6 +279,8 @@ Partial Public Class MainForm
             End If
         Catch ex As Exception
             programissue(ex.Message.ToString, "TextFontColourToolStripMenuItem_Click")
+        Finally
+            foo.Dispose()
         End Try
     End Sub
 
