@@ -186,7 +186,9 @@ Partial Public Class MainForm
             ' Erase to white, then redraw every stored item so the canvas matches the item lists
             ' after the drop.
             tabchemdesigner.Refresh()
-            tabchemdesigner.CreateGraphics.Clear(Color.White)
+            Using g As Graphics = tabchemdesigner.CreateGraphics
+                g.Clear(Color.White)
+            End Using
             drawgrapics("tabchemdesigner")
         Catch ex As Exception
             MsgBox("tabchemdesigner_DragDrop" & ex.Message.ToString)
@@ -268,7 +270,7 @@ Partial Public Class MainForm
                             data = {"line|^|", colr.Name.ToString, "|^|0|^|1|^|", ifirstpointxchem.ToString, "|^|", ifirstpointychem.ToString, "|^|", e.X.ToString, "|^|", e.Y.ToString}
                             oneline = String.Concat(data)
                             arrchemdesgcitem.Add(oneline)
-                            data = {"line|^|", colr.Name.ToString, "|^|0|^|1|^|", ifirstpointx.ToString, "|^|", ifirstpointy.ToString, "|^|", e.X.ToString, "|^|", e.Y.ToString}
+                            data = {"line|^|", colr.Name.ToString, "|^|0|^|1|^|", ifirstpointxchem.ToString, "|^|", ifirstpointychem.ToString, "|^|", e.X.ToString, "|^|", e.Y.ToString}
                             oneline = String.Concat(data)
                             arrchemdesgcitem.Add(oneline)
 
@@ -282,6 +284,7 @@ Partial Public Class MainForm
                         proddlinechem = False
                         proddcirclechem = False
                         proddsquarechem = False
+                        proddlineschem = False
 
                         drawgrapics("tabchemdesigner")
                 End Select
@@ -328,7 +331,9 @@ Partial Public Class MainForm
             If proddlinechem And profirstpointchem = 1 Then
                 tabchemdesigner.Refresh()
 
-                tabchemdesigner.CreateGraphics.DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics
+                    g.DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                End Using
 
             End If
             Dim wdtha As Single
@@ -340,7 +345,9 @@ Partial Public Class MainForm
                 wdtha = Math.Abs(ifirstpointxchem - e.X)
 
                 hghta = Math.Abs(ifirstpointychem - e.Y)
-                tabchemdesigner.CreateGraphics.DrawRectangle(Pens.Black, ifirstpointxchem, ifirstpointychem, wdtha, hghta)
+                Using g As Graphics = tabchemdesigner.CreateGraphics
+                    g.DrawRectangle(Pens.Black, ifirstpointxchem, ifirstpointychem, wdtha, hghta)
+                End Using
 
 
             End If
@@ -351,14 +358,18 @@ Partial Public Class MainForm
 
                 hghta = Math.Abs(ifirstpointychem - e.Y)
 
-                tabchemdesigner.CreateGraphics.DrawEllipse(Pens.Black, ifirstpointxchem, ifirstpointychem, wdtha, hghta)
+                Using g As Graphics = tabchemdesigner.CreateGraphics
+                    g.DrawEllipse(Pens.Black, ifirstpointxchem, ifirstpointychem, wdtha, hghta)
+                End Using
 
 
             End If
             If proddlineschem And profirstpointchem = 1 Then
                 tabchemdesigner.Refresh()
 
-                tabchemdesigner.CreateGraphics.DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics
+                    g.DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                End Using
 
             End If
             ' The selection preview refreshes the whole form, not only the tab.
@@ -368,7 +379,9 @@ Partial Public Class MainForm
                 wdtha = Math.Abs(ifirstpointxchem - e.X)
 
                 hghta = Math.Abs(ifirstpointychem - e.Y)
-                tabchemdesigner.CreateGraphics.DrawRectangle(Pens.Red, ifirstpointxchem, ifirstpointychem, wdtha, hghta)
+                Using g As Graphics = tabchemdesigner.CreateGraphics
+                    g.DrawRectangle(Pens.Red, ifirstpointxchem, ifirstpointychem, wdtha, hghta)
+                End Using
 
 
             End If
@@ -395,7 +408,7 @@ Partial Public Class MainForm
         Try
             ' Clears to white and redraws all stored items. Everything on the canvas comes from
             ' the item lists.
-            tabchemdesigner.CreateGraphics.Clear(Color.White)
+            e.Graphics.Clear(Color.White)
             drawgrapics("tabchemdesigner")
         Catch ex As Exception
             MsgBox("tabchemdesigner_Paint" & ex.Message.ToString)
