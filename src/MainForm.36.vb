@@ -155,7 +155,9 @@ Partial Public Class MainForm
             End If
             ' The tab is wiped to white first so that removed items vanish, then everything still
             ' held in the arrays is drawn again.
-            Me.tabchemdesigner.CreateGraphics.Clear(Color.White)
+            Using g As Graphics = Me.tabchemdesigner.CreateGraphics
+                g.Clear(Color.White)
+            End Using
             drawgrapics("tabchemdesigner")
 
         Catch ex As Exception
@@ -275,7 +277,9 @@ Partial Public Class MainForm
     Private Sub btnclearselectionchem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclearselectionchem.Click
         ' With the selection emptied, the redraw below shows the canvas without its highlight.
         modulechemdesigner.arrchemdesselectgraphics.Clear()
-        Me.tabchemdesigner.CreateGraphics.Clear(Color.White)
+        Using g As Graphics = Me.tabchemdesigner.CreateGraphics
+            g.Clear(Color.White)
+        End Using
         drawgrapics("tabchemdesigner")
     End Sub
 
@@ -284,7 +288,9 @@ Partial Public Class MainForm
         Dim pe As PaintEventArgs = Nothing
         Try
             arrselectgraphics.Clear()
-            Me.Splitprosim.Panel2.CreateGraphics.Clear(Color.White)
+            Using g As Graphics = Me.Splitprosim.Panel2.CreateGraphics
+                g.Clear(Color.White)
+            End Using
             drawlines(sender, pe)
             ' bredraw is reset only after the panel has been cleared and drawn again.
             bredraw = False
