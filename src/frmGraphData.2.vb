@@ -80,7 +80,6 @@ Partial Public Class frmGraphData
         Dim counter As Integer = 0
         Dim convertx() As String
         Dim converty() As String
-        Dim xtotal As String = ""
         Try
             counter = 0
             ' This is a reference to the main form's PChart1, so every change made through mychart
@@ -94,34 +93,28 @@ Partial Public Class frmGraphData
                 graphdataview.Columns.Clear()
                 graphdataview.Rows.Clear()
 
+                ReDim convertx(mychart.Series.Count - 1)
                 For counter = 0 To mychart.Series.Count - 1
                     graphdataview.Columns.Add(mychart.Series.Item(counter).Name.ToString, mychart.Series.Item(counter).Name.ToString)
-                    xtotal = xtotal + "," + mychart.Series.Item(counter).Name.ToString
+                    convertx(counter) = mychart.Series.Item(counter).Name.ToString
                 Next
-                ' The trims strip the leading comma from the join. For example, series A and B
-                ' give ",A,B", then "A,B", which splits into the two cells {"A","B"}.
-                xtotal = xtotal.Trim(" ")
-                xtotal = xtotal.Trim(",")
-                convertx = xtotal.Split(",")
+                ' Each series name fills its own cell. For example, series A and B give the two
+                ' cells {"A","B"}.
                 graphdataview.Rows.Add(convertx)
-                xtotal = ""
                 ' The number of data rows comes from the first series only; every other series is
                 ' read at the same point indexes.
                 For rowcounter = 0 To mychart.Series.Item(0).Points.Count - 1
+                    ReDim converty(mychart.Series.Count - 1)
                     For counter = 0 To mychart.Series.Count - 1
-                        ' An empty point is written as 0, so the grid cannot tell an empty point
-                        ' from a real zero.
-                        If Not mychart.Series.Item(counter).Points.Item(rowcounter).IsEmpty Then
-                            xtotal = xtotal + "," + mychart.Series.Item(counter).Points.Item(rowcounter).YValues(0).ToString
+                        ' An empty point, or a point missing from a shorter series, is written as 0,
+                        ' so the grid cannot tell an empty point from a real zero.
+                        If rowcounter < mychart.Series.Item(counter).Points.Count AndAlso Not mychart.Series.Item(counter).Points.Item(rowcounter).IsEmpty Then
+                            converty(counter) = mychart.Series.Item(counter).Points.Item(rowcounter).YValues(0).ToString
                         Else
-                            xtotal = xtotal + ",0"
+                            converty(counter) = "0"
                         End If
                     Next
-                    xtotal = xtotal.Trim(" ")
-                    xtotal = xtotal.Trim(",")
-                    converty = xtotal.Split(",")
                     graphdataview.Rows.Add(converty)
-                    xtotal = ""
                 Next
             End If
 
@@ -357,7 +350,13 @@ Partial Public Class frmGraphData
         mychart = MainForm.DefInstance.PChart1
         ' Value is a Decimal and is converted to Integer implicitly, which rounds half to even.
         ' For example, 2.5 gives 2 and 3.5 gives 4.
-        mychart.Series.Item(ComboBox1series.Text).MarkerSize = nummarkersize.Value
+        Try
+            If ComboBox1series.Text <> "" Then
+                mychart.Series.Item(ComboBox1series.Text).MarkerSize = nummarkersize.Value
+            End If
+        Catch ex As Exception
+            programissue(ex.Message.ToString, "nummarkersize_ValueChanged")
+        End Try
     End Sub
 
     Private Sub nummarkerstep_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nummarkerstep.ValueChanged

@@ -315,6 +315,18 @@ Public Class GraphsTests
         Assert.Equal(8.0, b.Points(3).YValues(0))
     End Sub
 
+    ' The data window, opened again on the chart, gives each series one column whatever its name.
+    <Fact>
+    Public Sub ASeriesNameWithACommaKeepsOneColumnWhenTheDataWindowOpensAgain()
+        EnterAndPlot(New String() {"x", "Flow, kg/s"}, New String() {"1", "5"}, New String() {"2", "7"}).Close()
+        Dim d As frmGraphData = Nothing
+        Assert.Empty(Dialogs.Answering(Sub() d = OpenDataWindow()))
+        Dim g As DataGridView = d.graphdataview
+        Assert.Equal(2, g.Columns.Count)
+        Assert.Equal("Flow, kg/s", g(1, 0).Value)
+        Assert.Equal("7", g(1, 2).Value)
+    End Sub
+
     <Theory>
     <InlineData("")>
     <InlineData("abc")>
