@@ -544,7 +544,7 @@ Partial Public Class frmGraphData
                 ' A toggle replaces the entry for the selected series in place; only when none is
                 ' found is a new entry added. An empty series name changes nothing.
                 For cnt = 0 To arrseriesextra.Count - 1
-                    If arrseriesextra.Item(cnt).contains(ComboBox1series.Text & "3d") = True Then
+                    If Not extraflag(arrseriesextra.Item(cnt).ToString, ComboBox1series.Text & "3d") = "" Then
                         arrseriesextra.Item(cnt) = ComboBox1series.Text & "3d" & chkgraph3d.Checked.ToString
                         bfound = True
                     End If

@@ -12,11 +12,11 @@ Partial Public Class frmGraphData
         Dim i As Int32 = 0, bdoneit As Boolean = False
         Try
             If Not ComboBox1series.Text = "" Then
-                ' The match is a substring test and the loop does not stop early, so every entry
-                ' containing the key is overwritten. A new entry is added only when none matched.
+                ' An entry matches when it is the key followed by a true or false flag. The loop does
+                ' not stop early, so every matching entry is overwritten. A new entry is added only when none matched.
                 For i = 0 To arrseriesextra.Count - 1
 
-                    If arrseriesextra.Item(i).contains(ComboBox1series.Text + "Area") Then
+                    If Not extraflag(arrseriesextra.Item(i).ToString, ComboBox1series.Text + "Area") = "" Then
                         arrseriesextra.Item(i) = ComboBox1series.Text + "Area" + chknewchartarea.Checked.ToString
                         bdoneit = True
                     End If
@@ -46,8 +46,9 @@ Partial Public Class frmGraphData
                         For i = 0 To arrseriesextra.Count - 1
                             ' The first matching entry decides the result, so "Sales3dTrue" gives
                             ' True and no entry gives False.
-                            If arrseriesextra.Item(i).contains(sseries + "3d") Then
-                                If arrseriesextra.Item(i).ToString.ToLower.Contains("true") Then
+                            Dim sflag As String = extraflag(arrseriesextra.Item(i).ToString, sseries + "3d")
+                            If Not sflag = "" Then
+                                If sflag = "true" Then
                                     bretval = True
                                 Else
                                     bretval = False
@@ -62,9 +63,10 @@ Partial Public Class frmGraphData
                     'does the series belong to a chart area.
                     If Not sseries = "" Then
                         For i = 0 To arrseriesextra.Count - 1
-                            If arrseriesextra.Item(i).contains(sseries + "Area") Then
+                            Dim sflag As String = extraflag(arrseriesextra.Item(i).ToString, sseries + "Area")
+                            If Not sflag = "" Then
                                 ' Lower-casing lets the "True" written by Boolean.ToString match.
-                                If arrseriesextra.Item(i).ToString.ToLower.Contains("true") Then
+                                If sflag = "true" Then
                                     bretval = True
                                 Else
                                     bretval = False
@@ -83,6 +85,13 @@ Partial Public Class frmGraphData
         End Try
 
         Return bretval
+    End Function
+
+    Private Function extraflag(ByVal sentry As String, ByVal skey As String) As String
+        If Not sentry.StartsWith(skey, StringComparison.Ordinal) Then Return ""
+        Dim sflag As String = sentry.Substring(skey.Length).ToLower
+        If sflag = "true" OrElse sflag = "false" Then Return sflag
+        Return ""
     End Function
 
 End Class
