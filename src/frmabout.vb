@@ -77,11 +77,12 @@ Friend Class frmabout
         ' The licence file is optional; without it the box stays empty.
         Dim strfilename As String = Application.StartupPath + "\Licence.txt"
         If IO.File.Exists(strfilename) Then
-            Dim srLine = New IO.StreamReader(strfilename)
-            ' Peek returns -1 at end of file, which ends the loop.
-            While srLine.Peek() > 0
-                rchDisclaimer.Text += srLine.ReadLine
-            End While
+            Using srLine As New IO.StreamReader(strfilename)
+                ' Peek returns -1 at end of file, which ends the loop.
+                While srLine.Peek() > 0
+                    rchDisclaimer.Text += srLine.ReadLine & vbLf
+                End While
+            End Using
         End If
 
 
