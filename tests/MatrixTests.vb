@@ -163,6 +163,16 @@ Public Class MatrixTests
                          Dim seen As List(Of String) = Dialogs.Answering(Sub() f.matset.PerformClick())
                          Assert.Equal({"Enter a square matrix dimension from 2 to 10."}, seen.ToArray())
                          Assert.True(f.m1(2 + 10 * 2).Visible)
+                         ' The boxes stand in the order of their elements, down each column and
+                         ' along each row, so what is typed into a place on screen is that element.
+                         For k As Integer = 0 To 1
+                             For i As Integer = 0 To 9
+                                 For j As Integer = 0 To 9
+                                     If i < 9 Then Assert.True(f.m1(100 * k + i + 1 + 10 * j).Top > f.m1(100 * k + i + 10 * j).Top)
+                                     If j < 9 Then Assert.True(f.m1(100 * k + i + 10 * (j + 1)).Left > f.m1(100 * k + i + 10 * j).Left)
+                                 Next
+                             Next
+                         Next
                      End Sub)
     End Sub
 
