@@ -472,6 +472,7 @@ Partial Public Class MainForm
             Select Case KeyAscii
                 Case Asc("/"), 32 To 44, 58 To 62, 64 To 68, 70 To 100, 102 To 126
                     ascii_check()
+                    KeyAscii = 0
                 ' '?' (code 63) does not go to ascii_check. Instead it ticks the check box paired
                 ' with the text box that had focus.
                 Case 63
@@ -535,6 +536,7 @@ Partial Public Class MainForm
             Case Asc("/"), 32 To 44, 58 To 62, 64 To 68, 70 To 100, 102 To 126
 
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True

@@ -438,6 +438,7 @@ eee:
             ' '?', 'E' and 'e' skip it, so a value such as 1.5E-3 can be typed.
             Case 32 To 44, 47, 58 To 62, 64 To 68, 70 To 100, 102 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         ' The keystroke is suppressed only when its character code is 0.
         If KeyAscii = 0 Then
@@ -453,6 +454,7 @@ eee:
             ' digits, '.', 'E', 'e' and control characters skip ascii_check.
             Case 32 To 45, 47, 58 To 68, 70 To 100, 102 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -466,6 +468,7 @@ eee:
             ' Same character set as fstreams_KeyPress.
             Case 32 To 45, 47, 58 To 68, 70 To 100, 102 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -479,6 +482,7 @@ eee:
             ' Same character set as _stream_info_2_KeyPress.
             Case 32 To 44, 47, 58 To 62, 64 To 68, 70 To 100, 102 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -492,6 +496,7 @@ eee:
             ' Same character set as fstreams_KeyPress.
             Case 32 To 45, 47, 58 To 68, 70 To 100, 102 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -507,6 +512,7 @@ eee:
             ' Same set as _stream_info_2_KeyPress, except that '?' is handled by the next Case.
             Case 32 To 44, 47, 58 To 62, 64 To 68, 70 To 100, 102 To 126
                 Call ascii_check()
+                KeyAscii = 0
             ' A '?' in one of these boxes looks up its paired control by name, searching child
             ' containers too. The first match is passed along with the box to check_boxes_forces.
             Case 63

@@ -103,6 +103,7 @@ error_handler:
 			' and control keys such as backspace skip the check.
 			Case 47, 46, 32 To 45, 58 To 126
 				ascii_check() 'Checks for alphabet in input
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
