@@ -137,6 +137,12 @@ Module modpchart
                 Catch ex As Exception
                     genfunctions.programissue(ex.Message.ToString, "charttype_Click")
                 End Try
+            ElseIf (menuclicked = "PointAndFigure") Then
+                Try
+                    MainForm.DefInstance.PChart1.Series(scurrentselectedseries).ChartType = DataVisualization.Charting.SeriesChartType.PointAndFigure
+                Catch ex As Exception
+                    genfunctions.programissue(ex.Message.ToString, "charttype_Click")
+                End Try
             ElseIf (menuclicked = "Polar") Then
                 Try
                     MainForm.DefInstance.PChart1.Series(scurrentselectedseries).ChartType = DataVisualization.Charting.SeriesChartType.Polar

@@ -37,6 +37,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         StepLine
         Stock
         ThreeLineBreak
+        PointAndFigure
     End Enum
 
     Public Enum MarkerStyle
