@@ -138,6 +138,7 @@ L0:
 			' Digits (48 to 57) and control keys below 32 bypass the check.
 			Case 47, 46, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
