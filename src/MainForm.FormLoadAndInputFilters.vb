@@ -261,10 +261,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub pb1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pb1.Paint
-        Dim myPen As New Pen(Color.Red, 3)
         Dim g As Graphics
         g = e.Graphics
-        myPen.Dispose()
     End Sub
     Private Sub en_okay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Val returns 0 for empty or non-numeric text, so such input fails this check and shows
