@@ -87,9 +87,9 @@ Partial Public Class MainForm
                     currentdirectory = e.Node.Name
                 End If
 
-                ' Every "PC" substring in the path is removed, not only a leading one, before the
-                ' path is tested with Directory.Exists.
-                currentdirectory = currentdirectory.Replace("PC", "")
+                ' A leading "PC" is removed before the path is tested with Directory.Exists; "PC"
+                ' elsewhere in the path is part of a folder name and stays.
+                If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                 If (Directory.Exists(currentdirectory)) Then
                     Try
                         For Each currentfilepath In Directory.GetDirectories(currentdirectory)
@@ -134,7 +134,7 @@ Partial Public Class MainForm
                             currentdirectory = e.Node.Name
                         End If
 
-                        currentdirectory = currentdirectory.Replace("PC", "")
+                        If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                         For Each currentfile In Directory.GetFiles(currentdirectory)
 
                             arraysplit = currentfile.Split("\")
@@ -202,7 +202,7 @@ Partial Public Class MainForm
                     currentdirectory = e.Node.Name
                 End If
 
-                currentdirectory = currentdirectory.Replace("PC", "")
+                If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                 If (Directory.Exists(currentdirectory)) Then
                     Try
 
@@ -241,7 +241,7 @@ Partial Public Class MainForm
                             currentdirectory = e.Node.Name
                         End If
 
-                        currentdirectory = currentdirectory.Replace("PC", "")
+                        If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                         For Each currentfile In Directory.GetFiles(currentdirectory)
 
                             arraysplit = currentfile.Split("\")
@@ -447,7 +447,7 @@ Partial Public Class MainForm
                     currentdirectory = e.Node.Name
                 End If
 
-                currentdirectory = currentdirectory.Replace("PC", "")
+                If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                 If (Directory.Exists(currentdirectory)) Then
                     Try
                         For Each currentfilepath In Directory.GetDirectories(currentdirectory)
@@ -489,7 +489,7 @@ Partial Public Class MainForm
                             currentdirectory = e.Node.Name
                         End If
 
-                        currentdirectory = currentdirectory.Replace("PC", "")
+                        If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
 
                         For Each currentfile In Directory.GetFiles(currentdirectory)
 
@@ -571,7 +571,7 @@ Partial Public Class MainForm
                     currentdirectory = e.Node.Name
                 End If
 
-                currentdirectory = currentdirectory.Replace("PC", "")
+                If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                 If (Directory.Exists(currentdirectory)) Then
                     Try
                         For Each currentfilepath In Directory.GetDirectories(currentdirectory)
@@ -612,7 +612,7 @@ Partial Public Class MainForm
                             currentdirectory = e.Node.Name
                         End If
 
-                        currentdirectory = currentdirectory.Replace("PC", "")
+                        If currentdirectory.StartsWith("PC") Then currentdirectory = currentdirectory.Substring(2)
                         For Each currentfile In Directory.GetFiles(currentdirectory)
 
                             arraysplit = currentfile.Split("\")
@@ -629,10 +629,11 @@ Partial Public Class MainForm
                             dotposi = pathname.LastIndexOf(".")
                             extension = pathname.Substring(dotposi + 1, pathname.Length - (dotposi + 1))
 
-                            ' The extension must equal an entry of arrextensions exactly. Exit For
-                            ' stops at the first match, so each file is added once.
+                            ' The extension with a "1" flag must equal an entry of arrextensions,
+                            ' as "mp31" for a ticked mp3. Exit For stops at the first match, so
+                            ' each file is added once.
                             For z = 0 To arrextensions.Length - 1
-                                If extension = arrextensions(z) AndAlso e.Node.Nodes.Find(commonpath, False).Length = 0 Then
+                                If extension.ToLower & "1" = arrextensions(z) AndAlso e.Node.Nodes.Find(commonpath, False).Length = 0 Then
 
                                     childnode = e.Node.Nodes.Add(commonpath, pathname)
                                     childnode.Tag = childnode.Checked

@@ -368,9 +368,9 @@ Partial Public Class MainForm
                                     Browse1.Navigate(menuwebsearch.Text)
                                 Else
 
-                                    ' Spaces become "+" in the query, so "cats dogs" is sent as
-                                    ' q=cats+dogs. No other characters are escaped.
-                                    Browse1.Navigate("http://www.google.com/search?hl=en&q=" & menuwebsearch.Text.Replace(" ", "+") & "&aq=f&oq=")
+                                    ' The query is URL-encoded: "cats & dogs" is sent as
+                                    ' q=cats+%26+dogs.
+                                    Browse1.Navigate("http://www.google.com/search?hl=en&q=" & System.Net.WebUtility.UrlEncode(menuwebsearch.Text) & "&aq=f&oq=")
 
                                 End If
 

@@ -419,7 +419,7 @@ Partial Public Class MainForm
                                     ' without them it reads "Points:7.5".
                                     If My.Settings.gphxvalues = True Then
                                         strsplit = Tempstring2.Split(","c)
-                                        PChart1.Series(seriesname).Points.AddXY(strsplit(0), strsplit(1))
+                                        PChart1.Series(seriesname).Points.AddXY(CDbl(strsplit(0)), strsplit(1))
                                     Else
                                         PChart1.Series(seriesname).Points.Add(CDbl(Tempstring2))
                                     End If

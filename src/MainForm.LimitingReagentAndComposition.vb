@@ -4,7 +4,7 @@ Partial Public Class MainForm
     Private Sub calch_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calch.Click
         Dim rat1 As Double, rat2 As Double
         Dim spec As Double
-        Dim amass As Boolean
+        Dim amass As Boolean = mmswap.Checked
         On Error GoTo Error_Handler
         ' The product and a reactant cannot both be unknown. One of them must be given to fix the
         ' scale.
@@ -443,7 +443,7 @@ Error_Handler:
         s = (R_flux.Text * f_text.Text + tops_text.Text - (R_flux.Text + 1) * bots_text.Text) / ((R_flux.Text + 1) * (f_text.Text - bots_text.Text))
         b = (f_text.Text - tops_text.Text) * bots_text.Text / ((R_flux.Text + 1) * (f_text.Text - bots_text.Text))
         A1 = s * (rel_strip.Text - 1)
-        B1 = s + b * (rel_strip.Text - 1) - Rel_vol.Text
+        B1 = s + b * (rel_strip.Text - 1) - rel_strip.Text
         C1 = b
         ' The strip flag and fact_ass switch to the stripping values only after the rectifying
         ' solve has finished, so that solve sees the rectifying settings.

@@ -766,6 +766,7 @@ Partial Public Class MainForm
         Dim filen As String = ""
         Dim fpath As String = ""
         Dim arr As New ArrayList
+        Dim removed As New ArrayList
         Dim j As Integer
 
         Try
@@ -776,11 +777,12 @@ Partial Public Class MainForm
                     fpath = lstmusicplay.SelectedItems(j).SubItems(3).Text
 
                     arrdontplay.Add(fpath & "\" & filen)
+                    removed.Add(fpath & "\" & filen)
                     arr.Add(lstmusicplay.SelectedItems(j).Index)
                 Next
-                ' arrdontplay is not cleared here, so it also carries paths added by earlier
-                ' removals.
-                removeplaymusiclist(arrdontplay)
+                ' Only the rows selected now leave the music list; arrdontplay also holds the
+                ' earlier removals from play only.
+                removeplaymusiclist(removed)
 
                 ' Indices are removed from highest to lowest so each removal leaves the remaining
                 ' indices valid.

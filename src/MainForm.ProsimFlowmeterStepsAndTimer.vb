@@ -326,8 +326,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Each tick visits rows top to bottom, so an item whose upstream row lies below it reads that
-    ''' row's output from the previous tick. Any exception ends the current tick, and the timer
-    ''' keeps running.
+    ''' row's output from the previous tick. Any exception stops the run and is reported.
     ''' </summary>
     Private Sub Tprosim_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tprosim.Tick
 
@@ -383,7 +382,8 @@ Partial Public Class MainForm
                 Tprosim.Stop()
             End If
         Catch ex As Exception
-
+            Tprosim.Stop()
+            programissue(ex.Message.ToString, "Tprosim_Tick")
         End Try
 
     End Sub

@@ -556,8 +556,8 @@ Partial Public Class MainForm
         myPiccontrol.Location = New Point(100, 200)
         Splitprosim.Panel2.Controls.Add(myPiccontrol)
         ' Image.FromFile keeps the file open as long as the image is alive. Path.Combine, as GDI+
-        ' takes the path as it is written.
-        myPiccontrol.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(Application.StartupPath, "image", imagefile))
+        ' takes the path as it is written. A tank has no image and stays a blue box.
+        If imagefile <> "" Then myPiccontrol.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(Application.StartupPath, "image", imagefile))
         myPiccontrol.SizeMode = PictureBoxSizeMode.StretchImage
         AddHandler myPiccontrol.MouseDoubleClick, AddressOf showdatacrlt
         AddHandler myPiccontrol.MouseDown, AddressOf PictureBox1_MouseDown

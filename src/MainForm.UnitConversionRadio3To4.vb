@@ -61,7 +61,7 @@ Partial Public Class MainForm
             Case "m^2/h"
                 units_solutions(txtunitinput.Text, 0.00027778)
             Case "g/s cm^2"
-                units_solutions(txtunitinput.Text, 0.01)
+                units_solutions(txtunitinput.Text, 10)
             Case "kg/h ft^2"
                 units_solutions(txtunitinput.Text, 0.00299)
             Case "g/s cm^2 atm"

@@ -295,7 +295,7 @@ Partial Public Class MainForm
             units_solutions(txtunitinput.Text, 1016.0)
 
         ElseIf u = "tonne-cal/hr" Then
-            units_solutions(txtunitinput.Text, 1630.0)
+            units_solutions(txtunitinput.Text, 1163.0)
 
         ElseIf u = "ft water" Then
             units_solutions(txtunitinput.Text, 2989.0)

@@ -342,7 +342,7 @@ Partial Public Class frmGraphData
                         Else
                             If IsNothing(graphdataview.Item(0, cntr).Value) = False Then
                                 If IsNumeric(graphdataview.Item(0, cntr).Value) = True Then
-                                    pchart1.Series(seriesname).Points.AddXY(CType(graphdataview.Item(0, cntr).Value, Double), CType(graphdataview.Item(cntcc, cntr).Value, Double))
+                                    pchart1.Series(seriesname).Points.AddXY(CType(graphdataview.Item(0, cntr).Value, Double), graphdataview.Item(cntcc, cntr).Value)
                                 Else
                                     pchart1.Series(seriesname).Points.AddXY(graphdataview.Item(0, cntr).Value, graphdataview.Item(cntcc, cntr).Value)
                                 End If

@@ -95,8 +95,8 @@ Public Class frmsettings
             End If
 
 
-            ' The main form loses TopMost while this dialog is open. Only Save restores it from
-            ' chkontop; Exit leaves it False.
+            ' The main form loses TopMost while this dialog is open. Closing the dialog restores
+            ' it from ialsontop, which Save sets from chkontop.
             MainForm.DefInstance.TopMost = False
             'go throug list of extensions
             lviewfiletypes.Items.Clear()
@@ -166,10 +166,11 @@ Public Class frmsettings
 
             ' If the key cannot be opened, reg is Nothing and GetValue throws. The load then stops
             ' and the remaining controls keep their designer values.
-            reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
-            ' Only the notation flag is read back from unitstr. numdecplaces keeps its designer
-            ' value, so a save always rebuilds unitstr from what is shown.
+            reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, False)
+            ' The notation flag and the decimal places are read back from unitstr: "0.00E+00"
+            ' gives 2 places, so a save rebuilds the same unitstr.
             dv = CStr(reg.GetValue("unitstr", "0.0000"))
+            numdecplaces.Value = dv.Split("E"c)(0).Length - 2
             If dv.Contains("E") Then
                 chkscinotation.Checked = True
             Else
@@ -209,7 +210,7 @@ Public Class frmsettings
         Dim tmp As String = ""
         Dim count As Integer = 0
         Try
-            reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
+            reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(reg_key)
 
 
             If Not IsNothing(cmdmusiclistset.SelectedItem) Then
@@ -218,20 +219,21 @@ Public Class frmsettings
                 reg.SetValue("deflist", "")
             End If
 
-            ' ptypes is cleared first. When nothing is checked it stays empty, while arrextensions
+            ' ptypes is cleared first. When no type is listed it stays empty, while arrextensions
             ' keeps its previous entries.
             reg.SetValue("ptypes", "")
 
-            If lviewfiletypes.CheckedItems.Count > 0 Then
+            If lviewfiletypes.Items.Count > 0 Then
 
 
-                ' Only checked types are written, each with a "1" flag and a "|" separator. For
-                ' mp3 and wav this gives "mp31|wav1|", and the last "|" is then cut off.
-                For i = 0 To lviewfiletypes.CheckedItems.Count - 1
+                ' Every type is written, with a "1" flag when checked and "0" when not, and a "|"
+                ' separator. For mp3 checked and wav not this gives "mp31|wav0|", and the last
+                ' "|" is then cut off.
+                For i = 0 To lviewfiletypes.Items.Count - 1
 
 
-                    y = lviewfiletypes.CheckedItems(i).Text
-                    val = val + y + "1|"
+                    y = lviewfiletypes.Items(i).Text
+                    val = val + y + If(lviewfiletypes.Items(i).Checked, "1|", "0|")
 
                 Next i
                 val = val.Trim()
@@ -239,8 +241,7 @@ Public Class frmsettings
 
                 reg.SetValue("ptypes", val)
 
-                ' arrextensions is replaced by the checked types only, so unchecked types are no
-                ' longer listed the next time the dialog opens.
+                ' arrextensions is replaced by the listed types, so the dialog shows them all again.
                 arrextensions = New String() {}
 
                 arrextensions = val.Split("|"c)
@@ -422,6 +423,10 @@ Public Class frmsettings
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
 
+    End Sub
+
+    Private Sub frmsettings_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        MainForm.DefInstance.TopMost = (ialsontop = 1)
     End Sub
 
     Private Sub btnfontmenucolor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfontmenucolor.Click

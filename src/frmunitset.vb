@@ -52,8 +52,8 @@ Partial Friend Class frmunitset
 
         int = 0
         Try
-            'Open write sub key. 
-            regKey = Registry.LocalMachine.OpenSubKey(reg_key, True)
+            'Open write sub key, created if it does not exist yet.
+            regKey = Registry.LocalMachine.CreateSubKey(reg_key)
 
             ' One zero a decimal place: 2 gives "0.00", and 0 skips the loop and gives "0.".
             For int = 1 To Convert.ToInt32(numdecplaces.Value)
@@ -83,8 +83,10 @@ Partial Friend Class frmunitset
         Dim strunit_set As String = ""
         Try
             cmbunitset.SelectedIndex = CInt(strindex)
-            regKey = Registry.LocalMachine.OpenSubKey(reg_key, True)
+            regKey = Registry.LocalMachine.OpenSubKey(reg_key, False)
             strunit_set = CStr(regKey.GetValue("unitstr", "0.0000"))
+            ' The decimal places are the zeros after "0.": "0.00E+00" gives 2.
+            numdecplaces.Value = strunit_set.Split("E"c)(0).Length - 2
             ' Only the scientific pattern contains "E", so the checkbox follows the saved format.
             ' A missing value reads as "0.0000" and leaves it unchecked.
             If (strunit_set.Contains("E")) Then

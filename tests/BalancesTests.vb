@@ -212,6 +212,19 @@ Public Class BalancesTests
     End Sub
 
     <Fact>
+    Public Sub LimitingReagentTickedForMassShowsTheAmountsInGrams()
+        ' 0.6448 mol of O2 left is 20.63 g; 4.9603 mol of water is 89.36 g.
+        Dim form As MainForm = WaterReaction("10", "100", "?")
+        form.mmswap.Checked = True
+        Assert.Empty(Click(form.calch))
+        Assert.Equal("Mass Given", form.Label71.Text)
+        Assert.Equal(10, Number(form._Label7_1.Text), 3)
+        Assert.Equal(0.6448 * 32, Number(form._Label8_3.Text), 1)
+        Assert.Equal(4.9603 * 18.015, Number(form._Label9_3.Text), 1)
+        Assert.False(form.mmswap.Checked)
+    End Sub
+
+    <Fact>
     Public Sub LimitingReagentWithAReagentUnknownScalesTheRequiredAmountsFromTheProduct()
         ' 36.03 g of water is 2 mol, which needs 2 mol H2 and 1 mol O2.
         Dim form As MainForm = WaterReaction("?", "32", "36.03")

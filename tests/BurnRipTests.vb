@@ -67,6 +67,21 @@ Public Class BurnRipTests
     End Sub
 
     <Fact>
+    Public Sub AFolderWithPCInItsNameIsListed()
+        Dim form As MainForm = OpenBurn(NewFolder("h8cd"))
+        Dim dir As String = NewFolder("h8PC")
+        MediaTests.MakeWav(Path.Combine(dir, "Gamma.wav"), 1)
+        Dim node As TreeNode = form.treeburn.Nodes.Add(dir, dir)
+        Try
+            form.treeburn.SelectedNode = node
+            Assert.Equal({"Gamma.wav"}, node.Nodes.Cast(Of TreeNode).Select(Function(n) Path.GetFileName(n.Name)).ToArray())
+        Finally
+            node.Remove()
+            Reset(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EraseEmptiesTheDiscAndEjectReportsIt()
         Dim cdrom As String = NewFolder("h8cd")
         MediaTests.MakeWav(Path.Combine(cdrom, "Old.wav"), 1)

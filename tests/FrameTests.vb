@@ -76,6 +76,60 @@ Public Class FrameTests
         Assert.Equal("http://localhost/start", strhome)
     End Sub
 
+    ' A save keeps what the dialog showed and was not changed: an unticked file type and the
+    ' number format.
+    <Fact>
+    Public Sub UntickedFileTypeAndTheNumberFormatAreKeptByASave()
+        StartTests.StartProgram()
+        Dim types, format As Object
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
+            types = key.GetValue("ptypes")
+            format = key.GetValue("unitstr")
+            key.SetValue("unitstr", "0.00E+00")
+        End Using
+        Dim inUse() As String = {strunit_set, strindex}
+        Dim listed() As String = arrextensions
+        Try
+            Dim settings As New frmsettings()
+            settings.Show()
+            Dim unticked As String = settings.lviewfiletypes.Items(0).Text
+            settings.lviewfiletypes.Items(0).Checked = False
+            Dialogs.Press(settings.Button1)
+            Assert.Equal("0.00E+00", strunit_set)
+            settings = New frmsettings()
+            settings.Show()
+            Assert.Equal(unticked, settings.lviewfiletypes.Items(0).Text)
+            Assert.False(settings.lviewfiletypes.Items(0).Checked)
+            Assert.True(settings.lviewfiletypes.Items(1).Checked)
+            settings.Close()
+        Finally
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
+                If types Is Nothing Then key.DeleteValue("ptypes", False) Else key.SetValue("ptypes", types)
+                If format Is Nothing Then key.DeleteValue("unitstr", False) Else key.SetValue("unitstr", format)
+            End Using
+            strunit_set = inUse(0)
+            strindex = inUse(1)
+            arrextensions = listed
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AlwaysOnTopComesBackWhenTheSettingsAreLeftWithExit()
+        Dim form As MainForm = MainForm.DefInstance
+        ialsontop = 1
+        form.TopMost = True
+        Try
+            Dim settings As New frmsettings()
+            settings.Show()
+            Assert.False(form.TopMost)
+            Dialogs.Press(settings.Button2)
+            Assert.True(form.TopMost)
+        Finally
+            ialsontop = 0
+            form.TopMost = False
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DefaultColoursChosenInTheDialogShowOnTheWindow()
         Dim form As MainForm = MainForm.DefInstance

@@ -303,8 +303,7 @@ Public Class GraphsTests
         End Try
     End Sub
 
-    ' An empty or text cell: without x values it becomes an empty point; with x values it is
-    ' refused by the Double conversion and the plot stops there with a report.
+    ' An empty or text cell becomes an empty point, with or without x values.
     <Fact>
     Public Sub EmptyOrTextCellIsAnEmptyPointWithoutXValues()
         AppSettings.gphxvalues = False
@@ -330,11 +329,13 @@ Public Class GraphsTests
     <Theory>
     <InlineData("")>
     <InlineData("abc")>
-    Public Sub EmptyOrTextCellStopsThePlotWithAReportWithXValues(ByVal cell As String)
+    Public Sub EmptyOrTextCellIsAnEmptyPointWithXValues(ByVal cell As String)
         Dim seen As List(Of String) = Dialogs.Answering(Sub() EnterAndPlot(New String() {"x", "B"}, New String() {"1", "5"}, New String() {"2", cell}, New String() {"3", "8"}))
-        Assert.Single(seen)
-        Assert.StartsWith("An error has occurred in DrawPlotGraph", seen(0))
-        Assert.Equal({5.0}, Ys("B"))
+        Assert.Empty(seen)
+        Dim b As Series = f.PChart1.Series("B")
+        Assert.Equal({False, True, False}, b.Points.Select(Function(p) p.IsEmpty).ToArray())
+        Assert.Equal({1.0, 2.0, 3.0}, b.Points.Select(Function(p) p.XValue).ToArray())
+        Assert.Equal(8.0, b.Points(2).YValues(0))
     End Sub
 
     ' --- the rules the jobs rest on

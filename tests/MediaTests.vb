@@ -145,16 +145,23 @@ Public Class MediaTests
         Dim form As MainForm = OpenMedia()
         Dim dir As String = MusicFolder()
         Dim node As TreeNode = FolderNode(form, dir)
+        MakeWav(Path.Combine(dir, "Gamma.wav"), 1)
         Try
             form.AddFilesToPlayToolStripMenuItem.PerformClick()
             form.ToolStripMenuItem1.PerformClick()
+            ' The first row is taken out of play only and stays in the music list.
+            form.lstmusicplay.Items(0).Selected = True
+            Dim kept As String = form.lstmusicplay.Items(0).Text
+            form.FromPlayToolStripMenuItem.PerformClick()
             form.lstmusicplay.Items(0).Selected = True
             Dim removed As String = form.lstmusicplay.Items(0).Text
             form.FromMusicListToolStripMenuItem.PerformClick()
             Assert.Equal(1, form.lstmusicplay.Items.Count)
-            Assert.Equal(1, form.musiclistfiles(form.sdefplaylist).Count)
-            Assert.DoesNotContain(removed, form.musiclistfiles(form.sdefplaylist)(0).ToString)
-            Assert.Equal(1, form.AxWindowsMediaPlayer1.currentPlaylist.count)
+            Dim left As String = String.Join("|", form.musiclistfiles(form.sdefplaylist).ToArray())
+            Assert.Equal(2, form.musiclistfiles(form.sdefplaylist).Count)
+            Assert.Contains(kept, left)
+            Assert.DoesNotContain(removed, left)
+            Assert.Equal(2, form.AxWindowsMediaPlayer1.currentPlaylist.count)
 
             Dim seen As List(Of String) = Dialogs.Answering(Sub() form.YesClearToolStripMenuItem.PerformClick(), DialogResult.Yes)
             Assert.Equal({"Are you sure you want to remove all files in the Music list below ?"}, seen)

@@ -308,6 +308,23 @@ Public Class ProsimTests
     End Sub
 
     <Fact>
+    Public Sub ATankInADesignFileOpensAsABox()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "prosim_" & Guid.NewGuid().ToString("N") & ".pro")
+        AddItem("Flowmeter")
+        Try
+            Dialogs.Answering(Sub() f.ToolStripButton1savedesign.PerformClick(), DialogResult.OK, Sub(d) FillFileDialog(d, file))
+            Quiet(Sub() f.ToolStripButton2cleareverything.PerformClick())
+            IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("Flowmeter_0", "tank_0"))
+            Dim seen As List(Of String) = Dialogs.Answering(Sub() f.ToolStripButton2OpenDesign.PerformClick(), DialogResult.OK, Sub(d) FillFileDialog(d, file))
+            Assert.DoesNotContain(seen, Function(t) t.StartsWith("Cannot read"))
+            Assert.Null(CType(ItemIcon("tank_0"), PictureBox).Image)
+            Assert.Contains("tank_0", CType(Field(f, "arritems"), ArrayList).Cast(Of String))
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PrintPreviewShowsThePreviewWindow()
         AddItem("Pump")
         Dim previewed As PrintPreviewDialog = Nothing
@@ -369,6 +386,20 @@ Public Class ProsimTests
         Assert.Single(seen)
         Assert.StartsWith("An error has occurred in vessel_start", seen(0))
         Assert.Equal("0", Cell(vessel, "coltotvolume"))
+
+        ' A flowmeter's manual flow that is not a number stops the run with an error report.
+        Dim meter As Integer = AddItem("Flowmeter")
+        EditCell(meter, "coltxtmanualvalue", "lots")
+        seen = Dialogs.Answering(Sub()
+                                     f.btnstartgo.PerformClick()
+                                     f.Tprosim.Interval = 10
+                                     Dim until As Date = Now.AddSeconds(5)
+                                     Do While f.Tprosim.Enabled And Now < until
+                                         Application.DoEvents()
+                                     Loop
+                                 End Sub)
+        Assert.False(f.Tprosim.Enabled)
+        Assert.Contains(seen, Function(t) t.StartsWith("An error has occurred in Tprosim_Tick"))
         Assert.Empty(shown)
     End Sub
 

@@ -88,6 +88,15 @@ Public Class UnitsTests
             program_val = 2
             Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages("Tabunits"))
             Assert.Equal(expected, Convert(form, "Area", "12", 7))
+
+            ' Opened again and closed with Ok, the dialog keeps the format saved meanwhile.
+            program_val = 0
+            Dialogs.Answering(Sub() form.tabmain.SelectedTab = form.tabmain.TabPages("Tabextprograms"))
+            Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(reg_key, True)
+                key.SetValue("unitstr", "0.000")
+            End Using
+            Dialogs.Answering(Sub() form.btnsetunits.PerformClick(), DialogResult.Cancel, Sub(f) CType(f, frmunitset).btnok.PerformClick())
+            Assert.Equal("0.000", strunit_set)
         Finally
             program_val = 2
             strindex = indexInUse
@@ -116,6 +125,7 @@ Public Class UnitsTests
     <InlineData("Energy", "1", 11, Nothing, "2684500.0000")>
     <InlineData("Mass", "1", 10, Nothing, "0.0284")>
     <InlineData("Pressure", "1", 18, Nothing, "101330.0000")>
+    <InlineData("Power", "1", 8, Nothing, "1163.0000")>
     <InlineData("Heat Flux", "1", 2, Nothing, "1.1630")>
     <InlineData("Specific Heat", "1", 5, Nothing, "9230.4000")>
     <InlineData("Mass Flow", "1", 2, Nothing, "0.0116")>
