@@ -109,10 +109,9 @@ Error_Handler:
     End Sub
 
     Private Sub mol_save_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mol_save.Click
-        ' The row count is the number of components plus two extra rows. CDbl throws on
-        ' non-numeric compn text.
+        ' The row count is the number of components plus two extra rows.
         t_cols_mol = 8
-        t_rows_mol = CDbl(compn.Text) + 2
+        t_rows_mol = Val(compn.Text) + 2
         general_print = 2
         gensave()
     End Sub
@@ -283,15 +282,14 @@ Error_Handler:
             If .Text <> "Component" Then
                 .Columns(0).Width = 200
                 .Text = "Component "
-                ' Rows 0 to compn + 2 hold the header, the components and the totals. CInt throws
-                ' on text such as "3x" that Val accepted as 3, and this handler has no error trap.
-                .RowCount = CInt(compn.Text) + 3
+                ' Rows 0 to compn + 2 hold the header, the components and the totals.
+                .RowCount = CInt(Val(compn.Text)) + 3
                 .ColumnCount = 9
                 For i = 1 To 8
                     .Columns(i).Width = 100
                 Next
             End If
-            com = compn.Text
+            com = Val(compn.Text)
             If weights.Checked = True Then
                 dat_true = 2
                 _data_label_0.Visible = True
@@ -331,13 +329,13 @@ Error_Handler:
             If .Text <> "Component" Then
                 .Columns(0).Width = 200
                 .Item(wrow, col).Value = "Component "
-                .RowCount = CInt(compn.Text) + 3
+                .RowCount = CInt(Val(compn.Text)) + 3
                 .ColumnCount = 9
                 For i = 1 To 8
                     .Columns(i).Width = 100
                 Next
             End If
-            com = compn.Text
+            com = Val(compn.Text)
             If massv.Checked = True Then
                 dat_true = 2
                 _data_label_0.Visible = True
@@ -380,13 +378,13 @@ Error_Handler:
             If .Text <> "Component" Then
                 .Columns(0).Width = 200
                 .Item(wrow, col).Value = "Component "
-                .RowCount = CInt(compn.Text) + 3
+                .RowCount = CInt(Val(compn.Text)) + 3
                 .ColumnCount = 9
                 For i = 1 To 8
                     .Columns(i).Width = 500
                 Next
             End If
-            com = compn.Text
+            com = Val(compn.Text)
             If volume.Checked = True Then
                 dat_true = 2
                 _data_label_0.Visible = True

@@ -139,11 +139,12 @@ Partial Public Class MainForm
                                     End If
                                 End If
                             End If
-                            ' This runs after the high-level block, so when both boxes are set the
-                            ' low-level percent decides the vessel volume.
+                            ' The low-level trigger is a fill percent at or below the vessel's
+                            ' Collowpercentage. This runs after the high-level block, so when both
+                            ' rules fire the low-level percent decides the vessel volume.
                             If (.Rows(irow).Cells("collowlevel").Value = True) Then
                                 If IsNumeric(.Rows(srno1).Cells("Collowpercentage").Value) Then
-                                    If (vesselpervolume >= volumepervessel) Then
+                                    If (volumepervessel <= CDbl(.Rows(srno1).Cells("Collowpercentage").Value)) Then
                                         .Rows(srno1).Cells("coltotvolume").Value = totflowin * (.Rows(srno1).Cells("Coloutlowpercent").Value / 100)
                                     End If
                                 End If

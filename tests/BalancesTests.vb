@@ -311,6 +311,19 @@ Public Class BalancesTests
     End Sub
 
     <Fact>
+    Public Sub ComponentCountIsReadAsItsLeadingNumber()
+        ' "2x" sets up two components; an empty count saves nothing before a calculation.
+        Dim form As MainForm = OpenBalance("Mole/Mass/Volume Composition")
+        Dialogs.Answering(Sub() Dialogs.Press(form.mol_clear))
+        form.compn.Text = "2x"
+        Assert.Empty(Dialogs.Answering(Sub() form.weights.Checked = True))
+        Assert.Equal(5, form.molgrid.RowCount)
+        Dialogs.Answering(Sub() Dialogs.Press(form.mol_clear))
+        form.compn.Text = ""
+        Assert.Equal({"There are no results to save yet, calculate them first."}, Click(form.mol_save).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub StagesForTheRectifyingAndStrippingSections()
         Dim form As MainForm = OpenBalance("Number of Stages (Smoker)")
         Assert.True(form.Frame8.Visible)

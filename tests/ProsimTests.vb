@@ -497,6 +497,30 @@ Public Class ProsimTests
         Assert.Empty(shown)
     End Sub
 
+    <Theory>
+    <InlineData(40, 10.0)>
+    <InlineData(100, 100.0)>
+    Public Sub LowLevelResetsTheVesselOnlyAtOrBelowItsLowPercent(ByVal held As Integer, ByVal expected As Double)
+        ' The vessel (200, low level 30 %) is reset to the pump's inflow of 20 times the vessel's
+        ' low output percent (50) while it is at most 30 % full; its level percent (10) is not it.
+        Dim vessel As Integer = AddItem("Vessel")
+        Dim meter As Integer = AddItem("Flowmeter")
+        Dim pump As Integer = AddItem("Pump")
+        g.Rows(meter).Cells("coltxtmanualvalue").Value = "20"
+        Quiet(Sub() f.flowmeter_start(f.getsaveitemdata(meter, False, Nothing), meter))
+        EditCell(pump, "coliteminput", "Flowmeter_0")
+        g.Rows(vessel).Cells("colvesselvolume").Value = "200"
+        g.Rows(vessel).Cells("coltotvolume").Value = held.ToString
+        g.Rows(vessel).Cells("colvessflowoutpercent").Value = "10"
+        g.Rows(vessel).Cells("Collowpercentage").Value = "30"
+        g.Rows(vessel).Cells("Coloutlowpercent").Value = "50"
+        g.Rows(pump).Cells("collowlevel").Value = True
+        EditCell(pump, "coltanknumber", "0")
+        Quiet(Sub() f.pump_start(f.getsaveitemdata(pump, False, Nothing), pump))
+        Assert.Equal(expected, CDbl(Cell(vessel, "coltotvolume")), 6)
+        Assert.Empty(shown)
+    End Sub
+
     <Fact>
     Public Sub TimedOpenPercentOverridesTheManualOneWhileItLasts()
         Dim meter As Integer = AddItem("Flowmeter")
